@@ -1,0 +1,4 @@
+Partial Class FrmSarana
+    Inherits System.Windows.Forms.Form
+
+End Class

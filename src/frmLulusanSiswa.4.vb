@@ -1,0 +1,103 @@
+Imports System.Data.OleDb
+Imports System.Drawing.Printing
+Partial Public Class frmLulusanSiswa
+    Inherits System.Windows.Forms.Form
+
+#Region "Deklarasi"
+    
+#End Region
+
+
+#Region "Custom"
+    Public Sub InsertDetail()
+        Try
+            Dim dbConn As OleDbConnection
+            dbConn = New OleDbConnection(MyconnStr)
+            Dim insertSql As String = ""
+            Dim Value As String = ""
+            Dim Isi As String = ""
+
+            Dim cmdInsert As OleDbCommand = New OleDbCommand
+            Dim rand As New Random
+            '================================================================================================================
+            'Corresponding to each row of data grid view datadt do ... end
+            '================================================================================================================
+            For dataGridViewRow = 0 To (DataGridView1.Rows.Count - 1)
+                MySQL = " insert into rekap_siswa_ma_lulus " _
+                        & "(nsm, npsn, lembaga_nama, lembaga_status, lembaga_alamat, lembaga_prov,  lembaga_kab, lembaga_kec, lembaga_kel, lembaga_kdpos,  nis_lokal, nis_nasional, nama_lengkap, " _
+                        & " lahir_tempat, lahir_tanggal, jenis_kelamin, jurusan, un_nilai, un_ratarata, " _
+                        & " pendidikan_lama, pendidikan_lanjut, " _
+                        & " pt_kode, pt_nama, pt_nama_lain, " _
+                        & " nik, agama,tgl_masuk,	un_nomor,un_kategori, un_blanko,un_noseri,un_lulus, " _
+                        & " nilai_quran,nilai_akidah,	nilai_fiqih,nilai_ski,nilai_bhs,nilai_kalam, " _
+                        & " statusdata_tahun, statusdata_semester, createdate, createby) values "
+
+                insertSql = "("
+                Dim paramValues As New List(Of String)
+                ' The values are bound by position, so the grid must have exactly 38 columns, in
+                ' the same order as nsm through nilai_kalam in the column list. With 38 columns
+                ' plus the three trailing values, the 41 parameters fill the 42 columns, because
+                ' date() fills createdate.
+                For dataGridViewColumn = 0 To (DataGridView1.ColumnCount - 1) Step 1
+                    ' An empty cell is saved as an empty string, not as NULL.
+                    If DataGridView1(dataGridViewColumn, dataGridViewRow).Value Is Nothing Then
+                        Value = ""
+                    Else
+                        Value = DataGridView1(dataGridViewColumn, dataGridViewRow).Value
+                    End If
+                    insertSql = insertSql & ", ? "
+                    paramValues.Add(Value)
+                Next dataGridViewColumn
+                ' date() runs in the database, so createdate gets the engine's current date rather
+                ' than a bound value. The three ? bind year, semester and user id, in that order.
+                insertSql = insertSql & ", ?, ?, date(), ?)"
+                ' A Nothing year, semester or id is stored as an empty string.
+                paramValues.Add(If(myPendataanTahun, ""))
+                paramValues.Add(If(myPendataanSemester, ""))
+                paramValues.Add(If(myID, ""))
+
+
+
+                insertSql = MySQL & insertSql
+
+                ' Each row opens its own connection and commits on its own. If one row fails, the
+                ' loop stops, and the rows already inserted stay.
+                dbConn = New OleDbConnection(MyconnStr)
+                dbConn.Open()
+                ' Every placeholder is added with a leading comma, so the list starts as "(, ? ,
+                ' ?". This turns it into "( ? , ?". Without it the SQL fails to parse.
+                insertSql = insertSql.Replace("(,", "(")
+                Cmd = New OleDbCommand(insertSql, dbConn)
+                For Each paramValue As String In paramValues
+                    ' OleDb ignores the name "?" and binds in the order added, so this loop must
+                    ' keep the order of paramValues.
+                    Cmd.Parameters.AddWithValue("?", paramValue)
+                Next
+                Cmd.ExecuteNonQuery()
+                dbConn.Close()
+            Next dataGridViewRow
+        Catch ex As Exception
+            MessageBox.Show("Kesalahan : " + ex.Message, "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+        End Try
+    End Sub
+    ''' <summary>
+    ''' Afterwards Var1–Var29 are empty and StatVar1–StatVar32 are "0".
+    ''' </summary>
+    Public Sub SetNilaiku()
+        Var1 = "" : Var2 = "" : Var3 = "" : Var4 = "" : Var5 = "" : Var6 = "" : Var7 = "" : Var8 = "" : Var9 = "" : Var10 = "" : Var11 = "" : Var12 = "" : Var13 = "" : Var14 = "" : Var15 = "" : Var16 = "" : Var17 = "" : Var18 = "" : Var19 = "" : Var20 = ""
+        Var21 = "" : Var22 = "" : Var23 = "" : Var24 = "" : Var25 = "" : Var26 = "" : Var27 = "" : Var28 = "" : Var29 = "" : Var20 = "" : Var21 = "" : Var22 = "" : Var23 = "" : Var24 = "" : Var25 = "" : Var26 = "" : Var27 = "" : Var28 = ""
+        StatVar1 = "0" : StatVar2 = "0" : StatVar3 = "0" : StatVar4 = "0" : StatVar5 = "0" : StatVar6 = "0" : StatVar7 = "0" : StatVar8 = "0" : StatVar9 = "0" : StatVar10 = "0" : StatVar11 = "0" : StatVar12 = "0" : StatVar13 = "0" : StatVar14 = "0" : StatVar15 = "0" : StatVar16 = "0" : StatVar17 = "0" : StatVar18 = "0" : StatVar19 = "0" : StatVar20 = "0"
+        StatVar21 = "0" : StatVar22 = "0" : StatVar23 = "0" : StatVar24 = "0" : StatVar25 = "0" : StatVar26 = "0" : StatVar27 = "0" : StatVar28 = "0" : StatVar29 = "0" : StatVar30 = "0" : StatVar31 = "0" : StatVar32 = "0"
+    End Sub
+
+#End Region
+
+#Region "Fungsi2 Form"
+
+#End Region
+
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+
+    End Sub
+End Class

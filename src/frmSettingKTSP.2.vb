@@ -1,0 +1,4 @@
+Partial Public Class frmSettingKTSP
+    Inherits System.Windows.Forms.Form
+
+End Class

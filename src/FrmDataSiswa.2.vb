@@ -18,6 +18,10 @@ Partial Public Class FrmDataSiswa
     Dim StatVar61, StatVar62, StatVar63, StatVar64, StatVar65, StatVar66, StatVar67, StatVar68, StatVar69, StatVar70 As String
     Dim StatVar71, StatVar72, StatVar73, StatVar74, StatVar75, StatVar76, StatVar77, StatVar78, StatVar79, StatVar80 As String
     Dim StatVar81, StatVar82, StatVar83, StatVar84, StatVar85, StatVar86, StatVar87, StatVar88 As String
+    Dim Var55, Var71, Var72, Var73, Var74, Var75, Var76, Var77, Var78, Var79, Var80 As String
+    Dim Var81, Var82, Var83, Var84, Var85, Var86, Var87, Var88, StatVar55 As String
+    Dim myStringNilai() As String
+    Dim dateCheck As Boolean
 
     'Mengatur agar beberapa variabel yang didefinisikan tadi memiliki nilai awal (kosong)
     Public Sub SetNilaiku()
@@ -29,7 +33,7 @@ Partial Public Class FrmDataSiswa
         Var29 = "" : Var30 = "" : Var31 = "" : Var32 = "" : Var33 = "" : Var34 = "" : Var35 = "" : Var36 = ""
         Var37 = "" : Var38 = "" : Var39 = "" : Var40 = "" : Var41 = "" : Var42 = "" : Var43 = "" : Var44 = ""
         Var45 = "" : Var46 = "" : Var47 = "" : Var48 = "" : Var49 = "" : Var50 = "" : Var51 = "" : Var52 = ""
-        Var53 = "" : Var54 = "" : Var59 = "" : Var56 = "" : Var57 = "" : Var58 = "" : Var59 = ""
+        Var53 = "" : Var54 = "" : Var55 = "" : Var56 = "" : Var57 = "" : Var58 = "" : Var59 = ""
         Var60 = "" : Var61 = "" : Var62 = "" : Var63 = "" : Var64 = "" : Var65 = "" : Var66 = "" : Var67 = ""
         Var68 = "" : Var69 = "" : Var70 = ""
 
@@ -40,7 +44,7 @@ Partial Public Class FrmDataSiswa
         StatVar29 = "0" : StatVar30 = "0" : StatVar31 = "0" : StatVar32 = "0" : StatVar33 = "0" : StatVar34 = "0" : StatVar35 = "0" : StatVar36 = "0"
         StatVar37 = "0" : StatVar38 = "0" : StatVar39 = "0" : StatVar40 = "0" : StatVar41 = "0" : StatVar42 = "0" : StatVar43 = "0" : StatVar44 = "0"
         StatVar45 = "0" : StatVar46 = "0" : StatVar47 = "0" : StatVar48 = "0" : StatVar49 = "0" : StatVar50 = "0" : StatVar51 = "0" : StatVar52 = "0"
-        StatVar53 = "0" : StatVar54 = "0" : StatVar59 = "0" : StatVar56 = "0" : StatVar57 = "0" : StatVar58 = "0" : StatVar59 = "0"
+        StatVar53 = "0" : StatVar54 = "0" : StatVar55 = "0" : StatVar56 = "0" : StatVar57 = "0" : StatVar58 = "0" : StatVar59 = "0"
         StatVar60 = "0" : StatVar61 = "0" : StatVar62 = "0" : StatVar63 = "0" : StatVar64 = "0" : StatVar65 = "0" : StatVar66 = "0" : StatVar67 = "0" : StatVar68 = "0" : StatVar69 = "0"
         StatVar70 = "0" : StatVar71 = "0" : StatVar72 = "0" : StatVar73 = "0" : StatVar74 = "0" : StatVar75 = "0" : StatVar76 = "0" : StatVar77 = "0" : StatVar78 = "0" : StatVar79 = "0"
         StatVar80 = "0" : StatVar81 = "0" : StatVar82 = "0" : StatVar83 = "0" : StatVar84 = "0" : StatVar85 = "0" : StatVar86 = "0" : StatVar87 = "0" : StatVar88 = "0"

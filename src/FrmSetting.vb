@@ -48,7 +48,7 @@ Partial Public Class FrmSetting
     ''' the same table at start.
     ''' </summary>
     Dim dtk, dtkX As New DataTable
-    Dim SKNo As String = "", tambahKurang As String = ""
+    Dim SKNo As String = ""
     ''' <summary>
     ''' Field initializers run before InitializeComponent in the constructor, so MyconnStr must
     ''' already be set when the form is created. Creating the connection object does not open it.

@@ -35,6 +35,19 @@ Partial Class MDIMain
         Me.ToolStripButton4 = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton
+        Me.MenuStrip = New System.Windows.Forms.MenuStrip
+        Me.MenuLembaga = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuDataUmum = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuProfilLembaga = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuSapras = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuSarana = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuSiswa = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuRekapSiswa = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuDataSiswa = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuLulusan = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuPTK = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuDataPTK = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuRekapPTK = New System.Windows.Forms.ToolStripMenuItem
         Me.StatusStrip = New System.Windows.Forms.StatusStrip
         Me.ToolStripStatusLabel = New System.Windows.Forms.ToolStripStatusLabel
         Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
@@ -188,6 +201,75 @@ Partial Class MDIMain
         Me.ToolStripButton5.Text = "    Keluar    "
         Me.ToolStripButton5.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
         '
+        'MenuStrip
+        '
+        Me.MenuStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuLembaga, Me.MenuSiswa, Me.MenuPTK})
+        Me.MenuStrip.Name = "MenuStrip"
+        Me.MenuStrip.TabIndex = 14
+        '
+        'MenuLembaga
+        '
+        Me.MenuLembaga.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuDataUmum, Me.MenuProfilLembaga, Me.MenuSapras, Me.MenuSarana})
+        Me.MenuLembaga.Name = "MenuLembaga"
+        Me.MenuLembaga.Text = "Lembaga"
+        '
+        'MenuDataUmum
+        '
+        Me.MenuDataUmum.Name = "MenuDataUmum"
+        Me.MenuDataUmum.Text = "Data Umum Madrasah"
+        '
+        'MenuProfilLembaga
+        '
+        Me.MenuProfilLembaga.Name = "MenuProfilLembaga"
+        Me.MenuProfilLembaga.Text = "Profil Lembaga"
+        '
+        'MenuSapras
+        '
+        Me.MenuSapras.Name = "MenuSapras"
+        Me.MenuSapras.Text = "Sarana Prasarana"
+        '
+        'MenuSarana
+        '
+        Me.MenuSarana.Name = "MenuSarana"
+        Me.MenuSarana.Text = "Sarana"
+        '
+        'MenuSiswa
+        '
+        Me.MenuSiswa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuRekapSiswa, Me.MenuDataSiswa, Me.MenuLulusan})
+        Me.MenuSiswa.Name = "MenuSiswa"
+        Me.MenuSiswa.Text = "Siswa"
+        '
+        'MenuRekapSiswa
+        '
+        Me.MenuRekapSiswa.Name = "MenuRekapSiswa"
+        Me.MenuRekapSiswa.Text = "Rekap Siswa"
+        '
+        'MenuDataSiswa
+        '
+        Me.MenuDataSiswa.Name = "MenuDataSiswa"
+        Me.MenuDataSiswa.Text = "Data Siswa"
+        '
+        'MenuLulusan
+        '
+        Me.MenuLulusan.Name = "MenuLulusan"
+        Me.MenuLulusan.Text = "Lulusan"
+        '
+        'MenuPTK
+        '
+        Me.MenuPTK.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuDataPTK, Me.MenuRekapPTK})
+        Me.MenuPTK.Name = "MenuPTK"
+        Me.MenuPTK.Text = "PTK"
+        '
+        'MenuDataPTK
+        '
+        Me.MenuDataPTK.Name = "MenuDataPTK"
+        Me.MenuDataPTK.Text = "Data PTK"
+        '
+        'MenuRekapPTK
+        '
+        Me.MenuRekapPTK.Name = "MenuRekapPTK"
+        Me.MenuRekapPTK.Text = "Rekap PTK"
+        '
         'StatusStrip
         '
         Me.StatusStrip.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -210,6 +292,8 @@ Partial Class MDIMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1027, 453)
         Me.Controls.Add(ToolStrip2)
+        Me.Controls.Add(Me.MenuStrip)
+        Me.MainMenuStrip = Me.MenuStrip
         Me.Controls.Add(Me.StatusStrip)
         Me.IsMdiContainer = True
         Me.Name = "MDIMain"
@@ -238,4 +322,17 @@ Partial Class MDIMain
     Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents MenuLembaga As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuDataUmum As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuProfilLembaga As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSapras As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSarana As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuSiswa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuRekapSiswa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuDataSiswa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuLulusan As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuPTK As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuDataPTK As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuRekapPTK As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -101,13 +101,13 @@ Public Class MDIMain
         FrmImportSiswa.Show()
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRekapSiswa.Click
         Closeall()
         FrmRekapSiswa.MdiParent = Me
         FrmRekapSiswa.Show()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDataSiswa.Click
 
         Closeall()
         FrmDataSiswa.MdiParent = Me
@@ -126,10 +126,10 @@ Public Class MDIMain
         frmRaport.Show()
     End Sub
 
-    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRekapPTK.Click
         Closeall()
-        FrmRekapPTK1.MdiParent = Me
-        FrmRekapPTK1.Show()
+        FrmRekapPTK.MdiParent = Me
+        FrmRekapPTK.Show()
     End Sub
 
 
@@ -140,7 +140,7 @@ Public Class MDIMain
 
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuLulusan.Click
         Closeall()
         frmLulusanSiswa.MdiParent = Me
         frmLulusanSiswa.Show()
@@ -196,6 +196,36 @@ Public Class MDIMain
         frmUSUAM.Show()
 
 
+    End Sub
+
+    Private Sub MenuDataUmum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDataUmum.Click
+        Closeall()
+        DataUmum.MdiParent = Me
+        DataUmum.Show()
+    End Sub
+
+    Private Sub MenuProfilLembaga_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuProfilLembaga.Click
+        Closeall()
+        FrmProfilLembaga.MdiParent = Me
+        FrmProfilLembaga.Show()
+    End Sub
+
+    Private Sub MenuSapras_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSapras.Click
+        Closeall()
+        FrmSapras.MdiParent = Me
+        FrmSapras.Show()
+    End Sub
+
+    Private Sub MenuSarana_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSarana.Click
+        Closeall()
+        FrmSarana.MdiParent = Me
+        FrmSarana.Show()
+    End Sub
+
+    Private Sub MenuDataPTK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuDataPTK.Click
+        Closeall()
+        FrmDataPTK.MdiParent = Me
+        FrmDataPTK.Show()
     End Sub
 
 End Class

@@ -28,6 +28,11 @@ Partial Public Class FrmDataSiswa
 
     End Sub
 
+    'Memuat ulang daftar dan jumlah siswa, seperti tombol Refresh
+    Public Sub RefreshGrid()
+        Button1_Click(Button1, EventArgs.Empty)
+    End Sub
+
     Sub SiswareFresh()
 
         'Rekap Siswa Input

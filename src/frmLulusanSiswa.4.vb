@@ -9,6 +9,23 @@ Partial Public Class frmLulusanSiswa
 
 
 #Region "Custom"
+    'Menampilkan jumlah lulusan madrasah pada periode pendataan
+    Sub SiswareFresh()
+        Try
+            Using conn As New OleDbConnection(MyconnStr)
+                Using command As New OleDbCommand("select count(*) from rekap_siswa_ma_lulus WHERE nsm =? AND statusdata_tahun =? AND statusdata_semester=?", conn)
+                    command.Parameters.AddWithValue("@nsm", myID)
+                    command.Parameters.AddWithValue("@tahun", myPendataanTahun)
+                    command.Parameters.AddWithValue("@semester", myPendataanSemester)
+                    conn.Open()
+                    Label7.Text = command.ExecuteScalar().ToString
+                End Using
+            End Using
+        Catch ex As Exception
+            Label7.Text = "0"
+        End Try
+    End Sub
+
     Public Sub InsertDetail()
         Try
             Dim dbConn As OleDbConnection

@@ -21,6 +21,7 @@ Public Module TestSupport
         MyconnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & FileDb & ";Jet OLEDB:Database Password=x;"
         myID = "" : myNPSN = "" : myNama = "" : myAlamat = "" : myProvinsi = "" : myKabupaten = "" : myKecamatan = ""
         myPendataanTahun = "" : myPendataanSemester = ""
+        CekStatus("SELECT nss_baru FROM ma_umum", "nss_baru") ' the program's own connection makes the file
         TutupPesan()
         Return FileDb
     End Function

@@ -204,7 +204,7 @@ Partial Public Class FrmDataSiswa
                     StatVar17 = "0"
                     If Not IsDBNull(xlWorkSheet2.value) Then
                         Var17 = xlWorkSheet2.value
-                        If Not Var71 = "" Or Not Var17 = Nothing Then
+                        If Not Var17 = "" Or Not Var17 = Nothing Then
                             Var17 = Var17.ToUpper
                         End If
                         StatVar17 = CekStatus("select jnskelamin_kd from mst_jeniskelamin where jnskelamin_kd='" & Var17 & "'", "jnskelamin_kd")
@@ -841,7 +841,7 @@ Partial Public Class FrmDataSiswa
                     If (Not Var76 = "" Or Not Var76 = Nothing) And Var76.ToString.Length = 8 Then
                         o = CInt(Var76.Substring(3, 5).ToString)
                         If IsNumeric(Var76) = True And Var76.Length = 8 Then
-                            Var76 = "1"
+                            StatVar76 = "1"
                         End If
 
                         If Var76.Substring(0, 1).ToString().ToUpper = "P" Or Var76.Substring(0, 1).ToString().ToUpper = "K" Or Var76.Substring(0, 1).ToString().ToUpper = "9" Then

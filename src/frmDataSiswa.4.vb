@@ -33,6 +33,31 @@ Partial Public Class FrmDataSiswa
         Button1_Click(Button1, EventArgs.Empty)
     End Sub
 
+    'Memilih file Excel yang akan diupload
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        OpenFileDialog1.Filter = "Excel > 2007 (*.xlsx)|*.xlsx| Excel < 2007 Files (*.xls)|*.xls"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox1.Text = OpenFileDialog1.FileName
+            Button4.Enabled = True
+        End If
+    End Sub
+
+    'Membuka form update untuk siswa yang diklik dua kali, dengan isian dari baris itu
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 Then Exit Sub
+        Dim baris As DataGridViewRow = DataGridView1.Rows(e.RowIndex)
+        MyRecId = baris.Tag
+        Dim f As FrmDataSiswa_Update = FrmDataSiswa_Update
+        f.Show()
+        ' Kolom grid untuk tiap kotak, urut seperti daftar SET pada Simpan (bsm_no tidak ada di grid)
+        Dim kotak() As Control = {f.NssTextBox, f.Lembaga_namaTextBox, f.Lembaga_statusTextBox, f.Lembaga_alamatTextBox, f.Lembaga_provTextBox, f.Lembaga_kabTextBox, f.Lembaga_kecTextBox, f.Nis_lokalTextBox, f.Nis_nasionalTextBox, f.Nama_lengkapTextBox, f.Lahir_tempatTextBox, f.Lahir_tanggalTextBox, f.Jenis_kelaminTextBox, f.Status_aktif_tingkatTextBox, f.Status_aktif_jurusanTextBox, f.Status_aktifTextBox, f.Sekolah_asalTextBox, f.AlamatTextBox, f.PropinsiTextBox, f.KabupatenTextBox, f.KecamatanTextBox,
+            f.Tuna_runguTextBox, f.Tuna_netraTextBox, f.Tuna_daksaTextBox, f.Tuna_grahitaTextBox, f.Tuna_larasTextBox, f.Lamban_belajarTextBox, f.Sulit_belajarTextBox, f.Gangguan_komunikasiTextBox, f.Bakat_luar_biasaTextBox, f.No_kkTextBox, f.Ayah_namaTextBox, f.Ayah_pendidikanTextBox, f.Ayah_pekerjaanTextBox, f.Ibu_namaTextBox, f.Ibu_pendidikanTextBox, f.Ibu_pekerjaanTextBox, f.Penghasilan_ortuTextBox, f.BsmTextBox, f.Bsm_alasanTextBox, f.No_kpsTextBox, f.No_kphTextBox, f.Bsm_periodeTextBox}
+        Dim kolom() As Integer = {0, 2, 3, 4, 5, 6, 7, 10, 11, 13, 14, 15, 16, 17, 18, 22, 23, 31, 32, 33, 34, 39, 40, 41, 42, 43, 44, 45, 46, 47, 48, 49, 51, 52, 53, 55, 56, 57, 61, 62, 58, 59, 63}
+        For k As Integer = 0 To kotak.Length - 1
+            kotak(k).Text = baris.Cells(kolom(k)).Value
+        Next
+    End Sub
+
     Sub SiswareFresh()
 
         'Rekap Siswa Input
@@ -93,8 +118,8 @@ Partial Public Class FrmDataSiswa
             Do While Dr.Read()
                 ' Values must stay in the same order and count as DataGridView1's columns, because
                 ' Rows.Add fills cells by position.
-                Dim row As String() = New String() {Dr("nss"), Dr("npsn"), Dr("lembaga_nama"), Dr("lembaga_status"), Dr("lembaga_alamat"), Dr("lembaga_prov"), Dr("lembaga_kab"), Dr("lembaga_kec"), Dr("lembaga_kel"), Dr("lembaga_kdpos"), Dr("nis_lokal"), Dr("nis_nasional"), Dr("nik"), Dr("nama_lengkap"), Dr("lahir_tempat"), Dr("lahir_tanggal"), Dr("jenis_kelamin"), Dr("status_aktif_tingkat"), Dr("status_aktif_jurusan"), Dr("kelas_paralel"), Dr("no_absen"), Dr("rangking"), Dr("status_aktif"), Dr("sekolah_asal"), Dr("hobi"), Dr("citacita"), Dr("saudara_jumlah"), Dr("asal_jenis"), Dr("asal_status"), Dr("asal_kabupaten"), Dr("asal_skhun"), Dr("alamat"), Dr("propinsi"), Dr("kabupaten"), Dr("kecamatan"), Dr("kelurahan"), Dr("kdpos"), Dr("jarak_rumah"), Dr("transportasi"), Dr("tuna_rungu"), Dr("tuna_netra"), Dr("tuna_daksa"), Dr("tuna_grahita"), Dr("tuna_laras"), Dr("lamban_belajar"), Dr("sulit_belajar"), Dr("gangguan_komunikasi"), Dr("bakat_luar_biasa"), Dr("no_kk"), Dr("ayah_nama"), Dr("ayah_nik"), Dr("ayah_pendidikan"), Dr("ayah_pekerjaan"), Dr("ibu_nama"), Dr("ibu_nik"), Dr("ibu_pendidikan"), Dr("ibu_pekerjaan"), Dr("penghasilan_ortu"), Dr("no_kps"), Dr("no_kph"), Dr("no_kip"), Dr("bsm"), Dr("bsm_alasan"), Dr("bsm_periode"), Dr("prestasi_bidang"), Dr("prestasi_tingkat"), Dr("prestasi_peringkat"), Dr("prestasi_tahun"), Dr("beasiswa_status"), Dr("beasiswa_sumber"), Dr("beasiswa_jenis"), Dr("beasiswa_waktu"), Dr("beasiswa_besar"), Dr("agama"), Dr("walikelas"), Dr("sebelum_npsn"), Dr("sebelum_npsp"), Dr("sebelum_seri"), Dr("sebelum_nilai"), Dr("sebelum_lulus"), Dr("wali_nama"), Dr("wali_tahun"), Dr("wali_nik"), Dr("wali_pendidikan"), Dr("wali_pekerjaan"), Dr("wali_penghasilan"), Dr("tinggal_status"), Dr("bhs_pilih"), Dr("statusdata_tahun"), Dr("statusdata_semester")}
-                DataGridView1.Rows.Add(row)
+                Dim row As String() = New String() {Dr("nss"), Dr("npsn"), Dr("lembaga_nama"), Dr("lembaga_status"), Dr("lembaga_alamat"), Dr("lembaga_prov"), Dr("lembaga_kab"), Dr("lembaga_kec"), Dr("lembaga_kel"), Dr("lembaga_kdpos"), Dr("nis_lokal"), Dr("nis_nasional"), Dr("nik"), Dr("nama_lengkap"), Dr("lahir_tempat"), Dr("lahir_tanggal"), Dr("jenis_kelamin"), Dr("status_aktif_tingkat"), Dr("status_aktif_jurusan"), Dr("kelas_paralel"), Dr("no_absen"), Dr("rangking"), Dr("status_aktif"), Dr("sekolah_asal"), Dr("hobi"), Dr("citacita"), Dr("saudara_jumlah"), Dr("asal_jenis"), Dr("asal_status"), Dr("asal_kabupaten"), Dr("asal_skhun"), Dr("alamat"), Dr("propinsi"), Dr("kabupaten"), Dr("kecamatan"), Dr("kelurahan"), Dr("kdpos"), Dr("jarak_rumah"), Dr("transportasi"), Dr("tuna_rungu"), Dr("tuna_netra"), Dr("tuna_daksa"), Dr("tuna_grahita"), Dr("tuna_laras"), Dr("lamban_belajar"), Dr("sulit_belajar"), Dr("gangguan_komunikasi"), Dr("bakat_luar_biasa"), Dr("no_kk"), Dr("ayah_nama"), Dr("ayah_nik"), Dr("ayah_pendidikan"), Dr("ayah_pekerjaan"), Dr("ibu_nama"), Dr("ibu_nik"), Dr("ibu_pendidikan"), Dr("ibu_pekerjaan"), Dr("penghasilan_ortu"), Dr("no_kps"), Dr("no_kph"), Dr("no_kip"), Dr("bsm"), Dr("bsm_alasan"), Dr("bsm_periode"), Dr("prestasi_bidang"), Dr("prestasi_tingkat"), Dr("prestasi_peringkat"), Dr("prestasi_tahun"), Dr("beasiswa_status"), Dr("beasiswa_sumber"), Dr("beasiswa_jenis"), Dr("beasiswa_waktu"), Dr("beasiswa_besar"), Dr("agama"), Dr("walikelas"), Dr("sebelum_npsn"), Dr("sebelum_npsp"), Dr("sebelum_seri"), Dr("sebelum_nilai"), Dr("sebelum_lulus"), Dr("wali_nama"), Dr("wali_tahun"), Dr("wali_nik"), Dr("wali_pendidikan"), Dr("wali_pekerjaan"), Dr("wali_penghasilan"), Dr("tinggal_status"), Dr("bhs_pilih")}
+                DataGridView1.Rows(DataGridView1.Rows.Add(row)).Tag = Dr("recid")
 
 
             Loop

@@ -397,7 +397,7 @@ Partial Public Class frmLulusanSiswa
                         StatVar23 = "0"
                     End If
 
-                    If (Var24 = "" And Var23 = "" And Var22 = "") Or Var21 <> "1" Or Var21 <> "2" Or Var21 <> "3" Or Var21 <> "4" Then
+                    If (Var24 = "" And Var23 = "" And Var22 = "") Or Var21 <> "1" And Var21 <> "2" And Var21 <> "3" And Var21 <> "4" Then
                         StatVar22 = "1"
                         StatVar23 = "1"
                         StatVar24 = "1"

@@ -26,6 +26,46 @@ Partial Public Class frmLulusanSiswa
         End Try
     End Sub
 
+    'Menampilkan daftar lulusan madrasah pada periode pendataan
+    Sub SiswaLoad()
+        Try
+            DataGridView1.Rows.Clear()
+            Dim tconn As New OleDbConnection(MyconnStr)
+            Cmd = New OleDbCommand("select nsm, npsn, lembaga_nama, lembaga_status, lembaga_alamat, lembaga_prov, lembaga_kab, lembaga_kec, lembaga_kel, lembaga_kdpos, nis_lokal, nis_nasional, nama_lengkap, lahir_tempat, lahir_tanggal, jenis_kelamin, jurusan, un_nilai, un_ratarata, pendidikan_lama, pendidikan_lanjut, pt_kode, pt_nama, pt_nama_lain, nik, agama, tgl_masuk, un_nomor, un_kategori, un_blanko, un_noseri, un_lulus, nilai_quran, nilai_akidah, nilai_fiqih, nilai_ski, nilai_bhs, nilai_kalam from rekap_siswa_ma_lulus where nsm=? and statusdata_tahun=? and statusdata_semester=?", tconn)
+            Cmd.Parameters.AddWithValue("@nsm", myID)
+            Cmd.Parameters.AddWithValue("@tahun", myPendataanTahun)
+            Cmd.Parameters.AddWithValue("@semester", myPendataanSemester)
+            tconn.Open()
+            Dr = Cmd.ExecuteReader
+            Do While Dr.Read()
+                Dim row(DataGridView1.ColumnCount - 1) As Object
+                For k As Integer = 0 To row.Length - 1 : row(k) = Dr(k) : Next
+                DataGridView1.Rows.Add(row)
+            Loop
+            tconn.Close()
+        Catch ex As Exception
+            MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan dalam menampilkan data lulusan", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    'Menghapus seluruh lulusan madrasah pada periode pendataan setelah ditanyakan
+    Sub SiswaHapus()
+        If MsgBox("Anda yakin akan hapus data lulusan Tahun Pelajaran " & myPendataanTahun & " semester " & myPendataanSemester, MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Hapus Data lulusan") <> MsgBoxResult.Ok Then Exit Sub
+        Try
+            Using conn As New OleDbConnection(MyconnStr)
+                Cmd = New OleDbCommand("delete from rekap_siswa_ma_lulus where nsm=? and statusdata_tahun=? and statusdata_semester=?", conn)
+                Cmd.Parameters.AddWithValue("@nsm", myID)
+                Cmd.Parameters.AddWithValue("@tahun", myPendataanTahun)
+                Cmd.Parameters.AddWithValue("@semester", myPendataanSemester)
+                conn.Open()
+                Cmd.ExecuteNonQuery()
+            End Using
+            MessageBox.Show("Berhasil menghapus data lulusan", "Informasi penghapusan data", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            MessageBox.Show("Kesalahan : " & ex.Message, "Informasi penghapusan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Public Sub InsertDetail()
         Try
             Dim dbConn As OleDbConnection
@@ -111,6 +151,33 @@ Partial Public Class frmLulusanSiswa
 #End Region
 
 #Region "Fungsi2 Form"
+    Private Sub frmLulusanSiswa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        SiswaLoad()
+        SiswareFresh()
+    End Sub
+
+    'Refresh
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        DataGridView2.Rows.Clear()
+        SiswaLoad()
+        SiswareFresh()
+    End Sub
+
+    'Memilih file Excel yang akan diupload
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        OpenFileDialog1.Filter = "Excel > 2007 (*.xlsx)|*.xlsx| Excel < 2007 Files (*.xls)|*.xls"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            TextBox1.Text = OpenFileDialog1.FileName
+            Button4.Enabled = True
+        End If
+    End Sub
+
+    'Hapus Seluruh Data
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        SiswaHapus()
+        SiswaLoad()
+        SiswareFresh()
+    End Sub
 
 #End Region
 

@@ -475,7 +475,7 @@ Partial Public Class frmEksportTemplate
     ''' Errors from SimpanDetail are caught inside it, so the grids are cleared and the template
     ''' reloaded even after a failed save.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSimpan.Click
         SimpanDetail()
 
         txtFileSiswa.Text = ""
@@ -505,7 +505,7 @@ Partial Public Class frmEksportTemplate
     ''' Reloads the selected template the same way as after a save, but does not save first and
     ''' leaves btnSimpan unchanged.
     ''' </summary>
-    Private Sub btnRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnRefresh_Click(sender As Object, e As EventArgs) Handles btnRefresh.Click
         Dim strNamaTemplate As String
         Dim hasilCari As String
         hasilCari = ""

@@ -86,8 +86,8 @@ Partial Public Class frmEksportTemplate
                     MyDataReader("mp12_pa"), MyDataReader("mp12_pp"), MyDataReader("mp12_ka"), MyDataReader("mp12_kp"), MyDataReader("mp12_s"),
                      MyDataReader("mp13_kkm"), MyDataReader("mp13_pa"), MyDataReader("mp13_pp"), MyDataReader("mp13_ka"), MyDataReader("mp13_kp"),
                      MyDataReader("mp13_s"),
-                     MyDataReader("mu1_kkm"), MyDataReader("mp14_kkm"), MyDataReader("mp14_pa"), MyDataReader("mp14_pp"), MyDataReader("mp14_ka"),
-                    MyDataReader("mp14_kp"), MyDataReader("mp14_s"),
+                     MyDataReader("mp14_kkm"), MyDataReader("mp14_pa"), MyDataReader("mp14_pp"), MyDataReader("mp14_ka"),
+                    MyDataReader("mp14_kp"), MyDataReader("mp14_s"), MyDataReader("mu1_kkm"),
                     MyDataReader("mu1_pa"), MyDataReader("mu1_pp"), MyDataReader("mu1_ka"), MyDataReader("mu1_kp"), MyDataReader("mu1_s"), MyDataReader("mu2_kkm"),
                     MyDataReader("mu2_pa"), MyDataReader("mu2_pp"), MyDataReader("mu2_ka"), MyDataReader("mu2_kp"), MyDataReader("mu2_s"), MyDataReader("mu3_kkm"),
                     MyDataReader("mu3_pa"), MyDataReader("mu3_pp"), MyDataReader("mu3_ka"), MyDataReader("mu3_kp"), MyDataReader("mu3_s"),
@@ -109,7 +109,7 @@ Partial Public Class frmEksportTemplate
 
     End Sub
 
-    Private Sub btnHapus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHapus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHapus.Click
         Dim temp_desc As String
         Dim temp_id As String = ""
 
@@ -175,14 +175,14 @@ Partial Public Class frmEksportTemplate
         End Try
     End Sub
 
-    Private Sub btnRefresh_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRefresh_MouseHover(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.MouseHover
         ToolTip1.SetToolTip(btnRefresh, "Refresh Data.")
     End Sub
-    Private Sub btnHapus_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnHapus_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHapus.MouseHover
         ToolTip1.SetToolTip(btnHapus, "Hapus data.")
     End Sub
 
-    Private Sub cboTemplate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboTemplate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTemplate.SelectedIndexChanged
         Dim temp_desc As String
         Dim temp_id As String = ""
 

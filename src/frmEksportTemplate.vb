@@ -74,7 +74,7 @@ Partial Public Class frmEksportTemplate
         dAdapter = Nothing
     End Sub
 
-    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Dim fDialog As New OpenFileDialog
         Dim file As String
         fDialog.Filter = "Excel > 2007 (*.xlsx)|*.xlsx| Excel < 2007 Files (*.xls)|*.xls"
@@ -85,5 +85,83 @@ Partial Public Class frmEksportTemplate
             file = fDialog.FileName
             txtFileSiswa.Text = file
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads the sheet "TEMPLATE-" plus the chosen template: class details from C6 to C12, then one
+    ''' student per row from row 20 into Var1 to Var123 down to the first row whose columns 2 to 7
+    ''' are all empty. Only what the template states is checked: a name, and scores (KKM, P-A and
+    ''' K-A of each subject) from 11 to 100 when filled. Complete rows go to DataGridView1, the
+    ''' others to DataGridView2 with the faulty cells red.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
+        If txtFileSiswa.Text = "" Then
+            MessageBox.Show("Anda belum memilih file Template", "Pesan Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+        Dim nm_worksheet As String = "TEMPLATE-" & cboTemplate.Text
+        DataGridView1.Rows.Clear()
+        DataGridView2.Rows.Clear()
+        btnSimpan.Enabled = False
+        Dim exceliDs As New Excel.Application
+        Dim workbookiDs As Excel.Workbook = exceliDs.Workbooks.Open(txtFileSiswa.Text)
+        Dim wsFound As Boolean = False
+        For Each worksheetTest As Object In workbookiDs.Sheets
+            If worksheetTest.Name = nm_worksheet Then wsFound = True
+        Next
+        If wsFound Then
+            Dim worksheetiDs As Excel.Worksheet = workbookiDs.Worksheets(nm_worksheet)
+            Dim rangeiDs As Excel.Range = worksheetiDs.UsedRange
+            kurikulum = rangeiDs.Cells(6, 3).value & ""
+            jurusan = rangeiDs.Cells(7, 3).value & ""
+            tingkat = rangeiDs.Cells(8, 3).value & ""
+            rombel = rangeiDs.Cells(9, 3).value & ""
+            semester = rangeiDs.Cells(10, 3).value & ""
+            tahun = rangeiDs.Cells(11, 3).value & ""
+            temp_id = rangeiDs.Cells(12, 3).value & ""
+            npsn = myNPSN
+            nama_sekolah = myNama
+            ' Var1 to Var123 and StatVar1 to StatVar123 are reached by name: sheet column n in VarN.
+            Dim kolomVar = Function(nama As String) Me.GetType().GetField(nama, System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance)
+            For rowiDs As Integer = 20 To Integer.MaxValue
+                KosongkanVariabel()
+                For colnO As Integer = 1 To 123
+                    Dim isi As String = rangeiDs.Cells(rowiDs, colnO).value & ""
+                    Dim sah As Boolean = colnO <> 3 Or isi <> ""
+                    If colnO >= 4 And colnO <= 111 And "013".Contains(CStr((colnO - 4) Mod 6)) And isi <> "" Then
+                        sah = IsNumeric(isi) AndAlso Decimal.Parse(CleanDesimal(isi)) >= 11 AndAlso Decimal.Parse(CleanDesimal(isi)) <= 100
+                    End If
+                    kolomVar("Var" & colnO).SetValue(Me, isi)
+                    kolomVar("StatVar" & colnO).SetValue(Me, If(sah, 1, 0))
+                Next
+                If Var2 = "" And Var3 = "" And Var4 = "" And Var5 = "" And Var6 = "" And Var7 = "" Then Exit For
+                Dim dtrow(122) As String
+                Dim salah As New List(Of Integer)
+                For colnO As Integer = 1 To 123
+                    dtrow(colnO - 1) = kolomVar("Var" & colnO).GetValue(Me)
+                    If kolomVar("StatVar" & colnO).GetValue(Me) = 0 Then salah.Add(colnO - 1)
+                Next
+                If salah.Count = 0 Then
+                    DataGridView1.Rows.Add(dtrow)
+                Else
+                    Dim rowSalah As Integer = DataGridView2.Rows.Add(dtrow)
+                    For Each colSalah As Integer In salah
+                        DataGridView2.Item(colSalah, rowSalah).Style.BackColor = Color.Red
+                    Next
+                End If
+            Next
+        End If
+        workbookiDs.Close()
+        exceliDs.Quit()
+        releaseObject(exceliDs)
+        releaseObject(workbookiDs)
+        If Not wsFound Then
+            MessageBox.Show("Pastikan file template yang diupload benar (nama worksheet sudah sesuai dengan pilihan template).", "Kesalahan nama worksheet", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        If DataGridView2.RowCount > 0 Then MessageBox.Show("Data belum valid, silakan perbaiki data yang diberu warna merah.", "Terjadi Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        If DataGridView1.RowCount > 0 And DataGridView2.RowCount = 0 Then btnSimpan.Enabled = True
+        MessageBox.Show("Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount, "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Label1.Text = "Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount
     End Sub
 End Class

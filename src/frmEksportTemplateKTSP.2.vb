@@ -48,6 +48,10 @@ Partial Public Class frmEksportTemplateKTSP
             Next
             If wsFound = False Then
                 MessageBox.Show("Pastikan file template yang diupload benar (nama worksheet sudah sesuai dengan pilihan template).", "Kesalahan nama worksheet", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                workbookiDs.Close()
+                exceliDs.Quit()
+                releaseObject(exceliDs)
+                releaseObject(workbookiDs)
                 Exit Sub
             End If
 
@@ -84,8 +88,7 @@ Partial Public Class frmEksportTemplateKTSP
             cell1 = excelRangeliDs.Cells(11, 3)
             If Not IsDBNull(cell1.value) And cell1.value <> Nothing Then tahun = cell1.value
             cell1 = excelRangeliDs.Cells(12, 3)
-            ' temp_id is the only header value that is not passed through the " : " removal and
-            ' quote doubling below.
+            ' temp_id is the only header value that is not passed through the " : " removal below.
             If Not IsDBNull(cell1.value) And cell1.value <> Nothing Then temp_id = cell1.value
 
             ' School identity comes from myNPSN and myNama, not from the sheet, so the template
@@ -103,16 +106,6 @@ Partial Public Class frmEksportTemplateKTSP
             rombel = rombel.Replace(" : ", "")
             semester = semester.Replace(" : ", "")
             tahun = tahun.Replace(" : ", "")
-
-            ' Single quotes are doubled so these values can sit inside single-quoted SQL literals.
-            ' For example O'Neil becomes O''Neil. Any later comparison against these fields sees
-            ' the doubled form.
-            kurikulum = kurikulum.Replace("'", "''")
-            tingkat = tingkat.Replace("'", "''")
-            jurusan = jurusan.Replace("'", "''")
-            rombel = rombel.Replace("'", "''")
-            semester = semester.Replace("'", "''")
-            tahun = tahun.Replace("'", "''")
 
             ' Student rows start at row 20. The loop has no row limit of its own: it runs to the
             ' used-range row count unless an all-empty row in columns 2 to 7 ends the import
@@ -138,14 +131,11 @@ Partial Public Class frmEksportTemplateKTSP
                         End If
                     End If
                     Dim sIndG As Decimal = 0
-                    ' Column 3 needs a non-empty value. The quote doubling runs after the value is
-                    ' stored, so both the grid and any SQL built from Var3 get the doubled form.
+                    ' Column 3 needs a non-empty value.
                     If colnO = 3 Then
                         If Not IsDBNull(cell2.value) And cell2.value <> Nothing Then
                             Var3 = cell2.value
                             StatVar3 = 1
-
-                            Var3 = Var3.Replace("'", "''")
                         End If
                     End If
                     sIndG = 0
@@ -847,10 +837,7 @@ Partial Public Class frmEksportTemplateKTSP
                         If Not IsDBNull(cell2.value) Then
                             Var57 = cell2.value
                             StatVar57 = 1
-                            ' Since Nothing and "" compare equal, this condition holds for any
-                            ' non-empty text. That text is then quote-doubled for SQL. Any value
-                            ' in this column is accepted.
-                            If Var57 <> "" Or Var57 <> Nothing Then Var57 = Var57.Replace("'", "''")
+                            ' Any value in this column is accepted.
                         End If
                     End If
                     ' All three extracurricular cells empty means no entry, and all three flags
@@ -889,7 +876,6 @@ Partial Public Class frmEksportTemplateKTSP
                         If Not IsDBNull(cell2.value) Then
                             Var60 = cell2.value
                             StatVar60 = 1
-                            If Var60 <> "" Or Var60 <> Nothing Then Var60 = Var60.Replace("'", "''")
                         End If
                     End If
                     ' The all-empty rule for columns 58 to 60 is also evaluated on every column
@@ -926,7 +912,6 @@ Partial Public Class frmEksportTemplateKTSP
                         If Not IsDBNull(cell2.value) Then
                             Var63 = cell2.value
                             StatVar63 = 1
-                            If Var63 <> "" Or Var63 <> Nothing Then Var63 = Var63.Replace("'", "''")
                         End If
                     End If
                     ' The all-empty rule for columns 61 to 63 is likewise evaluated on every

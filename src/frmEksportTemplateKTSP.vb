@@ -69,4 +69,30 @@ Partial Public Class frmEksportTemplateKTSP
         End Try
     End Sub
 
+    Private Sub frmEksportTemplateKTSP_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        LoadListTemplate()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the KTSP templates in cboTemplate, so the sheet name that Button4_Click looks for is
+    ''' "TEMPLATE-" plus a real template's description.
+    ''' </summary>
+    Sub LoadListTemplate()
+        Dim dtable As New DataTable
+        Dim dAdapter As New OleDbDataAdapter("Select  kelompok_desc, kelompok_kode from mst_r_template where kelompok_kurikulum='KTSP'  order by kelompok_kode asc", New OleDbConnection(MyconnStr))
+        dAdapter.Fill(dtable)
+        cboTemplate.DataSource = dtable
+        cboTemplate.DisplayMember = "kelompok_desc"
+        cboTemplate.ValueMember = "kelompok_kode"
+        cboTemplate.Text = ""
+    End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Dim fDialog As New OpenFileDialog
+        fDialog.Filter = "Excel > 2007 (*.xlsx)|*.xlsx| Excel < 2007 Files (*.xls)|*.xls"
+        fDialog.FilterIndex = 2
+        fDialog.RestoreDirectory = True
+        If fDialog.ShowDialog() = DialogResult.OK Then txtFileSiswa.Text = fDialog.FileName
+    End Sub
+
 End Class

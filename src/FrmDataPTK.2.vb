@@ -3,6 +3,80 @@ Imports System.Data.OleDb
 Partial Public Class FrmDataPTK
     Inherits System.Windows.Forms.Form
 
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then TextBox1.Text = OpenFileDialog1.FileName
+    End Sub
+
+    ''' <summary>
+    ''' Reads sheet "Personal MA" of the workbook in TextBox1 from row 5, one personal per row in
+    ''' the 102 columns of DataGridView1, through Var1..Var102 and StatVar1..StatVar102. Rows
+    ''' whose cells all pass go to DataGridView1 and are stored; the others go to DataGridView2
+    ''' with the failing cells red and are written to validasi-Error.
+    ''' </summary>
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ProgressBar1.Maximum = 100
+        ProgressBar1.Value = 0
+        Label3.Text = "0.00%"
+        Dim Found As Boolean = False
+        Dim SheetName As String = "Personal MA"
+        Dim rng As Excel.Range
+        Dim rowStat, i, r As Integer
+        Dim nilai As Object
+        ' VarN and StatVarN by number.
+        Dim Medan = Function(nama As String) GetType(FrmDataPTK).GetField(nama, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
+        DataGridView1.Rows.Clear()
+        DataGridView2.Rows.Clear()
+
+        Dim xlApp As New Excel.Application
+        Dim xlBook As Excel.Workbook = xlApp.Workbooks.Open(TextBox1.Text)
+        For Each xlSheet In xlBook.Sheets
+            If xlSheet.Name = SheetName Then Found = True
+        Next
+        If Not Found Then
+            MessageBox.Show("Pastikan file yang diupload benar (nama worksheet sudah sesuai, 'Personal MA'.).", "Kesalahan nama worksheet", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        Dim workSheet2 As Excel.Worksheet = xlBook.Worksheets(SheetName)
+        rng = workSheet2.UsedRange
+        For rowStat = 5 To rng.Rows.Count
+            SetNilaiku()
+            For i = 1 To 102
+                nilai = rng.Cells(rowStat, i).value
+                If Not IsNothing(nilai) Then Medan("Var" & i).SetValue(Me, CStr(nilai))
+                ' A cell fails only where this form depends on it: the NSM must be the signed-in
+                ' madrasah's (the list and the delete select on it), and the birth date must be
+                ' there (SimpanDetail builds the record number from it).
+                If Not ((i = 1 And Var1 <> myID) Or (i = 16 And Var16 = "")) Then Medan("StatVar" & i).SetValue(Me, "1")
+            Next
+            Dim baris() As Object = Enumerable.Range(1, 102).Select(Function(k) Medan("Var" & k).GetValue(Me)).ToArray()
+            If Enumerable.Range(1, 102).Any(Function(k) Medan("StatVar" & k).GetValue(Me) = "0") Then
+                r = DataGridView2.Rows.Add(baris)
+                For i = 1 To 102
+                    If Medan("StatVar" & i).GetValue(Me) = "0" Then DataGridView2.Item(i - 1, r).Style.BackColor = Color.Red
+                Next
+            Else
+                DataGridView1.Rows.Add(baris)
+            End If
+            ProgressBar1.Value = Math.Min(rowStat, 90)
+        Next
+        xlBook.Close()
+        xlApp.Quit()
+        releaseObject(xlApp)
+        releaseObject(xlBook)
+        releaseObject(workSheet2)
+
+        SimpanDetail()
+        PersonalRefresh()
+        If Not DataGridView2.RowCount = 0 Then
+            SimpanGagalvalidasi()
+        End If
+        ProgressBar1.Value = 100
+        Label3.Text = "100.00%"
+        MessageBox.Show("Data selesai di Upload.", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
     ''' <summary>
     ''' Copies every cell of DataGridView2 into a new Excel workbook below a fixed header. It marks
     ''' cells whose grid background is red, saves the file under the executable's folder and reports
@@ -45,7 +119,7 @@ Partial Public Class FrmDataPTK
             oSheet.Cells(2, 6).value = "'Provinsi"
             oSheet.Cells(2, 7).value = "'Kabupaten/Kota"
             oSheet.Cells(2, 8).value = "'Kecamatan"
-            oSheet.Cells(2, 9).value = "'Kecamatan"
+            oSheet.Cells(2, 9).value = "'Desa/Kelurahan"
             oSheet.Cells(2, 10).value = "'Kode POS"
             oSheet.Cells(2, 11).value = "'NIP"
             oSheet.Cells(2, 12).value = "'NUPTK/PEGID"

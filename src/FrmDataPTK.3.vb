@@ -202,8 +202,8 @@ Partial Public Class FrmDataPTK
                 r(23) = Dr.Item("statusgolongan").ToString
                 r(24) = Dr.Item("cpns_tmt").ToString
                 r(25) = Dr.Item("tgupd").ToString
-                r(26) = Dr.Item("statustmt")
-                r(27) = Dr.Item("statusinstansi")
+                r(26) = Dr.Item("statustmt").ToString
+                r(27) = Dr.Item("statusinstansi").ToString
                 r(28) = Dr.Item("status_penugasan").ToString
                 r(29) = Dr.Item("gaji_pokok").ToString
                 r(30) = Dr.Item("statustugaspersonal").ToString
@@ -239,10 +239,10 @@ Partial Public Class FrmDataPTK
                 r(60) = Dr.Item("penghargaan_tahun").ToString
                 r(61) = Dr.Item("kepribadian_status").ToString
                 r(62) = Dr.Item("kepribadian_tahun").ToString
-                r(63) = Dr.Item("kewirausahaan_status").ToString
-                r(64) = Dr.Item("kewirausahaan_tahun").ToString
-                r(65) = Dr.Item("managerial_status").ToString
-                r(66) = Dr.Item("managerial_tahun").ToString
+                r(63) = Dr.Item("managerial_status").ToString
+                r(64) = Dr.Item("managerial_tahun").ToString
+                r(65) = Dr.Item("kewirausahaan_status").ToString
+                r(66) = Dr.Item("kewirausahaan_tahun").ToString
                 r(67) = Dr.Item("supervisi_status").ToString
                 r(68) = Dr.Item("supervisi_tahun").ToString
                 r(69) = Dr.Item("sosial_status").ToString
@@ -261,7 +261,7 @@ Partial Public Class FrmDataPTK
                 r(82) = Dr.Item("s1_prodi").ToString.ToString
                 r(83) = Dr.Item("s1_gelar").ToString
                 r(84) = Dr.Item("s1_thn").ToString
-                r(85) = Dr.Item("s2_prodi".ToString)
+                r(85) = Dr.Item("s2_prodi").ToString
                 r(86) = Dr.Item("s2_gelar").ToString
                 r(87) = Dr.Item("s2_thn").ToString.ToString
                 r(88) = Dr.Item("s3_prodi").ToString
@@ -271,7 +271,7 @@ Partial Public Class FrmDataPTK
                 r(92) = Dr.Item("non_pns_tgl").ToString
                 r(93) = Dr.Item("inpassing_no").ToString
                 r(94) = Dr.Item("inpassing_tgl").ToString
-                r(95) = Dr.Item("sertifikat_no_peserta")
+                r(95) = Dr.Item("sertifikat_no_peserta").ToString
                 r(96) = Dr.Item("sertifikat_jalur").ToString
                 r(97) = Dr.Item("sertifikat_lulus").ToString
                 r(98) = Dr.Item("sertifikat_no").ToString
@@ -279,7 +279,7 @@ Partial Public Class FrmDataPTK
                 r(100) = Dr.Item("lptk_kode").ToString
                 r(101) = Dr.Item("lptk_nama").ToString
 
-                DataGridView1.Rows.Add(r)
+                DataGridView1.Rows(DataGridView1.Rows.Add(r)).Tag = Dr.Item("recid") ' the row FrmDataPTK_Update edits
 
             End While
 
@@ -365,5 +365,16 @@ Partial Public Class FrmDataPTK
 
     End Sub
 
+    ''' <summary>
+    ''' Opens a stored personal (a row that Refresh listed) in FrmDataPTK_Update.
+    ''' </summary>
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+        If e.RowIndex < 0 OrElse DataGridView1.Rows(e.RowIndex).Tag Is Nothing Then Exit Sub
+        MyRecId = DataGridView1.Rows(e.RowIndex).Tag
+        Dim f As New FrmDataPTK_Update
+        f.MdiParent = MdiParent
+        f.Show()
+        f.Isi(DataGridView1.Rows(e.RowIndex).Cells)
+    End Sub
 
 End Class

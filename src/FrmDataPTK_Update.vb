@@ -7,7 +7,25 @@ Public Class FrmDataPTK_Update
     Dim myConn As New System.Data.OleDb.OleDbConnection(MyconnStr)
 
     Private Sub FrmDataPTK_Update_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        
+        FillProvinsi()
+    End Sub
+
+    ' Puts one listed personal (a FrmDataPTK grid row) into the boxes, in the order Simpan writes them.
+    Public Sub Isi(ByVal sel As DataGridViewCellCollection)
+        Dim kotak() As Control = {TextBox1, TextBox2, ComboBox1, TextBox3, ComboBox2, ComboBox3, ComboBox4, TextBox4, TextBox5, _
+            TextBox6, TextBox7, TextBox8, TextBox9, ComboBox5, TextBox10, PendidikanTextBox, Pendidikan_jurTextBox, _
+            StatusguruTextBox, Inpassing_statusTextBox, Inspassing_tmtTextBox, StatusgolonganTextBox, TgupdTextBox, _
+            StatustmtTextBox, StatusinstansiTextBox, Gaji_pokokTextBox, StatustugaspersonalTextBox, TugasutamaTextBox, _
+            PendidikmapelutamaTextBox, PendidikjammapelutamaTextBox, TugaskependidikanTextBox, Satminkal_jenisTextBox, _
+            Satminkal_jamTextBox, Satminkal_lain_jenisTextBox, Satminkal_lain_nsmTextBox, Satminkal_lain_mapelTextBox, _
+            Satminkal_lain_jamTextBox, SertifikasipesertaTextBox, SertifikasistatusTextBox, SertifikasilulustahunTextBox, _
+            SertifikasimapelTextBox, SertifikasinrgTextBox, Sertifikasinrg_tahunTextBox, Tpg_statusTextBox, Tpg_mulaiTextBox, _
+            Tpg_nilaiTextBox, Tfg_statusTextBox, Tfg_mulaiTextBox, Tfg_nilaiTextBox}
+        Dim kolom() As Integer = {0, 2, 3, 4, 5, 6, 7, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 25, 26, 27, _
+            29, 30, 33, 35, 36, 37, 38, 39, 40, 41, 42, 43, 44, 45, 46, 47, 48, 50, 51, 52, 53, 54, 55, 56}
+        For i As Integer = 0 To kotak.Length - 1
+            kotak(i).Text = sel(kolom(i)).Value
+        Next
     End Sub
 
     'untuk combo box provinsi
@@ -72,11 +90,11 @@ Public Class FrmDataPTK_Update
         Adapter = Nothing
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         FillKabupaten(ComboBox2.Text)
     End Sub
 
-    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         FillKecamatan(ComboBox2.Text, ComboBox3.Text)
     End Sub
 
@@ -97,8 +115,7 @@ Public Class FrmDataPTK_Update
                 Exit Sub
             End If
             Cmd.Connection = myConn
-            ' Only the row whose recid equals MyRecId is updated. This class reads MyRecId but
-            ' never sets it, so it must hold the target record before Simpan is pressed.
+            ' Only the row whose recid equals MyRecId (set by FrmDataPTK's double-click) is updated.
             Cmd.CommandText = "update rekap_guru_ma set nss=?" & _
             ", lembaga_nama=?" & _
             "  ,lembaga_status  =  ?" & _

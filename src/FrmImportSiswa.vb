@@ -121,7 +121,7 @@ Public Class FrmImportSiswa
 
     ''' <summary>
     ''' Rows are appended to DataGridView1 without clearing it. Callers that want a fresh list call
-    ''' refreshGridData first, as Button3 and Button6 do.
+    ''' refreshGridData first, as Button3, Button6 and Button7 do.
     ''' </summary>
     Public Sub LoadSiswa()
         Dim cnOle As New OleDbConnection(MyconnStr)
@@ -163,16 +163,16 @@ Public Class FrmImportSiswa
             arr(12) = DrOle.Item("npsn").ToString()
             arr(13) = DrOle.Item("sebelum_npsp").ToString()
             arr(14) = DrOle.Item("asal_skhun").ToString()
-            arr(15) = DrOle.Item("kelas_paralel").ToString()
+            arr(15) = DrOle.Item("sebelum_seri").ToString()
             arr(16) = DrOle.Item("nis_lokal").ToString()
             arr(17) = DrOle.Item("status_aktif").ToString()
-            arr(18) = DrOle.Item("kurikulum").ToString()
+            arr(18) = DrOle.Item("kurikulum_id").ToString()
             arr(19) = DrOle.Item("kurikulum").ToString()
             arr(20) = DrOle.Item("kelas_paralel").ToString()
             arr(21) = DrOle.Item("status_aktif_jurusan").ToString()
-            arr(22) = DrOle.Item("bhs_pilih").ToString()
-            arr(23) = DrOle.Item("jurusan_id").ToString()
-            arr(24) = DrOle.Item("bhs_pilih").ToString()
+            arr(22) = DrOle.Item("status_aktif_jurusan_id").ToString()
+            arr(23) = DrOle.Item("jurusan_desc").ToString()
+            arr(24) = DrOle.Item("jurusan_id").ToString()
             arr(25) = DrOle.Item("bhs_pilih").ToString()
             arr(26) = DrOle.Item("bahasa_asing_diambil_str").ToString()
             arr(27) = DrOle.Item("nama_rombel_custom").ToString()
@@ -283,6 +283,7 @@ Public Class FrmImportSiswa
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Call refreshGridData()
         Call LoadSiswa()
     End Sub
 

@@ -129,6 +129,7 @@ Public Class FrmEksportPTK
             DataGridView2.Refresh()
             TabControl1.SelectedIndex = 0
             TabControl1.TabPages(0).Focus()
+            refreshGridData()
             LoadPersonal()
             Button1.Enabled = False
 
@@ -343,6 +344,7 @@ Public Class FrmEksportPTK
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        refreshGridData()
         LoadPersonal()
     End Sub
 

@@ -4,6 +4,7 @@ Partial Public Class FrmSetting
     Inherits System.Windows.Forms.Form
 
     Private Sub FrmKeuanganKebutuhan_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoGrid.RowValidatedOnLeave(Me)
         Posisi_Awal()
         KelasLoad()
         LoadMapelRef()
@@ -364,6 +365,7 @@ Partial Public Class FrmSetting
                 ' random digits.
                 randomid = abc + Date.Today.ToString("yyyyMMddHmi") + randomid
                 InsertNilai(randomid, Nilai1)
+                DataGridView2.Rows(e.RowIndex).Cells(0).Value = randomid
             End If
 
         End If
@@ -386,6 +388,7 @@ Partial Public Class FrmSetting
                 randomid = r.Next(100000, 999999)
                 randomid = abc + Date.Today.ToString("yyyyMMddHmi") + randomid
                 MapelInsert(randomid, Nilai1, "A")
+                GridViewMapelA.Rows(e.RowIndex).Cells(0).Value = randomid
             End If
 
         End If

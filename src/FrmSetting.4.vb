@@ -54,6 +54,7 @@ Partial Public Class FrmSetting
                 ' part.
                 randomid = abc + DateTime.Today.ToString("yyyyMMddHmi") + randomid
                 MapelInsert(randomid, mapels, "B")
+                GridViewMapelB.Rows(e.RowIndex).Cells(0).Value = randomid
             End If
         End If
     End Sub
@@ -76,6 +77,7 @@ Partial Public Class FrmSetting
                 randomid = abc + DateTime.Today.ToString("yyyyMMddHmi") + randomid
 
                 MapelInsert(randomid, mapels, "C")
+                GridViewMapelC.Rows(e.RowIndex).Cells(0).Value = randomid
             End If
         End If
     End Sub
@@ -147,14 +149,14 @@ Partial Public Class FrmSetting
                        "(kelompok_kode, kelompok_desc, kelompok_kurikulum, mapel_thn,  mapel_semester, mapel_jurusan, mapel_kelas, mapel_rombel, " & _
                        "mapela01, mapela02, mapela03, mapela04, mapela05, mapela06, mapela07, mapela08, mapela09, mapela10, " & _
                        " mapela011, mapela012, mapela013, mapela014, " & _
-                       "mapelb01, mapelb02, mapelb03, mapelb04) " & _
+                       "mapelb01, mapelb02, mapelb03, mapelb04, mapelb05, mapelb06, mapelb07, mapelb08) " & _
                        "values ( ?, ?, ?, ?, ?, ?, ?, ?, " & _
                        "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
                        "?, ?, ?, ?, " & _
-                       "?, ?, ?, ? ) "
+                       "?, ?, ?, ?, ?, ?, ?, ? ) "
                     ' OleDb parameters are matched by position, not by name, so this list must
                     ' follow the column order of the insert exactly: 8 header values, 14 mapela
-                    ' values and 4 mapelb values, 26 in all. The new id and the entered name
+                    ' values and 8 mapelb values, 30 in all. The new id and the entered name
                     ' replace the source's code and description.
                     copyValues = New List(Of String) From {randomid, templateCopy, DrOleS.Item("kelompok_kurikulum").ToString, _
                        DrOleS.Item("mapel_thn").ToString, DrOleS.Item("mapel_semester").ToString, DrOleS.Item("mapel_jurusan").ToString, _
@@ -162,7 +164,8 @@ Partial Public Class FrmSetting
                        DrOleS.Item("mapela01").ToString, DrOleS.Item("mapela02").ToString, DrOleS.Item("mapela03").ToString, DrOleS.Item("mapela04").ToString, DrOleS.Item("mapela05").ToString, _
                        DrOleS.Item("mapela06").ToString, DrOleS.Item("mapela07").ToString, DrOleS.Item("mapela08").ToString, DrOleS.Item("mapela09").ToString, DrOleS.Item("mapela10").ToString, _
                        DrOleS.Item("mapela011").ToString, DrOleS.Item("mapela012").ToString, DrOleS.Item("mapela013").ToString, DrOleS.Item("mapela014").ToString, _
-                       DrOleS.Item("mapelb01").ToString, DrOleS.Item("mapelb02").ToString(), DrOleS.Item("mapelb03").ToString, DrOleS.Item("mapelb04").ToString}
+                       DrOleS.Item("mapelb01").ToString, DrOleS.Item("mapelb02").ToString(), DrOleS.Item("mapelb03").ToString, DrOleS.Item("mapelb04").ToString, _
+                       DrOleS.Item("mapelb05").ToString, DrOleS.Item("mapelb06").ToString, DrOleS.Item("mapelb07").ToString, DrOleS.Item("mapelb08").ToString}
                 Loop
                 ' An open reader keeps the connection busy. Closing it releases the reader before
                 ' the insert runs on the same connection.
@@ -320,7 +323,7 @@ Partial Public Class FrmSetting
                 ' Marks that at least one row was found. With no row, buttons and fields keep
                 ' their current state.
                 thnpelajaran = "1"
-                'Check Mapel B (B01 s/d B06)
+                'Check Mapel B (B01 s/d B08)
                 If DrOleS.Item("mapelb01").ToString <> "" Then
                     apel = DrOleS.Item("mapelb01").ToString
                     ' Stored codes are matched to list items by subject name, not by code. A code
@@ -353,6 +356,9 @@ Partial Public Class FrmSetting
                     isiNM = CariDeskripsiMapel(apel)
                     CariDalamCheckList(isiNM, "B")
                 End If
+                For Each kolomB As String In {"mapelb07", "mapelb08"}
+                    If DrOleS.Item(kolomB).ToString <> "" Then CariDalamCheckList(CariDeskripsiMapel(DrOleS.Item(kolomB).ToString), "B")
+                Next
             End While
 
             If thnpelajaran = "1" Then
@@ -497,7 +503,7 @@ Partial Public Class FrmSetting
             ' runs, so no slot keeps a value from an earlier save unless that call writes it
             ' again.
             strSQL = "update mst_r_template set mapela01='', mapela02='', mapela03='', mapela04='', mapela05='', mapela06='', mapela07='', mapela08='', mapela09='', mapela10='', " & _
-             "mapelb01='', mapelb02='', mapelb03='', mapelb04='', mapelb05='', mapelb06='', " & _
+             "mapelb01='', mapelb02='', mapelb03='', mapelb04='', mapelb05='', mapelb06='', mapelb07='', mapelb08='', " & _
              "mapela011='', mapela012='', mapela013='', mapela014='', mapela015=''  where kelompok_kode=? "
             ' Drops the seven insert parameters so the single code parameter fills the one
             ' placeholder.

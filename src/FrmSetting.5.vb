@@ -18,7 +18,8 @@ Partial Public Class FrmSetting
             ' A result equal to the column name is treated as no match, and that subject is
             ' skipped.
             If Item <> "matapelajaran_kd" Then
-                strA = strA & ", mapela0" & nomor & " = '" & Item & "' "
+                ' The tenth subject's column is mapela10, not mapela010.
+                strA = strA & ", " & ("mapela0" & nomor).Replace("010", "10") & " = '" & Item & "' "
             End If
             ' The counter advances even for a skipped subject, so each column number follows the
             ' item's position among the ticked entries.
@@ -87,12 +88,11 @@ Partial Public Class FrmSetting
         Dim command As New OleDbCommand
         If conn.State <> ConnectionState.Open Then conn.Open()
         command.Connection = conn
-        ' The tenth subject yields "mapela010", which the Replace turns into "mapela10". strB
-        ' keeps its leading comma to join onto strA.
+        ' strB keeps its leading comma to join onto strA.
         strSQL = "update mst_r_template set  kelompok_kode=?, kelompok_desc=?, " & _
                  " kelompok_kurikulum=?,  mapel_thn=?, " & _
                  "mapel_semester=?,  mapel_jurusan='--', mapel_kelas=?,  " & _
-                 "mapel_rombel=?, " & strA.Replace("010", "10") & strB & " where kelompok_kode=? "
+                 "mapel_rombel=?, " & strA & strB & " where kelompok_kode=? "
         command.Connection = conn
         command.CommandText = strSQL
         ' OLE DB binds "?" by position, so these calls must follow the placeholder order. The

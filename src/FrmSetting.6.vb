@@ -65,7 +65,7 @@ Partial Public Class FrmSetting
             If RadioKurtilas.Checked = True Then NamaMulok = "K-13"
 
             sheets.Cells(4, 3).value = "' : " & myID
-            sheets.Cells(5, 3).value = "' : Nama Madrasah "
+            sheets.Cells(5, 3).value = "' : " & myNama
             sheets.Cells(6, 3).value = "' : " & NamaMulok
             sheets.Cells(7, 3).value = "' : --"
             sheets.Cells(8, 3).value = "' : " & cboKelas.Text

@@ -128,10 +128,10 @@ Partial Public Class FrmSetting
     End Sub
 
     Private Sub btnTempC_MouseHover(sender As Object, e As EventArgs) Handles btnTempC.MouseHover
-        ToolTip1.SetToolTip(btnTempS, "Batal Tambah/Ubah.")
+        ToolTip1.SetToolTip(btnTempC, "Batal Tambah/Ubah.")
     End Sub
     Private Sub btnTempCopy_MouseHover(sender As Object, e As EventArgs) Handles btnTempCopy.MouseHover
-        ToolTip1.SetToolTip(btnTempS, "Copy/Duplikat Template.")
+        ToolTip1.SetToolTip(btnTempCopy, "Copy/Duplikat Template.")
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -184,7 +184,7 @@ Partial Public Class FrmSetting
     End Sub
 
     Private Sub btnDownloadGuru_MouseHover(sender As Object, e As EventArgs) Handles btnDownloadGuru.MouseHover
-        ToolTip1.SetToolTip(btnTempEx, "Eksport Template Guru Matapelajaran ke Excel.")
+        ToolTip1.SetToolTip(btnDownloadGuru, "Eksport Template Guru Matapelajaran ke Excel.")
     End Sub
     Private Sub btnDownloadGuru_Click(sender As System.Object, e As System.EventArgs) Handles btnDownloadGuru.Click
         CreateGuruMapel()

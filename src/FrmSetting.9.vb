@@ -61,7 +61,7 @@ Partial Public Class FrmSetting
 
             xlWorkSheet.Cells(8, 1).value = "'- Dilarang merubah, dan mengganti/mengedit kolom dan format data."
             xlWorkSheet.Cells(9, 1).value = "'- Jika ada penambahan, dapat ditambah pada List Keterampilan agar kodenya konsisten"
-            range = xlWorkSheet.Range("A13:D15")
+            range = xlWorkSheet.Range("A8:D9")
             range.Font.Bold = False : range.Font.Italic = True
             range = Nothing
 
@@ -139,10 +139,10 @@ Partial Public Class FrmSetting
     End Sub
 
     Private Sub Button5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.MouseHover
-        ToolTip1.SetToolTip(btnTempT, "Unduh Kode dan Deskripsi.")
+        ToolTip1.SetToolTip(Button5, "Unduh Kode dan Deskripsi.")
     End Sub
 
     Private Sub Button1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover
-        ToolTip1.SetToolTip(btnTempT, "Refresh.")
+        ToolTip1.SetToolTip(Button1, "Refresh.")
     End Sub
 End Class

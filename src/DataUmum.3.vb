@@ -60,9 +60,9 @@ Partial Public Class DataUmum
         ElseIf Convert.ToDecimal(TextBox12.Text) < 89 Or Convert.ToDecimal(TextBox12.Text) > 143 Then
             MessageBox.Show("Longitude yang dimasukan salah", "Kesalahan pengisisan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
             TextBox12.Focus()
-        ElseIf ComboBox16.Text = "" Then
+        ElseIf ComboBox7.Text = "" Then
             MessageBox.Show("Pilih Status Akraditasi Madrasah", "Kesalahan pengisisan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ComboBox16.Focus()
+            ComboBox7.Focus()
         ElseIf TextBox21.Text = "" Or TextBox21.Text = Nothing Then
             MessageBox.Show("SK Pendirian Belum Diisi", "Kesalahan pengisisan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
             TextBox21.Focus()
@@ -132,9 +132,9 @@ Partial Public Class DataUmum
             ElseIf ComboBox20.Text = "" Then
                 MessageBox.Show("Pilih Jarak ke MA Terdekat", "Kesalahan pengisisan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ComboBox20.Focus()
-            ElseIf ComboBox21.Text = "" Then
+            ElseIf ComboBox19.Text = "" Then
                 MessageBox.Show("Pilih Jarak ke SMA Terdekat", "Kesalahan pengisisan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ComboBox21.Focus()
+                ComboBox19.Focus()
             ElseIf ComboBox24.Text = "" Then
                 MessageBox.Show("Pilih Jarak ke PTAI Terdekat", "Kesalahan pengisisan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ComboBox24.Focus()

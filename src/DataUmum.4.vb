@@ -186,7 +186,7 @@ Partial Public Class DataUmum
                 " email, alamat, propinsi, kabupaten,  " & _
                 " kecamatan, kelurahan, kodepos,  " & _
                 " lat, lng, " & _
-                "   tahun_berdiri, " & _
+                "   kategori_wilayah, " & _
                 " no_sk, " & _
                 " tgl_sk, " & _
                 " no_sk_lembaga, " & _
@@ -205,7 +205,7 @@ Partial Public Class DataUmum
                 " jips, jbahasa, jagama, kategorimadrasah, madrasah_pontren_nspp,  " & _
                 " asrama_siswa, kkm_induk_nsm,  " & _
                 " kepala_setifikasi, kepala_nip, tanggal_sk_akhir,  " & _
-                " n_iso, n_akreditasi_nilai, n_tampung_asrama, n_is_bos, n_kepala_dpn, n_kepala_blk  " & _
+                " n_iso, n_akreditasi_nilai, n_tampung_asrama, n_is_bos, n_kepala_dpn, n_kepala_blk, n_fax  " & _
                 " ) values (?, ?, ?,  " & _
                 "  ?, ?, ?, ?,  " & _
                 " ?, ?, ?, ?,  " & _
@@ -234,14 +234,14 @@ Partial Public Class DataUmum
                 " ?, ?,  " & _
                 " ?, ?, ?,  " & _
                 " ?, ?, ?, ?, " & _
-                " ?, ? )"
+                " ?, ?, ? )"
                 Nilai = {TextBox1.Text, TextBox2.Text, ComboBox30.Text, _
                 ComboBox5.Text, TextBox3.Text, TextBox4.Text, TextBox5.Text, _
                 TextBox6.Text, TextBox7.Text, ComboBox1.Text, TextBox19.Text, _
                 TextBox20.Text, TextBox8.Text, ComboBox2.Text, ComboBox3.Text, _
                 ComboBox4.Text, TextBox9.Text, TextBox10.Text, _
                 TextBox11.Text, TextBox12.Text, _
-                ComboBox10.Text, _
+                ComboBox25.Text, _
                 TextBox22.Text, _
                 DateTimePicker1.Text, _
                 TextBox24.Text, _
@@ -252,8 +252,8 @@ Partial Public Class DataUmum
                 TextBox18.Text, TextBox23.Text, ComboBox9.Text, ComboBox13.Text, _
                 ComboBox14.Text, TextBox27.Text, TextBox21.Text, DateTimePicker3.Text, PasHash, _
                 TextBox13.Text, TextBox14.Text, TextBox15.Text, _
-                ComboBox15.Text, TextBox16.Text, _
-                TextBox17.Text, ComboBox18.Text, ComboBox11.Text, _
+                ComboBox15.Text, TextBox17.Text, _
+                TextBox16.Text, ComboBox18.Text, ComboBox11.Text, _
                 ComboBox10.Text, ComboBox21.Text, _
                 ComboBox20.Text, ComboBox19.Text, _
                 ComboBox24.Text, ComboBox23.Text, _
@@ -263,7 +263,7 @@ Partial Public Class DataUmum
                 asrama_siswacbo.Text, TextBox31.Text, _
                 ComboBox22.Text, TextBox33.Text, DateTimePicker4.Text, _
                 ComboBox26.Text, TextBox36.Text, TextBox37.Text, ComboBox27.Text, _
-                TextBox39.Text, TextBox38.Text}
+                TextBox39.Text, TextBox38.Text, TextBox34.Text}
             End If
             ' Tabel
             KonAdmin = New OleDbConnection(MyconnStr)
@@ -283,14 +283,12 @@ Partial Public Class DataUmum
             myID = TextBox1.Text : myProvinsi = ComboBox2.Text : myKabupaten = ComboBox3.Text
             myNama = TextBox3.Text
             myNPSN = TextBox2.Text
+            MDIMain.ToolStripStatusLabel.Text = "Anda Login Dengan NSM : " & myID & " Untuk Tahun Pelajaran : " & myPendataanTahun & " Semester : " & myPendataanSemester
             MessageBox.Show("Data berhasil disimpan.", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         Catch ex As Exception
             MessageBox.Show("Kesalahan : " + ex.Message, "Kesalahan dalam menyimpan data", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
-        Finally
-            myID = TextBox1.Text
-            MDIMain.ToolStripStatusLabel.Text = "Anda Login Dengan NSM : " & myID & " Untuk Tahun Pelajaran : " & myPendataanTahun & " Semester : " & myPendataanSemester
         End Try
     End Sub
 

@@ -210,6 +210,7 @@ Public Class FrmProfilLembaga
         ' Simpan reports failures only by message box, so the next page opens whether or not the
         ' save succeeded.
         Call Simpan()
+        myID = Nss_baruTextBox.Text
         Me.Close()
         FrmProfilLembaga_1.MdiParent = MDIMain
         FrmProfilLembaga_1.Show()

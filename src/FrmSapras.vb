@@ -18,8 +18,17 @@ Public Class FrmSapras
         oleDa.SelectCommand.Parameters.AddWithValue("@nss", myID)
         DT = New DataTable
         oleDa.Fill(DT)
-        ' Only the first row returned for myID is read. If there is no row, Rows(0) throws and
-        ' none of the boxes below is filled. A null column shows as an empty box.
+        ' A school without facilities data gets its empty ma_sarana row here, so that this page
+        ' and the next ones open and their UPDATEs have a row to write.
+        If DT.Rows.Count = 0 Then
+            conn.Open()
+            Dim oleDc As New OleDb.OleDbCommand("INSERT INTO ma_sarana (nss) VALUES (?)", conn)
+            oleDc.Parameters.AddWithValue("@nss", myID)
+            oleDc.ExecuteNonQuery()
+            conn.Close()
+            oleDa.Fill(DT)
+        End If
+        ' Only the first row returned for myID is read. A null column shows as an empty box.
         Milik_sendiri_sudah_sertifikatTextBox.Text = DT.Rows(0)("milik_sendiri_sudah_sertifikat").ToString()
         Milik_sendiri_belum_sertifikatTextBox.Text = DT.Rows(0)("milik_sendiri_belum_sertifikat").ToString()
         Milik_sendiri_totalTextBox.Text = DT.Rows(0)("milik_sendiri_total").ToString()

@@ -1165,7 +1165,7 @@ Partial Class FrmSapras1
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(142, 27)
         Me.Button4.TabIndex = 88
-        Me.Button4.Text = "Halaman Berikutnya"
+        Me.Button4.Text = "Halaman Sebelumnya"
         Me.Button4.UseVisualStyleBackColor = True
         '
         'Label1

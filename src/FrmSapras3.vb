@@ -28,6 +28,11 @@ Public Class FrmSapras3
         FrmSapras2.Show()
     End Sub
 
+    Private Sub FrmSapras3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ClearFields()
+        FillData()
+    End Sub
+
     ''' <summary>
     ''' This must list the same 38 boxes as FillData and Simpan.
     ''' </summary>

@@ -18,59 +18,59 @@ Partial Public Class FrmSarana
 
             Dim Luas, Luas_bangunan, Kond_ruang_kelas_baik, Kond_ruang_kelas_rusak, Kond_ruang_kelas_rsk_berat, Kond_ruang_kepala_baik, Kond_ruang_kepala_rusak, Kond_ruang_kepala_rusak_berat, Kond_ruang_guru_baik, Kond_ruang_guru_rusak, Kond_ruang_guru_rusak_berat, Kond_ruang_tu_baik, Kond_ruang_tu_rusak, Kond_ruang_tu_rusak_berat, Kond_ruang_fisika_baik, Kond_ruang_fisika_rusak, Kond_ruang_fisika_rusak_berat, Kond_ruang_kimia_baik, Kond_ruang_kimia_rusak, Kond_ruang_kimia_rusak_berat, Kond_ruang_biologi_baik, Kond_ruang_biologi_rusak, Kond_ruang_biologi_rusak_berat, Kond_ruang_labkom_baik, Kond_ruang_labkom_rusak, Kond_ruang_labkom_rusak_berat, Kond_ruang_bahasa_baik, Kond_ruang_bahasa_rusak, Kond_ruang_bahasa_rusak_berat, Kond_ruang_perpus_baik, Kond_ruang_perpus_rusak, Kond_ruang_perpus_rusak_berat, Kond_ruang_uks_baik, Kond_ruang_uks_rusak, Kond_ruang_uks_rusak_berat, Kond_ruang_kete_baik, Kond_ruang_kete_rusak, Kond_ruang_kete_rusak_berat, Kond_ruang_kesenian_baik, Kond_ruang_kesenian_rusak, Kond_ruang_kesenian_rusak_berat, Kond_wc_guru_baik, Kond_wc_guru_rusak, Kond_wc_guru_rusak_berat, Kond_wc_siswa_baik, Kond_wc_siswa_rusak, Kond_wc_siswa_rusak_berat As Integer
             '----
-            If txtBox1.Text = Nothing Then Luas = 0 Else : Luas = txtBox1.Text
+            If txtBox1.Text = Nothing Then Luas = 0 Else Luas = txtBox1.Text
             ' Comparing a String to Nothing with = is also true for "", so an empty box stores 0.
             ' Otherwise the text is converted to Integer implicitly. "12" gives 12. A decimal is
             ' rounded to even, so "2.5" gives 2 and "3.5" gives 4. Text that is not a number, or a
             ' value outside the Integer range, throws, and the Catch below reports it before
             ' anything is written. The 46 lines that follow apply the same rule, one box per
             ' column.
-            If txtBox2.Text = Nothing Then Luas_bangunan = 0 Else : Luas_bangunan = txtBox2.Text
-            If txtBox3.Text = Nothing Then Kond_ruang_kelas_baik = 0 Else : Kond_ruang_kelas_baik = txtBox3.Text
-            If txtBox4.Text = Nothing Then Kond_ruang_kelas_rusak = 0 Else : Kond_ruang_kelas_rusak = txtBox4.Text
-            If txtBox5.Text = Nothing Then Kond_ruang_kelas_rsk_berat = 0 Else : Kond_ruang_kelas_rsk_berat = txtBox5.Text
-            If txtBox6.Text = Nothing Then Kond_ruang_kepala_baik = 0 Else : Kond_ruang_kepala_baik = txtBox6.Text
-            If txtBox7.Text = Nothing Then Kond_ruang_kepala_rusak = 0 Else : Kond_ruang_kepala_rusak = txtBox7.Text
-            If txtBox8.Text = Nothing Then Kond_ruang_kepala_rusak_berat = 0 Else : Kond_ruang_kepala_rusak_berat = txtBox8.Text
-            If txtBox9.Text = Nothing Then Kond_ruang_guru_baik = 0 Else : Kond_ruang_guru_baik = txtBox9.Text
-            If txtBox10.Text = Nothing Then Kond_ruang_guru_rusak = 0 Else : Kond_ruang_guru_rusak = txtBox10.Text
-            If txtBox11.Text = Nothing Then Kond_ruang_guru_rusak_berat = 0 Else : Kond_ruang_guru_rusak_berat = txtBox11.Text
-            If txtBox12.Text = Nothing Then Kond_ruang_tu_baik = 0 Else : Kond_ruang_tu_baik = txtBox12.Text
-            If txtBox13.Text = Nothing Then Kond_ruang_tu_rusak = 0 Else : Kond_ruang_tu_rusak = txtBox13.Text
-            If txtBox14.Text = Nothing Then Kond_ruang_tu_rusak_berat = 0 Else : Kond_ruang_tu_rusak_berat = txtBox14.Text
-            If txtBox15.Text = Nothing Then Kond_ruang_fisika_baik = 0 Else : Kond_ruang_fisika_baik = txtBox15.Text
-            If txtBox16.Text = Nothing Then Kond_ruang_fisika_rusak = 0 Else : Kond_ruang_fisika_rusak = txtBox16.Text
-            If txtBox17.Text = Nothing Then Kond_ruang_fisika_rusak_berat = 0 Else : Kond_ruang_fisika_rusak_berat = txtBox17.Text
-            If txtBox18.Text = Nothing Then Kond_ruang_kimia_baik = 0 Else : Kond_ruang_kimia_baik = txtBox18.Text
-            If txtBox19.Text = Nothing Then Kond_ruang_kimia_rusak = 0 Else : Kond_ruang_kimia_rusak = txtBox19.Text
-            If txtBox20.Text = Nothing Then Kond_ruang_kimia_rusak_berat = 0 Else : Kond_ruang_kimia_rusak_berat = txtBox20.Text
-            If txtBox21.Text = Nothing Then Kond_ruang_biologi_baik = 0 Else : Kond_ruang_biologi_baik = txtBox21.Text
-            If txtBox22.Text = Nothing Then Kond_ruang_biologi_rusak = 0 Else : Kond_ruang_biologi_rusak = txtBox22.Text
-            If txtBox23.Text = Nothing Then Kond_ruang_biologi_rusak_berat = 0 Else : Kond_ruang_biologi_rusak_berat = txtBox23.Text
-            If txtBox24.Text = Nothing Then Kond_ruang_labkom_baik = 0 Else : Kond_ruang_labkom_baik = txtBox24.Text
-            If txtBox25.Text = Nothing Then Kond_ruang_labkom_rusak = 0 Else : Kond_ruang_labkom_rusak = txtBox25.Text
-            If txtBox26.Text = Nothing Then Kond_ruang_labkom_rusak_berat = 0 Else : Kond_ruang_labkom_rusak_berat = txtBox26.Text
-            If txtBox27.Text = Nothing Then Kond_ruang_bahasa_baik = 0 Else : Kond_ruang_bahasa_baik = txtBox27.Text
-            If txtBox28.Text = Nothing Then Kond_ruang_bahasa_rusak = 0 Else : Kond_ruang_bahasa_rusak = txtBox28.Text
-            If txtBox29.Text = Nothing Then Kond_ruang_bahasa_rusak_berat = 0 Else : Kond_ruang_bahasa_rusak_berat = txtBox29.Text
-            If txtBox30.Text = Nothing Then Kond_ruang_perpus_baik = 0 Else : Kond_ruang_perpus_baik = txtBox30.Text
-            If txtBox31.Text = Nothing Then Kond_ruang_perpus_rusak = 0 Else : Kond_ruang_perpus_rusak = txtBox31.Text
-            If txtBox32.Text = Nothing Then Kond_ruang_perpus_rusak_berat = 0 Else : Kond_ruang_perpus_rusak_berat = txtBox32.Text
-            If txtBox33.Text = Nothing Then Kond_ruang_uks_baik = 0 Else : Kond_ruang_uks_baik = txtBox33.Text
-            If txtBox34.Text = Nothing Then Kond_ruang_uks_rusak = 0 Else : Kond_ruang_uks_rusak = txtBox34.Text
-            If txtBox35.Text = Nothing Then Kond_ruang_uks_rusak_berat = 0 Else : Kond_ruang_uks_rusak_berat = txtBox35.Text
-            If txtBox36.Text = Nothing Then Kond_ruang_kete_baik = 0 Else : Kond_ruang_kete_baik = txtBox36.Text
-            If txtBox37.Text = Nothing Then Kond_ruang_kete_rusak = 0 Else : Kond_ruang_kete_rusak = txtBox37.Text
-            If txtBox38.Text = Nothing Then Kond_ruang_kete_rusak_berat = 0 Else : Kond_ruang_kete_rusak_berat = txtBox38.Text
-            If txtBox39.Text = Nothing Then Kond_ruang_kesenian_baik = 0 Else : Kond_ruang_kesenian_baik = txtBox39.Text
-            If txtBox40.Text = Nothing Then Kond_ruang_kesenian_rusak = 0 Else : Kond_ruang_kesenian_rusak = txtBox40.Text
-            If txtBox41.Text = Nothing Then Kond_ruang_kesenian_rusak_berat = 0 Else : Kond_ruang_kesenian_rusak_berat = txtBox41.Text
-            If txtBox42.Text = Nothing Then Kond_wc_guru_baik = 0 Else : Kond_wc_guru_baik = txtBox42.Text
-            If txtBox43.Text = Nothing Then Kond_wc_guru_rusak = 0 Else : Kond_wc_guru_rusak = txtBox43.Text
-            If txtBox44.Text = Nothing Then Kond_wc_guru_rusak_berat = 0 Else : Kond_wc_guru_rusak_berat = txtBox44.Text
-            If txtBox45.Text = Nothing Then Kond_wc_siswa_baik = 0 Else : Kond_wc_siswa_baik = txtBox45.Text
-            If txtBox46.Text = Nothing Then Kond_wc_siswa_rusak = 0 Else : Kond_wc_siswa_rusak = txtBox46.Text
-            If txtBox47.Text = Nothing Then Kond_wc_siswa_rusak_berat = 0 Else : Kond_wc_siswa_rusak_berat = txtBox47.Text
+            If txtBox2.Text = Nothing Then Luas_bangunan = 0 Else Luas_bangunan = txtBox2.Text
+            If txtBox3.Text = Nothing Then Kond_ruang_kelas_baik = 0 Else Kond_ruang_kelas_baik = txtBox3.Text
+            If txtBox4.Text = Nothing Then Kond_ruang_kelas_rusak = 0 Else Kond_ruang_kelas_rusak = txtBox4.Text
+            If txtBox5.Text = Nothing Then Kond_ruang_kelas_rsk_berat = 0 Else Kond_ruang_kelas_rsk_berat = txtBox5.Text
+            If txtBox6.Text = Nothing Then Kond_ruang_kepala_baik = 0 Else Kond_ruang_kepala_baik = txtBox6.Text
+            If txtBox7.Text = Nothing Then Kond_ruang_kepala_rusak = 0 Else Kond_ruang_kepala_rusak = txtBox7.Text
+            If txtBox8.Text = Nothing Then Kond_ruang_kepala_rusak_berat = 0 Else Kond_ruang_kepala_rusak_berat = txtBox8.Text
+            If txtBox9.Text = Nothing Then Kond_ruang_guru_baik = 0 Else Kond_ruang_guru_baik = txtBox9.Text
+            If txtBox10.Text = Nothing Then Kond_ruang_guru_rusak = 0 Else Kond_ruang_guru_rusak = txtBox10.Text
+            If txtBox11.Text = Nothing Then Kond_ruang_guru_rusak_berat = 0 Else Kond_ruang_guru_rusak_berat = txtBox11.Text
+            If txtBox12.Text = Nothing Then Kond_ruang_tu_baik = 0 Else Kond_ruang_tu_baik = txtBox12.Text
+            If txtBox13.Text = Nothing Then Kond_ruang_tu_rusak = 0 Else Kond_ruang_tu_rusak = txtBox13.Text
+            If txtBox14.Text = Nothing Then Kond_ruang_tu_rusak_berat = 0 Else Kond_ruang_tu_rusak_berat = txtBox14.Text
+            If txtBox15.Text = Nothing Then Kond_ruang_fisika_baik = 0 Else Kond_ruang_fisika_baik = txtBox15.Text
+            If txtBox16.Text = Nothing Then Kond_ruang_fisika_rusak = 0 Else Kond_ruang_fisika_rusak = txtBox16.Text
+            If txtBox17.Text = Nothing Then Kond_ruang_fisika_rusak_berat = 0 Else Kond_ruang_fisika_rusak_berat = txtBox17.Text
+            If txtBox18.Text = Nothing Then Kond_ruang_kimia_baik = 0 Else Kond_ruang_kimia_baik = txtBox18.Text
+            If txtBox19.Text = Nothing Then Kond_ruang_kimia_rusak = 0 Else Kond_ruang_kimia_rusak = txtBox19.Text
+            If txtBox20.Text = Nothing Then Kond_ruang_kimia_rusak_berat = 0 Else Kond_ruang_kimia_rusak_berat = txtBox20.Text
+            If txtBox21.Text = Nothing Then Kond_ruang_biologi_baik = 0 Else Kond_ruang_biologi_baik = txtBox21.Text
+            If txtBox22.Text = Nothing Then Kond_ruang_biologi_rusak = 0 Else Kond_ruang_biologi_rusak = txtBox22.Text
+            If txtBox23.Text = Nothing Then Kond_ruang_biologi_rusak_berat = 0 Else Kond_ruang_biologi_rusak_berat = txtBox23.Text
+            If txtBox24.Text = Nothing Then Kond_ruang_labkom_baik = 0 Else Kond_ruang_labkom_baik = txtBox24.Text
+            If txtBox25.Text = Nothing Then Kond_ruang_labkom_rusak = 0 Else Kond_ruang_labkom_rusak = txtBox25.Text
+            If txtBox26.Text = Nothing Then Kond_ruang_labkom_rusak_berat = 0 Else Kond_ruang_labkom_rusak_berat = txtBox26.Text
+            If txtBox27.Text = Nothing Then Kond_ruang_bahasa_baik = 0 Else Kond_ruang_bahasa_baik = txtBox27.Text
+            If txtBox28.Text = Nothing Then Kond_ruang_bahasa_rusak = 0 Else Kond_ruang_bahasa_rusak = txtBox28.Text
+            If txtBox29.Text = Nothing Then Kond_ruang_bahasa_rusak_berat = 0 Else Kond_ruang_bahasa_rusak_berat = txtBox29.Text
+            If txtBox30.Text = Nothing Then Kond_ruang_perpus_baik = 0 Else Kond_ruang_perpus_baik = txtBox30.Text
+            If txtBox31.Text = Nothing Then Kond_ruang_perpus_rusak = 0 Else Kond_ruang_perpus_rusak = txtBox31.Text
+            If txtBox32.Text = Nothing Then Kond_ruang_perpus_rusak_berat = 0 Else Kond_ruang_perpus_rusak_berat = txtBox32.Text
+            If txtBox33.Text = Nothing Then Kond_ruang_uks_baik = 0 Else Kond_ruang_uks_baik = txtBox33.Text
+            If txtBox34.Text = Nothing Then Kond_ruang_uks_rusak = 0 Else Kond_ruang_uks_rusak = txtBox34.Text
+            If txtBox35.Text = Nothing Then Kond_ruang_uks_rusak_berat = 0 Else Kond_ruang_uks_rusak_berat = txtBox35.Text
+            If txtBox36.Text = Nothing Then Kond_ruang_kete_baik = 0 Else Kond_ruang_kete_baik = txtBox36.Text
+            If txtBox37.Text = Nothing Then Kond_ruang_kete_rusak = 0 Else Kond_ruang_kete_rusak = txtBox37.Text
+            If txtBox38.Text = Nothing Then Kond_ruang_kete_rusak_berat = 0 Else Kond_ruang_kete_rusak_berat = txtBox38.Text
+            If txtBox39.Text = Nothing Then Kond_ruang_kesenian_baik = 0 Else Kond_ruang_kesenian_baik = txtBox39.Text
+            If txtBox40.Text = Nothing Then Kond_ruang_kesenian_rusak = 0 Else Kond_ruang_kesenian_rusak = txtBox40.Text
+            If txtBox41.Text = Nothing Then Kond_ruang_kesenian_rusak_berat = 0 Else Kond_ruang_kesenian_rusak_berat = txtBox41.Text
+            If txtBox42.Text = Nothing Then Kond_wc_guru_baik = 0 Else Kond_wc_guru_baik = txtBox42.Text
+            If txtBox43.Text = Nothing Then Kond_wc_guru_rusak = 0 Else Kond_wc_guru_rusak = txtBox43.Text
+            If txtBox44.Text = Nothing Then Kond_wc_guru_rusak_berat = 0 Else Kond_wc_guru_rusak_berat = txtBox44.Text
+            If txtBox45.Text = Nothing Then Kond_wc_siswa_baik = 0 Else Kond_wc_siswa_baik = txtBox45.Text
+            If txtBox46.Text = Nothing Then Kond_wc_siswa_rusak = 0 Else Kond_wc_siswa_rusak = txtBox46.Text
+            If txtBox47.Text = Nothing Then Kond_wc_siswa_rusak_berat = 0 Else Kond_wc_siswa_rusak_berat = txtBox47.Text
 
             ' This check runs after every box has been converted. A bad number is therefore
             ' reported before a missing year or semester. Exit Sub leaves before any query runs,

@@ -9,7 +9,7 @@ Partial Class FrmRekapSiswa
         '
         'Label72
         '
-        Me.Label72.Location = New System.Drawing.Point(27, 188)
+        Me.Label72.Location = New System.Drawing.Point(27, 209)
         Me.Label72.Name = "Label72"
         Me.Label72.Size = New System.Drawing.Size(141, 13)
         Me.Label72.TabIndex = 53
@@ -126,7 +126,7 @@ Partial Class FrmRekapSiswa
         Me.Label75.AutoSize = True
         Me.Label75.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label75.ForeColor = System.Drawing.Color.White
-        Me.Label75.Location = New System.Drawing.Point(27, 209)
+        Me.Label75.Location = New System.Drawing.Point(27, 188)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(99, 13)
         Me.Label75.TabIndex = 53

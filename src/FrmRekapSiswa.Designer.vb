@@ -881,7 +881,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox138
         '
-        Me.TextBox138.Location = New System.Drawing.Point(219, 251)
+        Me.TextBox138.Location = New System.Drawing.Point(389, 228)
         Me.TextBox138.MaxLength = 5
         Me.TextBox138.Name = "TextBox138"
         Me.TextBox138.Size = New System.Drawing.Size(58, 20)
@@ -889,7 +889,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox139
         '
-        Me.TextBox139.Location = New System.Drawing.Point(283, 251)
+        Me.TextBox139.Location = New System.Drawing.Point(453, 228)
         Me.TextBox139.MaxLength = 5
         Me.TextBox139.Name = "TextBox139"
         Me.TextBox139.Size = New System.Drawing.Size(58, 20)
@@ -908,7 +908,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox132
         '
-        Me.TextBox132.Location = New System.Drawing.Point(453, 228)
+        Me.TextBox132.Location = New System.Drawing.Point(453, 139)
         Me.TextBox132.MaxLength = 5
         Me.TextBox132.Name = "TextBox132"
         Me.TextBox132.Size = New System.Drawing.Size(58, 20)
@@ -916,7 +916,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox133
         '
-        Me.TextBox133.Location = New System.Drawing.Point(389, 228)
+        Me.TextBox133.Location = New System.Drawing.Point(389, 139)
         Me.TextBox133.MaxLength = 5
         Me.TextBox133.Name = "TextBox133"
         Me.TextBox133.Size = New System.Drawing.Size(58, 20)
@@ -924,7 +924,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox134
         '
-        Me.TextBox134.Location = New System.Drawing.Point(219, 228)
+        Me.TextBox134.Location = New System.Drawing.Point(389, 117)
         Me.TextBox134.MaxLength = 5
         Me.TextBox134.Name = "TextBox134"
         Me.TextBox134.Size = New System.Drawing.Size(58, 20)
@@ -932,7 +932,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox135
         '
-        Me.TextBox135.Location = New System.Drawing.Point(283, 228)
+        Me.TextBox135.Location = New System.Drawing.Point(453, 117)
         Me.TextBox135.MaxLength = 5
         Me.TextBox135.Name = "TextBox135"
         Me.TextBox135.Size = New System.Drawing.Size(58, 20)
@@ -951,7 +951,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox104
         '
-        Me.TextBox104.Location = New System.Drawing.Point(453, 139)
+        Me.TextBox104.Location = New System.Drawing.Point(283, 251)
         Me.TextBox104.MaxLength = 5
         Me.TextBox104.Name = "TextBox104"
         Me.TextBox104.Size = New System.Drawing.Size(58, 20)
@@ -959,7 +959,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox105
         '
-        Me.TextBox105.Location = New System.Drawing.Point(453, 117)
+        Me.TextBox105.Location = New System.Drawing.Point(283, 139)
         Me.TextBox105.MaxLength = 4
         Me.TextBox105.Name = "TextBox105"
         Me.TextBox105.Size = New System.Drawing.Size(58, 20)
@@ -967,7 +967,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox106
         '
-        Me.TextBox106.Location = New System.Drawing.Point(389, 117)
+        Me.TextBox106.Location = New System.Drawing.Point(219, 139)
         Me.TextBox106.MaxLength = 4
         Me.TextBox106.Name = "TextBox106"
         Me.TextBox106.Size = New System.Drawing.Size(58, 20)
@@ -975,7 +975,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox107
         '
-        Me.TextBox107.Location = New System.Drawing.Point(389, 139)
+        Me.TextBox107.Location = New System.Drawing.Point(219, 251)
         Me.TextBox107.MaxLength = 5
         Me.TextBox107.Name = "TextBox107"
         Me.TextBox107.Size = New System.Drawing.Size(58, 20)
@@ -983,7 +983,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox108
         '
-        Me.TextBox108.Location = New System.Drawing.Point(219, 139)
+        Me.TextBox108.Location = New System.Drawing.Point(219, 228)
         Me.TextBox108.MaxLength = 5
         Me.TextBox108.Name = "TextBox108"
         Me.TextBox108.Size = New System.Drawing.Size(58, 20)
@@ -1009,7 +1009,7 @@ Partial Class FrmRekapSiswa
         '
         'TextBox130
         '
-        Me.TextBox130.Location = New System.Drawing.Point(283, 139)
+        Me.TextBox130.Location = New System.Drawing.Point(283, 228)
         Me.TextBox130.MaxLength = 5
         Me.TextBox130.Name = "TextBox130"
         Me.TextBox130.Size = New System.Drawing.Size(58, 20)

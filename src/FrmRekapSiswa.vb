@@ -20,7 +20,11 @@ Partial Public Class FrmRekapSiswa
 
     Private Sub FrmRekapSiswa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MySQL = "Select * from rekap_siswa_ma_tahunan where rekap_nss= '" & myID & "' and rekap_tahun='" & myPendataanTahun & "' and rekap_semester ='" & myPendataanSemester & "'"
-        TabControl1.TabPages.Remove(TabControl1.TabPages("TabPage2"))
+        ' TextBox6-11 and 14-19 (12 IPS/Bahasa/Agama) sit on no page: the form's binding context
+        ' lets them hold the stored values that Simpan writes back.
+        For Each t As TextBox In New TextBox() {TextBox6, TextBox7, TextBox8, TextBox9, TextBox10, TextBox11, TextBox14, TextBox15, TextBox16, TextBox17, TextBox18, TextBox19}
+            t.BindingContext = BindingContext
+        Next
         FillData(MySQL)
 
         LoadRuangKelas()

@@ -27,6 +27,7 @@ Partial Public Class frmSettingKTSP
     End Function
 
     Private Sub frmSettingKTSP_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MonoGrid.RowValidatedOnLeave(Me)
         Posisi_Awal()
         KelasLoad()
         LoadMapelRef()
@@ -324,6 +325,7 @@ Partial Public Class frmSettingKTSP
 
 
                 InsertNilai(randomid, Nilai1)
+                DataGridView2.Rows(e.RowIndex).Cells(0).Value = randomid
 
             End If
         End If

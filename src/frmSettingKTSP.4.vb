@@ -103,6 +103,7 @@ Partial Public Class frmSettingKTSP
                 ' On one machine within one day, only the random digits tell ids apart.
                 randomid = abc & dTime.Today.ToString("yyyyMMddHmi") & randomid
                 MapelInsert(randomid, getNilai1, "A")
+                GridViewMapelA.Rows(e.RowIndex).Cells(0).Value = randomid
             End If
         End If
     End Sub
@@ -179,6 +180,7 @@ Partial Public Class frmSettingKTSP
                 randomid = rndNum
                 randomid = abc & dTime.Today.ToString("yyyyMMddHmi") & randomid
                 MapelInsert(randomid, getNilai1, "B")
+                GridViewMapelB.Rows(e.RowIndex).Cells(0).Value = randomid
             End If
         End If
     End Sub

@@ -88,7 +88,7 @@ Partial Public Class frmSettingKTSP
                & " mapel_thn=?, mapel_semester=?, " _
                & " mapel_jurusan='--', mapel_kelas=?, " _
                & " mapel_rombel=?, " _
-               & StrA.Replace("010", "10") _
+               & StrA.Replace("mapela010", "mapela10") _
                & StrB _
                & StrC & " where kelompok_kode=? "
         Cmd.Connection = Konek

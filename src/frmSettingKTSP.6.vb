@@ -206,6 +206,7 @@ Partial Public Class frmSettingKTSP
                 ExcelWs.Cells(2 + x, 45).interior.ColorIndex = 1
                 For j = 1 To 50 Step 1
                     ExcelWs.Cells(1 + x + j, 43).interior.ColorIndex = 1
+                    ExcelWs.Cells(2 + x + j, 43).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 44).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 45).interior.ColorIndex = 1
                 Next
@@ -223,6 +224,7 @@ Partial Public Class frmSettingKTSP
                 ExcelWs.Cells(2 + x, 48).interior.ColorIndex = 1
                 For j = 1 To 50 Step 1
                     ExcelWs.Cells(1 + x + j, 46).interior.ColorIndex = 1
+                    ExcelWs.Cells(2 + x + j, 46).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 47).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 48).interior.ColorIndex = 1
                 Next
@@ -262,6 +264,7 @@ Partial Public Class frmSettingKTSP
                 ExcelWs.Cells(2 + x, 51).interior.ColorIndex = 1
                 For j = 1 To 50 Step 1
                     ExcelWs.Cells(1 + x + j, 49).interior.ColorIndex = 1
+                    ExcelWs.Cells(2 + x + j, 49).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 50).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 51).interior.ColorIndex = 1
                 Next
@@ -279,6 +282,7 @@ Partial Public Class frmSettingKTSP
                 ExcelWs.Cells(2 + x, 54).interior.ColorIndex = 1
                 For j = 1 To 50 Step 1
                     ExcelWs.Cells(1 + x + j, 52).interior.ColorIndex = 1
+                    ExcelWs.Cells(2 + x + j, 52).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 53).interior.ColorIndex = 1
                     ExcelWs.Cells(2 + x + j, 54).interior.ColorIndex = 1
                 Next
@@ -321,7 +325,7 @@ Partial Public Class frmSettingKTSP
             ' In the Ganjil semester the Status column is shaded black over the student rows.
             If (cboSemester.Text = "Ganjil") Then
                 For j = 1 To 50 Step 1
-                    ExcelWs.Cells(1 + x + j, 67).interior.ColorIndex = 1
+                    ExcelWs.Cells(2 + x + j, 67).interior.ColorIndex = 1
                 Next
             End If
             'add borders

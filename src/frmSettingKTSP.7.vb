@@ -53,6 +53,7 @@ Partial Public Class frmSettingKTSP
             DrOleS = Cmd.ExecuteReader
 
             Dim nilaiTemplate As New List(Of String)
+            strSQL = "" ' a code that matches no template leaves nothing to run
             While DrOleS.Read
                 strSQL = "insert into  mst_r_template (" & _
                    "kelompok_kode, " & _
@@ -80,12 +81,12 @@ Partial Public Class frmSettingKTSP
                     "mapelb01, " & _
                     "mapelb02, " & _
                     "mapelb03, " & _
-                    "mapelb04" & _
+                    "mapelb04, mapelb05, mapelb06" & _
                       ") values ( " & _
                       "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
                       "?, ?, ?, ?, ?, ?, ?, ?, ?, ?, " & _
-                      "?, ?, ?, ?, ?, ? ) "
-                ' The list order must match the insert's column order, 26 values in all. The first
+                      "?, ?, ?, ?, ?, ?, ?, ? ) "
+                ' The list order must match the insert's column order, 28 values in all. The first
                 ' two are the new code and the typed name; the rest are copied from the source
                 ' row.
                 nilaiTemplate = New List(Of String) From { _
@@ -114,7 +115,9 @@ Partial Public Class frmSettingKTSP
                     DrOleS.Item("mapelb01").ToString, _
                     DrOleS.Item("mapelb02").ToString, _
                     DrOleS.Item("mapelb03").ToString, _
-                    DrOleS.Item("mapelb04").ToString}
+                    DrOleS.Item("mapelb04").ToString, _
+                    DrOleS.Item("mapelb05").ToString, _
+                    DrOleS.Item("mapelb06").ToString}
             End While
             ' The open reader occupies the connection, so it is closed and reopened before the
             ' same command runs the insert.

@@ -63,7 +63,7 @@ Partial Public Class frmSettingKTSP
             nMapel3 = "K-13"
         End If
         xlWorkSheet.Cells(4, 3).value = "' : " & myID
-        xlWorkSheet.Cells(5, 3).value = "' : Nama Madrasah "
+        xlWorkSheet.Cells(5, 3).value = "' : " & myNama
         xlWorkSheet.Cells(6, 3).value = "' : " & nMapel3
         xlWorkSheet.Cells(7, 3).value = "' : --"
         xlWorkSheet.Cells(8, 3).value = "' : " & cboKelas.Text
@@ -196,19 +196,17 @@ Partial Public Class frmSettingKTSP
     End Sub
 
     Private Sub Button1_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.MouseHover
-        ' Every hover handler sets the tooltip on btnTempT, so that button shows whichever text
-        ' was set last.
-        ToolTip1.SetToolTip(Me.btnTempT, "Refresh")
+        ToolTip1.SetToolTip(Me.Button1, "Refresh")
 
     End Sub
 
     Private Sub Button2_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.MouseHover
-        ToolTip1.SetToolTip(Me.btnTempT, "Hapus Data.")
+        ToolTip1.SetToolTip(Me.Button2, "Hapus Data.")
 
     End Sub
 
     Private Sub Button5_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.MouseHover
-        ToolTip1.SetToolTip(Me.btnTempT, "Unduh Kode dan Deskripsi.")
+        ToolTip1.SetToolTip(Me.Button5, "Unduh Kode dan Deskripsi.")
 
     End Sub
 

@@ -33,7 +33,7 @@ Partial Public Class frmSettingKTSP
             Ws.Cells(2, 1).value = "'KETERAMPILAN DAN PENGEMBANGAN DIRI SISWA"
             With Ws.Range("A1:B2")
 
-                .Font.FontStyle = "Tahoma"
+                .Font.Name = "Tahoma"
                 .Font.Size = 16
                 .Font.Bold = True
             End With
@@ -44,7 +44,7 @@ Partial Public Class frmSettingKTSP
 
             With Ws.Range("A4:D12")
 
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = True
             End With
 
@@ -53,7 +53,7 @@ Partial Public Class frmSettingKTSP
 
             Ws.Cells(8, 1).value = "'- Dilarang merubah, dan mengganti/mengedit kolom dan format data."
             Ws.Cells(9, 1).value = "'- Jika ada penambahan, dapat ditambah pada List Keterampilan agar kodenya konsisten"
-            With Ws.Range("A13:D15")
+            With Ws.Range("A8:D9")
 
                 .Font.Bold = False
                 .Font.Italic = True
@@ -128,7 +128,7 @@ Partial Public Class frmSettingKTSP
             releaseObject(Ws)
 
             MessageBox.Show("Data disimpan di " & ExcelFileName, "Informasi hasil validasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            System.Diagnostics.Process.Start("explorer.exe", Application.StartupPath & "\template\")
+            Process.Start("explorer.exe", Application.StartupPath & "\template\")
 
         Catch ex As Exception
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan dalam membuat file excel", MessageBoxButtons.OK, MessageBoxIcon.Hand)

@@ -165,6 +165,7 @@ Namespace Microsoft.Office.Interop.Excel
                         Dim o As IFont = x.GetFontAt(cell.CellStyle.FontIndex), f As IFont = x.CreateFont()
                         f.FontName = o.FontName : f.FontHeight = o.FontHeight : f.IsBold = o.IsBold : f.IsItalic = o.IsItalic : f.Color = o.Color
                         Select Case k
+                            Case "fontname" : f.FontName = v
                             Case "size" : f.FontHeightInPoints = v
                             Case "bold" : f.IsBold = v
                             Case "italic" : f.IsItalic = v
@@ -359,6 +360,11 @@ Namespace Microsoft.Office.Interop.Excel
         Public WriteOnly Property FontStyle As String
             Set(v As String)
                 rg.Apply("fontstyle", v)
+            End Set
+        End Property
+        Public WriteOnly Property Name As String
+            Set(v As String)
+                rg.Apply("fontname", v)
             End Set
         End Property
         Public WriteOnly Property Size As Double

@@ -35,13 +35,14 @@ Public Class FrmSettingKTSPTests
         t.Start()
     End Sub
 
+    ' The program writes into template\ beside the running executable (here the test runner).
     Private Function FolderTemplate() As String
         Dim d As String = IO.Path.Combine(Application.StartupPath, "template")
         IO.Directory.CreateDirectory(d)
         Return d
     End Function
 
-    ' Mulok subjects (group B below level 1), then a new KTSP template saved through the Template tab.
+    ' A group-A subject whose code holds "010", Mulok subjects (group B below level 1), then a new KTSP template saved through the Template tab.
     Private Function TemplateBaru(ByVal ParamArray mulok() As String) As frmSettingKTSP
         Dim f As frmSettingKTSP = Buka()
         Baris("INSERT INTO mst_r_matapelajaran_ktsp (matapelajaran_kd, matapelajaran_desc, kelompok_kode, kelompok_level) VALUES ('A0104', 'Fikih', 'A', '1')")

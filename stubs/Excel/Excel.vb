@@ -55,16 +55,16 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Sub New(a As Application)
             app = a
         End Sub
-        ' A new workbook has one sheet, "Sheet1"; it is kept in the .xls format until SaveAs asks for .xlsx.
+        ' A new workbook has one sheet, "Sheet1", in the .xls format that every save of the program uses.
         Public Function Add(Optional Template As Object = Nothing) As Workbook
-            app.Active = New Workbook(app, New HSSFWorkbook(), New List(Of Object()))
-            app.Active.Apply("new", 0, 0, 0, 0, 0, "Sheet1")
+            app.Active = New Workbook(app, New HSSFWorkbook())
+            app.Active.x.CreateSheet("Sheet1")
             Return app.Active
         End Function
         Public Function Open(Filename As String) As Workbook
             Dim ms As New MemoryStream(File.ReadAllBytes(Filename))
             Dim x As IWorkbook = If(Path.GetExtension(Filename).ToLowerInvariant() = ".xlsx", New XSSFWorkbook(ms), CType(New HSSFWorkbook(ms), IWorkbook))
-            app.Active = New Workbook(app, x, Nothing)
+            app.Active = New Workbook(app, x)
             Return app.Active
         End Function
     End Class
@@ -72,13 +72,12 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Workbook
         Friend ReadOnly app As Application
         Friend ReadOnly x As IWorkbook
-        Private ReadOnly log As List(Of Object()) ' every change to a new workbook, replayed when it is saved in the other format
         Private ReadOnly styles As New Dictionary(Of String, ICellStyle)
         Public ReadOnly Property Sheets As XL.Sheets
         Public ReadOnly Property Worksheets As XL.Sheets
 
-        Friend Sub New(a As Application, w As IWorkbook, l As List(Of Object()))
-            app = a : x = w : log = l
+        Friend Sub New(a As Application, w As IWorkbook)
+            app = a : x = w
             Sheets = New XL.Sheets(Me) : Worksheets = Sheets
         End Sub
 
@@ -86,25 +85,15 @@ Namespace Microsoft.Office.Interop.Excel
             If app.Active Is Me Then app.Active = Nothing
         End Sub
 
+        ' Writes the workbook in its own format (the program saves only .xls files).
         Friend Sub SaveAs(f As String)
-            Dim target As IWorkbook = x
-            Dim xlsx As Boolean = Path.GetExtension(f).ToLowerInvariant() = ".xlsx"
-            If log IsNot Nothing AndAlso xlsx <> TypeOf x Is XSSFWorkbook Then
-                Dim n As New Workbook(app, If(xlsx, New XSSFWorkbook(), CType(New HSSFWorkbook(), IWorkbook)), Nothing)
-                For Each op In log
-                    n.Apply(op(0), op(1), op(2), op(3), op(4), op(5), op(6))
-                Next
-                target = n.x
-            End If
             Using fs = File.Create(f)
-                target.Write(fs)
+                x.Write(fs)
             End Using
         End Sub
 
-        ' All changes pass through here: kind, sheet index, rows r1..r2 and columns c1..c2 (0-based), value.
+        ' All changes to a sheet pass through here: kind, sheet index, rows r1..r2 and columns c1..c2 (0-based), value.
         Friend Sub Apply(k As String, i As Integer, r1 As Integer, c1 As Integer, r2 As Integer, c2 As Integer, v As Object)
-            If log IsNot Nothing Then log.Add(New Object() {k, i, r1, c1, r2, c2, v})
-            If k = "new" Then x.CreateSheet(v) : Return
             Dim s As ISheet = x.GetSheetAt(i)
             Select Case k
                 Case "name" : x.SetSheetName(i, v)
@@ -255,7 +244,7 @@ Namespace Microsoft.Office.Interop.Excel
                 Return New XL.Range(Me, r1, c1, r2, c2)
             End Get
         End Property
-        ' Saves the whole workbook; the format follows the extension (.xlsx, else .xls).
+        ' Saves the whole workbook in its own format.
         Public Sub SaveAs(Filename As String, Optional FileFormat As Object = Nothing, Optional Password As Object = Nothing, Optional WriteResPassword As Object = Nothing,
                           Optional ReadOnlyRecommended As Object = Nothing, Optional CreateBackup As Object = Nothing, Optional AddToMru As Object = Nothing,
                           Optional TextCodepage As Object = Nothing, Optional TextVisualLayout As Object = Nothing, Optional Local As Object = Nothing)

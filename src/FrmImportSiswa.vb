@@ -104,6 +104,7 @@ Public Class FrmImportSiswa
             DataGridView2.Refresh()
             TabControl1.SelectedIndex = 0
             TabControl1.TabPages(0).Focus()
+            Call refreshGridData()
             Call LoadSiswa()
             Button1.Enabled = False
         End If

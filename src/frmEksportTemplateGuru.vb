@@ -471,6 +471,7 @@ Public Class frmEksportTemplateGuru
         ' Deletes first, then reloads, so the grid shows what is left for this template after the
         ' delete.
         SiswaData(" and temp_id='" & Replace(strTahun, "'", "''") & "' ")
+        DataGridView1.Rows.Clear()
         TemplateLoad(" and temp_id='" & Replace(strTahun, "'", "''") & "' ")
     End Sub
     Sub SiswaData(ByVal strWhere As String)

@@ -53,6 +53,9 @@ Public Class FrmEksportTemplateGuruTests
         Assert.Equal(2, f.DataGridView1.Rows.Count)
         Assert.Equal("Guru 2", f.DataGridView1.Item(4, 1).Value)
 
+        Jawaban.Enqueue(DialogResult.Cancel)
+        f.btnHapus.PerformClick()
+        Assert.Equal(2, f.DataGridView1.Rows.Count)
         Jawaban.Enqueue(DialogResult.OK)
         f.btnHapus.PerformClick()
         Assert.Equal(0, Baris("SELECT * FROM raport_guru").Rows.Count)

@@ -41,6 +41,14 @@ Public Class FrmImportSiswaTests
         Assert.Equal({"Budi", NSM, "SERI-P001", "IPA", NSM}, {t.Rows(0)(1), t.Rows(0)(2), t.Rows(0)(3), t.Rows(0)(4), t.Rows(0)(5)})
         Dim daftar = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(1).Value))
         Assert.Equal({"Ani", "Budi"}, daftar.OrderBy(Function(n) n))
+
+        ' A second file with one new student: the list shows each stored student once.
+        IO.File.WriteAllLines(file, {"no;id;nama", Emis("1", "P004", "Dewi", NSM)})
+        f.txtFileSiswa.Text = file : f.Button4.Enabled = True
+        f.Button4.PerformClick()
+        Jawaban.Enqueue(DialogResult.Yes)
+        f.Button1.PerformClick()
+        Assert.Equal({"Ani", "Budi", "Dewi"}, daftar.OrderBy(Function(n) n))
         f.Dispose()
     End Sub
 

@@ -14,7 +14,9 @@ Namespace My
         End Sub
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Global.Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
-            If FrmLogin.ShowDialog() <> DialogResult.OK Then e.Cancel = True
+            Dim jawaban As DialogResult = FrmLogin.ShowDialog()
+            FrmLogin.Dispose()
+            If jawaban <> DialogResult.OK Then e.Cancel = True
         End Sub
     End Class
 End Namespace

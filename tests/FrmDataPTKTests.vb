@@ -68,10 +68,16 @@ Public Class FrmDataPTKTests
     Public Sub RefreshMenampilkanPersonalSekaliSaja()
         Dim f As FrmDataPTK = Masuk()
         DuaPersonal()
+        ' One male civil-servant staff member and two female non-civil-servant teachers: three staff in all.
+        Dim kolom = Baris("SELECT * FROM ma_rekap_ptk").Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).Where(Function(c) c.StartsWith("Jumlah") Or c.StartsWith("jml_")).ToList()
+        Baris("INSERT INTO ma_rekap_ptk (nss, tahun, semester) VALUES (?,?,?)", Nsm, myPendataanTahun, myPendataanSemester)
+        For Each k In kolom : Baris("UPDATE ma_rekap_ptk SET " & k & " = '0'") : Next
+        Baris("UPDATE ma_rekap_ptk SET JumlahTenagaKependidikan_PNS_LK = '1', JumlahPendidikTotaltermasukKepala_NPNS_PR = '2'")
         f.Button1.PerformClick()
         f.Button1.PerformClick()
         Assert.Equal(2, f.DataGridView1.Rows.Count)
         Assert.Equal("2", f.Label2.Text)
+        Assert.Equal("3", f.Label1.Text)
         Assert.Equal("Ani", f.DataGridView1.Item(12, 0).Value)
         Assert.Equal("M", f.DataGridView1.Item(63, 0).Value) ' under "Managerial"
         Assert.Equal("K", f.DataGridView1.Item(65, 0).Value) ' under "Kewirausahaan"

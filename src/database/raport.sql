@@ -11,7 +11,8 @@ CREATE TABLE ma_rekap_ptk (
   JumlahTenagaKependidikan_PNS_LK TEXT, JumlahTenagaKependidikan_PNS_PR TEXT,
   JumlahTenagaKependidikan_NPNS_LK TEXT, JumlahTenagaKependidikan_NPNS_PR TEXT,
   JumlahPendidikTotaltermasukKepala_PNS_LK TEXT, JumlahPendidikTotaltermasukKepala_PNS_PR TEXT,
-  JumlahPendidikTotaltermasukKepala_NPNS_LK TEXT, jml_kepala_pns_lk TEXT, jml_kepala_pns_pr TEXT,
+  JumlahPendidikTotaltermasukKepala_NPNS_LK TEXT, JumlahPendidikTotaltermasukKepala_NPNS_PR TEXT,
+  jml_kepala_pns_lk TEXT, jml_kepala_pns_pr TEXT,
   jml_kepala_npns_lk TEXT, jml_kepala_npns_pr TEXT, jml_wakil_kepala_pns_lk TEXT,
   jml_wakil_kepala_pns_pr TEXT, jml_wakil_kepala_npns_lk TEXT, jml_wakil_kepala_npns_pr TEXT,
   nss TEXT, tahun TEXT, semester TEXT

@@ -201,6 +201,9 @@ Public Class FrmDataPTK_Update
             myConn.Close()
             MsgBox("Update Sukses")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            myConn.Close()
         End Try
 
 

@@ -58,9 +58,9 @@ Partial Public Class FrmDataSiswa
     Sub InsertDetail()
 
         'Sub ini berfungsi untuk menginput data dari excel ke database dengan mengambil nilai dari kolom yang sesuai 
+        Dim Conn As OleDb.OleDbConnection = Nothing
         Try
 
-            Dim Conn As OleDb.OleDbConnection
             Dim StrInsert, Jawab As String
             Dim i, j As Int32
             Dim RndAngka As Int32
@@ -176,6 +176,7 @@ Partial Public Class FrmDataSiswa
             ' Any failure ends the whole import at the current row and is only shown to the user.
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If Conn IsNot Nothing Then Conn.Close()
         End Try
 
     End Sub

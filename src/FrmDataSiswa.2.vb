@@ -36,6 +36,8 @@ Partial Public Class FrmDataSiswa
         Var53 = "" : Var54 = "" : Var55 = "" : Var56 = "" : Var57 = "" : Var58 = "" : Var59 = ""
         Var60 = "" : Var61 = "" : Var62 = "" : Var63 = "" : Var64 = "" : Var65 = "" : Var66 = "" : Var67 = ""
         Var68 = "" : Var69 = "" : Var70 = ""
+        Var71 = "" : Var72 = "" : Var73 = "" : Var74 = "" : Var75 = "" : Var76 = "" : Var77 = "" : Var78 = "" : Var79 = "" : Var80 = ""
+        Var81 = "" : Var82 = "" : Var83 = "" : Var84 = "" : Var85 = "" : Var86 = "" : Var87 = "" : Var88 = ""
 
         ' The status fields start at the text "0", not an empty string or a number.
         StatVar1 = "0" : StatVar2 = "0" : StatVar3 = "0" : StatVar4 = "0" : StatVar5 = "0" : StatVar6 = "0" : StatVar7 = "0" : StatVar8 = "0" : StatVar9 = "0" : StatVar10 = "0"

@@ -28,6 +28,8 @@ Partial Public Class FrmDataSiswa
 
         Dim xlApp As New Excel.Application
         Dim xlBook As Excel.Workbook = xlApp.Workbooks.Open(TextBox1.Text)
+        Dim xlReleased As Boolean = False
+        Try
 
         Found = False
         For Each xlSheet In xlBook.Sheets
@@ -37,6 +39,11 @@ Partial Public Class FrmDataSiswa
         Next
         If Not Found Then
             MessageBox.Show("Pastikan file yang diupload benar (nama worksheet sudah sesuai, 'Siswa MA'.).", "Kesalahan nama worksheet", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            xlBook.Close(False)
+            xlApp.Quit()
+            xlReleased = True
+            releaseObject(xlApp)
+            releaseObject(xlBook)
             Exit Sub
         End If
 
@@ -86,7 +93,7 @@ Partial Public Class FrmDataSiswa
                 If i = 4 Then
                     If Not IsDBNull(xlWorkSheet2.value) Then
                         Var4 = xlWorkSheet2.value
-                        StatVar4 = CekStatus("select madrasah_kd from mst_madrasah where madrasah_kd='" & Var4 & "'", "madrasah_kd")
+                        StatVar4 = CekStatus("select madrasah_kd from mst_madrasah where madrasah_kd='" & Replace(Var4, "'", "''") & "'", "madrasah_kd")
                     End If
                 End If
                 If i = 5 Then
@@ -625,11 +632,11 @@ Partial Public Class FrmDataSiswa
                     StatVar62 = "0"
                 End If
                 If i = 65 Then
+                    StatVar65 = "1"
                     Var65 = xlWorkSheet2.value
                     If Not Var65 = "" Or Not Var65 = Nothing Then
                         StatVar65 = CekStatus("select bidang_kd from mst_bidangprestasi where bidang_kd='" & Var65 & "'", "bidang_kd")
                     End If
-                    StatVar65 = "1"
                 End If
                 If i = 66 Then
                     If Not IsDBNull(xlWorkSheet2.value) Then
@@ -839,7 +846,7 @@ Partial Public Class FrmDataSiswa
                         Var76 = CleanMe(Var76)
                     End If
                     If (Not Var76 = "" Or Not Var76 = Nothing) And Var76.ToString.Length = 8 Then
-                        o = CInt(Var76.Substring(3, 5).ToString)
+                        Integer.TryParse(Var76.Substring(3, 5).ToString, o)
                         If IsNumeric(Var76) = True And Var76.Length = 8 Then
                             StatVar76 = "1"
                         End If
@@ -1015,6 +1022,7 @@ Partial Public Class FrmDataSiswa
                 ProgressBar1.Value = 90
                 xlBook.Close()
                 xlApp.Quit()
+                xlReleased = True
 
                 releaseObject(xlApp)
                 releaseObject(xlBook)
@@ -1035,10 +1043,11 @@ Partial Public Class FrmDataSiswa
 
             If StatVar1 = "0" Or StatVar2 = "0" Or StatVar3 = "0" Or StatVar4 = "0" Or StatVar5 = "0" Or StatVar6 = "0" Or StatVar7 = "0" Or StatVar8 = "0" Or
                 StatVar10 = "0" Or StatVar11 = "0" Or StatVar12 = "0" Or StatVar13 = "0" Or StatVar14 = "0" Or StatVar15 = "0" Or StatVar16 = "0" Or StatVar17 = "0" Or
+                StatVar18 = "0" Or StatVar19 = "0" Or StatVar20 = "0" Or
                 StatVar21 = "0" Or StatVar22 = "0" Or StatVar23 = "0" Or StatVar24 = "0" Or StatVar25 = "0" Or StatVar26 = "0" Or StatVar27 = "0" Or StatVar28 = "0" Or
                 StatVar29 = "0" Or StatVar30 = "0" Or StatVar31 = "0" Or StatVar32 = "0" Or StatVar33 = "0" Or StatVar34 = "0" Or StatVar35 = "0" Or StatVar36 = "0" Or
                 StatVar37 = "0" Or StatVar38 = "0" Or StatVar39 = "0" Or StatVar40 = "0" Or StatVar41 = "0" Or StatVar42 = "0" Or StatVar43 = "0" Or StatVar44 = "0" Or
-                StatVar45 = "0" Or StatVar46 = "0" Or StatVar47 = "0" Or StatVar48 = "0" Or
+                StatVar45 = "0" Or StatVar46 = "0" Or StatVar47 = "0" Or StatVar48 = "0" Or StatVar49 = "0" Or
                 StatVar50 = "0" Or
                 StatVar51 = "0" Or
                 StatVar52 = "0" Or
@@ -1070,6 +1079,12 @@ Partial Public Class FrmDataSiswa
                 StatVar78 = "0" Or
                 StatVar79 = "0" Or
                 StatVar80 = "0" Or
+                StatVar81 = "0" Or
+                StatVar82 = "0" Or
+                StatVar83 = "0" Or
+                StatVar84 = "0" Or
+                StatVar85 = "0" Or
+                StatVar86 = "0" Or
                 StatVar87 = "0" Or
                 StatVar88 = "0" Then
 
@@ -1418,6 +1433,7 @@ Partial Public Class FrmDataSiswa
         ProgressBar1.Value = 90
         xlBook.Close()
         xlApp.Quit()
+        xlReleased = True
 
         releaseObject(xlApp)
         releaseObject(xlBook)
@@ -1429,6 +1445,15 @@ Partial Public Class FrmDataSiswa
         End If
         ProgressBar1.Value = 100
         MessageBox.Show("Data selesai di Upload.", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch
+            If Not xlReleased Then
+                xlBook.Close(False)
+                xlApp.Quit()
+                releaseObject(xlApp)
+                releaseObject(xlBook)
+            End If
+            Throw
+        End Try
     End Sub
 
 End Class

@@ -13,14 +13,18 @@ Public Class FrmDataSiswaTests
         myPendataanTahun = "2026/2027" : myPendataanSemester = "Ganjil"
     End Sub
 
-    ' Ani (NPSN P...), Budi (numeric NPSN, with a scholarship), then Citra with no sex (column Q) and an empty cell there.
+    ' Ani (NPSN P..., with a guardian), Budi (numeric NPSN, with a scholarship, no guardian), Citra with no sex (column Q)
+    ' and an empty cell there, then Dedi in class 13, which mst_kelas does not hold.
     Private Function BukuSiswa() As String
         Dim rows As New List(Of String()) From {
             String.Format(Valid, "Ani", "P0012345").Split("|"c),
             String.Format(Valid, "Budi", "20212345").Split("|"c),
-            String.Format(Valid, "Citra", "P0012345").Split("|"c)}
+            String.Format(Valid, "Citra", "P0012345").Split("|"c),
+            String.Format(Valid, "Dedi", "P0012345").Split("|"c)}
+        rows(0)(80) = "Pak Umar" : rows(0)(81) = "1970" : rows(0)(82) = "3273010101700009" : rows(0)(83) = "3" : rows(0)(84) = "2" : rows(0)(85) = "1"
         rows(1)(68) = "1" : rows(1)(69) = "Pemda" : rows(1)(70) = "1" : rows(1)(71) = "12" : rows(1)(72) = "1000000"
         rows(2)(16) = ""
+        rows(3)(17) = "13"
         Dim wb As New HSSFWorkbook()
         Dim sh = wb.CreateSheet("Siswa MA")
         sh.CreateRow(0).CreateCell(0).SetCellValue("Daftar Siswa Madrasah Aliyah")
@@ -94,13 +98,14 @@ Public Class FrmDataSiswaTests
 
         Assert.Equal({"Ani", "Budi"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(13).Value)))
         Assert.Equal("20212345", f.DataGridView1.Rows(1).Cells(75).Value)
-        Assert.Equal(1, f.DataGridView2.Rows.Count)
-        Assert.Equal("Citra", f.DataGridView2.Rows(0).Cells(13).Value)
+        Assert.Equal({"Citra", "Dedi"}, f.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(13).Value)))
+        Assert.Equal(Drawing.Color.Red, f.DataGridView2.Rows(1).Cells(17).Style.BackColor)
         Assert.Equal(Drawing.Color.Red, f.DataGridView2.Rows(0).Cells(16).Style.BackColor)
         Assert.NotEqual(Drawing.Color.Red, f.DataGridView2.Rows(0).Cells(15).Style.BackColor)
 
-        Dim disimpan = Baris("SELECT nama_lengkap, nss, npsn, ibu_nik, beasiswa_jenis FROM rekap_siswa_ma WHERE statusdata_tahun=? AND statusdata_semester=? ORDER BY nama_lengkap", "2026/2027", "Ganjil")
+        Dim disimpan = Baris("SELECT nama_lengkap, nss, npsn, ibu_nik, beasiswa_jenis, wali_nama FROM rekap_siswa_ma WHERE statusdata_tahun=? AND statusdata_semester=? ORDER BY nama_lengkap", "2026/2027", "Ganjil")
         Assert.Equal(2, disimpan.Rows.Count)
+        Assert.Equal({"Pak Umar", ""}, disimpan.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("wali_nama"))))
         Assert.Equal("20212223", disimpan.Rows(0)("npsn"))
         Assert.Equal("3273010101750001", disimpan.Rows(0)("ibu_nik"))
         Assert.Equal("1", disimpan.Rows(1)("beasiswa_jenis"))

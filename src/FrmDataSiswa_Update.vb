@@ -160,6 +160,7 @@ Public Class FrmDataSiswa_Update
 
         Catch ex As Exception
 
+            myConn.Close()
             ' Inside Catch, Err holds the caught exception's number and message. Nothing is saved
             ' and the form stays open with its entries.
             MsgBox("Terjadi kesalahan" & Err.Number & Err.Description)
@@ -633,7 +634,7 @@ Public Class FrmDataSiswa_Update
     End Sub
 
     Private Sub Status_aktif_jurusanTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Status_aktif_jurusanTextBox.TextChanged
-        Dim strLeft As String = Microsoft.VisualBasic.Left(Status_aktif_jurusanTextBox.Text, 2)
+        Dim strLeft As String = Microsoft.VisualBasic.Left(Status_aktif_jurusanTextBox.Text, 1)
         Status_aktif_jurusanTextBox.Text = strLeft
 
     End Sub

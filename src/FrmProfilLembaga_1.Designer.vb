@@ -205,7 +205,7 @@ Partial Class FrmProfilLembaga_1
         Kkm_indukLabel.Name = "Kkm_indukLabel"
         Kkm_indukLabel.Size = New System.Drawing.Size(274, 13)
         Kkm_indukLabel.TabIndex = 76
-        Kkm_indukLabel.Text = "2. Jika sebagai Induk KKM, berapa jumlah anggota KKM"
+        Kkm_indukLabel.Text = "2. Jika sebagai Anggota, sebutkan Nama Madrasah Induk"
         '
         'Kkm_anak_jumlahLabel
         '
@@ -214,7 +214,7 @@ Partial Class FrmProfilLembaga_1
         Kkm_anak_jumlahLabel.Name = "Kkm_anak_jumlahLabel"
         Kkm_anak_jumlahLabel.Size = New System.Drawing.Size(282, 13)
         Kkm_anak_jumlahLabel.TabIndex = 78
-        Kkm_anak_jumlahLabel.Text = "3. Jika sebagai Anggota, sebutkan Nama Madrasah Induk"
+        Kkm_anak_jumlahLabel.Text = "3. Jika sebagai Induk KKM, berapa jumlah anggota KKM"
         '
         'KomiteLabel
         '

@@ -6,6 +6,7 @@ Imports System.data.OleDb
 ''' </summary>
 Public Class FrmProfilLembaga_1
     Dim sSql As String = ""
+    Private bSimpanOk As Boolean = False
     Private Sub FrmProfilLembaga_1_Load(sender As Object, e As EventArgs) Handles Me.Load
          Call ClearFields()
          Call FillData()
@@ -76,6 +77,7 @@ Public Class FrmProfilLembaga_1
     Sub Simpan()
         Dim oConn As OleDbConnection = New OleDbConnection(MyconnStr)
         Dim oCmd As OleDbCommand = New OleDbCommand
+        bSimpanOk = False
         If oConn.State <> ConnectionState.Open Then
             oConn.Open()
         End If
@@ -130,13 +132,18 @@ Public Class FrmProfilLembaga_1
             ' The updated-row count is not checked, so the success message also appears when no
             ' row matched myID.
             oCmd.ExecuteNonQuery()
+            bSimpanOk = True
             MsgBox("Simpan Data Sukses")
             oConn.Close()
         Catch ex As Exception
-            ' The error is only shown, never rethrown, so callers carry on as if the save
-            ' succeeded.
+            ' The error is only shown, never rethrown; callers check bSimpanOk to see whether
+            ' the save succeeded.
             MsgBox(Err.Description)
             Err.Clear()
+        Finally
+            oCmd.Dispose()
+            oConn.Close()
+            oConn.Dispose()
         End Try
     End Sub
 
@@ -145,8 +152,9 @@ Public Class FrmProfilLembaga_1
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' Navigation happens even when the save failed, because Simpan swallows its own errors.
+        ' Navigation happens only when the save succeeded; Simpan shows its own errors.
         Call Simpan()
+        If Not bSimpanOk Then Exit Sub
         Me.Close()
         ' This uses the default form instance, which is created anew if the previous one was
         ' closed.
@@ -156,6 +164,7 @@ Public Class FrmProfilLembaga_1
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Call Simpan()
+        If Not bSimpanOk Then Exit Sub
         Me.Close()
         FrmProfilLembaga.MdiParent = MDIMain
         FrmProfilLembaga.Show()

@@ -1,6 +1,7 @@
 Imports Microsoft.Office.Interop
 Public Class FrmProfilLembaga_2
     Dim sSql As String = ""
+    Private SimpanBerhasil As Boolean = False
     Private Sub FrmProfilLembaga_2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ClearField()
         FillData()
@@ -137,15 +138,21 @@ Public Class FrmProfilLembaga_2
             MyCmd.ExecuteNonQuery()
             MsgBox("Simpan Data Sukses")
             MyConnection.Close()
+            SimpanBerhasil = True
 
         Catch ex As Exception
+            SimpanBerhasil = False
             MsgBox(Err.Description)
             Err.Clear()
+        Finally
+            MyConnection.Close()
+            MyConnection.Dispose()
         End Try
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Simpan()
+        If Not SimpanBerhasil Then Exit Sub
         Me.Close()
         FrmProfilLembaga_1.MdiParent = MDIMain
         FrmProfilLembaga_1.Show()

@@ -143,6 +143,7 @@ Public Class FrmRekapPTK
             End If
             MyConn = New OleDbConnection(MyconnStr)
             MyConn.Open()
+            Try
             'Buat Perintah SQL untuk menyimpan data
             Cmd = New OleDbCommand(MySQL, MyConn)
             ' OleDb binds ? parameters by position, not name. Insert puts the key first, while
@@ -166,7 +167,9 @@ Public Class FrmRekapPTK
                 Cmd.Parameters.AddWithValue("?", CStr(myPendataanSemester))
             End If
             Cmd.ExecuteNonQuery()
-            MyConn.Close()
+            Finally
+                MyConn.Close()
+            End Try
 
             MessageBox.Show("Data berhasil disimpan.", "Informasi data rekap Personal ", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception

@@ -220,7 +220,7 @@ Partial Public Class FrmRekapSiswa
 			' set is dropped rather than merged.
 			Adapt = New OleDbDataAdapter
 			Table = New DataTable
-			Cmd = New OleDbCommand(MySQL)
+			Cmd = New OleDbCommand(sql)
 
 			Adapt.SelectCommand = Cmd
 			Adapt.SelectCommand.Connection = koneksi

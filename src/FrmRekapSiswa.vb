@@ -86,6 +86,7 @@ Partial Public Class FrmRekapSiswa
         Dim laki As String
         Dim perempuan As String
         Dim wali As String
+        Dim CN As OleDbConnection = Nothing
   
         Try
             If DataGridView1.Rows.Count > 0 Then
@@ -96,7 +97,7 @@ Partial Public Class FrmRekapSiswa
 
 
                 'simpan
-                Dim CN As New OleDbConnection(MyconnStr)
+                CN = New OleDbConnection(MyconnStr)
                 Dim SqlCmd As New OleDbCommand
 
                 For i = 0 To DataGridView1.Rows.Count - 1
@@ -190,6 +191,7 @@ Partial Public Class FrmRekapSiswa
             ' The first exception ends the loop. Rows updated before it stay saved.
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan menyimpan data ruang kelas", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If CN IsNot Nothing Then CN.Close()
 
         End Try
     End Sub

@@ -1,5 +1,6 @@
 Public Class FrmSapras
     Dim sSql As String = ""
+    Dim simpanOk As Boolean = False
     Private Sub FrmSapras_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Every field starts as "-", and FillData then overwrites each one that it reaches.
         ClearFields()
@@ -66,6 +67,7 @@ Public Class FrmSapras
         Simpan()
     End Sub
     Sub Simpan()
+        simpanOk = False
         Dim conn As New OleDb.OleDbConnection(MyconnStr)
         Dim oleDc As OleDb.OleDbCommand
 
@@ -79,7 +81,8 @@ Public Class FrmSapras
             .Connection = conn
         End With
         Try ' memulai mengecek error
-            ' With an empty myID no UPDATE runs, yet the success message below still shows.
+            ' With an empty myID no UPDATE runs, and the success message below is not shown.
+            Dim jumlah As Integer = 0
             If myID = "" Then
             Else
                 sSql = "UPDATE ma_sarana set   milik_sendiri_sudah_sertifikat = ? " & _
@@ -132,17 +135,23 @@ Public Class FrmSapras
                 oleDc.Parameters.AddWithValue("@Belumdigunakan_total", Belumdigunakan_totalTextBox.Text)
                 oleDc.Parameters.AddWithValue("@nss", myID)
                 ' Every row with this nss is updated. If no row matches, nothing changes and
-                ' success is still reported.
-                oleDc.ExecuteNonQuery()
+                ' success is not reported.
+                jumlah = oleDc.ExecuteNonQuery()
             End If
-            MsgBox("Simpan Data Sukses")
+            If jumlah > 0 Then
+                simpanOk = True
+                MsgBox("Simpan Data Sukses")
+            Else
+                MsgBox("Data tidak tersimpan")
+            End If
             conn.Close()
 
         Catch ex As Exception ' akhir pengecekan error, jika error tampilkan pesan
-            ' The caught exception is shown through the Err object. Simpan does not rethrow, so
-            ' callers cannot tell that it failed.
+            ' The caught exception is shown through the Err object. Simpan does not rethrow; it
+            ' records the outcome in simpanOk.
             MsgBox(Err.Description)
             Err.Clear()
+            conn.Close()
         End Try
     End Sub
     Public Sub ClearFields()
@@ -170,9 +179,9 @@ Public Class FrmSapras
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' The form closes and the next page opens even if the save failed, because Simpan handles
-        ' its own errors.
+        ' The form stays open when the save failed, so the typed values are kept.
         Simpan()
+        If Not simpanOk Then Exit Sub
         Me.Close()
         ' The next page is shown as a child of MDIMain.
         FrmSapras1.MdiParent = MDIMain

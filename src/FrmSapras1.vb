@@ -9,6 +9,10 @@ Public Class FrmSapras1
     ''' </summary>
     Dim sSql As String = ""
     ''' <summary>
+    ''' Set by Simpan: False when the last save ended in an error.
+    ''' </summary>
+    Dim simpanOk As Boolean = True
+    ''' <summary>
     ''' Load first puts "-" in every box, then overwrites them from the database. A box keeps "-"
     ''' only if FillData fails before reaching it.
     ''' </summary>
@@ -115,8 +119,12 @@ Public Class FrmSapras1
         ' Fill opens the connection itself and closes it again, because the connection is still
         ' closed when Fill is called.
         da.Fill(dt)
-        ' Expects at least one matching row and only uses the first. With no row for myID, Rows(0)
-        ' throws and every box keeps "-". A DBNull column turns into an empty string through
+        If dt.Rows.Count = 0 Then
+            cn.Dispose()
+            Exit Sub
+        End If
+        ' Expects at least one matching row and only uses the first. With no row for myID, FillData
+        ' returns early and every box keeps "-". A DBNull column turns into an empty string through
         ' ToString, so the box shows blank, not "-".
         RuangKelas_baikTextBox.Text = dt.Rows(0).Item("RuangKelas_baik").ToString
         RuangKepalaMadrasah_baikTextBox.Text = dt.Rows(0).Item("RuangKepalaMadrasah_baik").ToString
@@ -206,17 +214,18 @@ Public Class FrmSapras1
     End Sub
     ''' <summary>
     ''' Writes all 78 box values back to the ma_sarana row for myID. Any error is caught and shown
-    ''' in a message box, so callers cannot tell whether the save worked.
+    ''' in a message box, and simpanOk is then False.
     ''' </summary>
     Sub Simpan()
         Dim cn As New OleDb.OleDbConnection(MyconnStr)
         Dim cmd As New OleDb.OleDbCommand
         ' The connection is always new here, so this always opens it. The update needs an open
         ' connection because it uses ExecuteNonQuery directly, not a data adapter.
-        If cn.State <> ConnectionState.Open Then cn.Open()
-        cmd.Connection = cn
+        simpanOk = True
         Try
-            ' When myID is empty, no UPDATE runs, but the success message below still appears.
+            If cn.State <> ConnectionState.Open Then cn.Open()
+            cmd.Connection = cn
+            ' When myID is empty, no UPDATE runs and no message appears.
             If myID <> "" Then
                 ' The placeholder order sets the parameter order: 26 baik columns, then 26 ringan,
                 ' then 26 berat, then nss. That makes 78 + 1 = 79 placeholders.
@@ -392,15 +401,19 @@ Public Class FrmSapras1
                 ' This updates only rows that already exist. If no row matches myID, zero rows
                 ' change and no error is raised.
                 cmd.ExecuteNonQuery()
+                ' This is reached whether or not the UPDATE changed a row.
+                MsgBox("Simpan Data Sukses")
             End If
-            ' This is reached whether or not an UPDATE ran or changed a row.
-            MsgBox("Simpan Data Sukses")
-            cn.Close()
         Catch ex As Exception
-            ' On an exception the Close above is skipped. The message shown is the exception text
+            ' The Close in Finally still runs on an exception. The message shown is the exception text
             ' taken from the VB Err object.
+            simpanOk = False
             MsgBox(Err.Description)
             Err.Clear()
+        Finally
+            cn.Close()
+            cmd.Dispose()
+            cn.Dispose()
         End Try
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -413,11 +426,12 @@ Public Class FrmSapras1
         Simpan()
     End Sub
     ''' <summary>
-    ''' Saves first so the counts are written before the form goes away. Because Simpan catches its
-    ''' own errors, the next form still opens after a failed save.
+    ''' Saves first so the counts are written before the form goes away. After a failed save the
+    ''' form stays open.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Call Simpan()
+        If Not simpanOk Then Exit Sub
         ' Close does not stop this handler, so the lines below still run after the form closes.
         Me.Close()
         ' FrmSapras is the VB default form instance. MdiParent is set before Show so the form
@@ -432,6 +446,7 @@ Public Class FrmSapras1
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Call Simpan()
+        If Not simpanOk Then Exit Sub
         Me.Close()
         FrmSapras2.MdiParent = MDIMain
         FrmSapras2.Show()

@@ -204,6 +204,9 @@ Public Class FrmSapras3
             ' message is shown in that case.
             MsgBox(Err.Description)
             Err.Clear()
+        Finally
+            MyCon.Close()
+            MyCon.Dispose()
         End Try
 
     End Sub

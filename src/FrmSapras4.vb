@@ -36,11 +36,13 @@ Public Class FrmSapras4
         MyDataSet2 = New DataTable
         MyDataAdapter2.Fill(MyDataSet2)
 
-        ' This throws if no ma_sarana row matches nss. SelectedText replaces only the selected
+        ' The boxes are filled only when a ma_sarana row matches nss. SelectedText replaces only the selected
         ' part of the text, so it relies on ClearFields having emptied the box first.
-        SumberListrikComboBox.SelectedText = MyDataSet2.Rows(0).Item("SumberListrik").ToString
-        SumberAirBersihComboBox.SelectedText = MyDataSet2.Rows(0).Item("SumberAirBersih").ToString
-        JaringanInternetComboBox.SelectedText = MyDataSet2.Rows(0).Item("JaringanInternet").ToString
+        If MyDataSet2.Rows.Count > 0 Then
+            SumberListrikComboBox.SelectedText = MyDataSet2.Rows(0).Item("SumberListrik").ToString
+            SumberAirBersihComboBox.SelectedText = MyDataSet2.Rows(0).Item("SumberAirBersih").ToString
+            JaringanInternetComboBox.SelectedText = MyDataSet2.Rows(0).Item("JaringanInternet").ToString
+        End If
 
 
         MyConnection2.Close()
@@ -57,7 +59,7 @@ Public Class FrmSapras4
 
         Try
 
-            ' An empty myID skips the update, but the success message still shows.
+            ' An empty myID skips the update and shows no success message.
             If myID = "" Then
 
             Else
@@ -70,10 +72,8 @@ Public Class FrmSapras4
                 command.Parameters.AddWithValue("JaringanInternet", JaringanInternetComboBox.Text)
                 command.Parameters.AddWithValue("nss", If(myID, ""))
                 command.ExecuteNonQuery()
-
+                MsgBox("Simpan Data Sukses")
             End If
-            MsgBox("Simpan Data Sukses")
-            conn.Close()
 
 
         Catch ex As Exception
@@ -81,6 +81,8 @@ Public Class FrmSapras4
             ' a failed save.
             MsgBox(Err.Description)
             Err.Clear()
+        Finally
+            conn.Close()
         End Try
     End Sub
 

@@ -23,7 +23,7 @@ Partial Public Class FrmSarana
             ClearText()
             Adapt = New OleDbDataAdapter
             Table = New DataTable
-            Cmd = New OleDbCommand(MySQL)
+            Cmd = New OleDbCommand(sql)
             Adapt.SelectCommand = Cmd
             Adapt.SelectCommand.Connection = MConnect
             ' Fill opens a closed connection itself and closes it again when done. An empty result

@@ -224,14 +224,18 @@ Partial Public Class FrmSarana
             ' The write uses a fresh connection opened here, not the one created at the start of
             ' the method.
             MyConn = New OleDbConnection(MyconnStr)
-            MyConn.Open()
-            ' Cmd and MySQL are not the locals declared at the top of this method. They are shared
-            ' members, so their values stay set after this method returns.
-            Cmd = New OleDbCommand(MySQL, MyConn)
-            ' Insert and update are each a single statement, so a failure here leaves the stored
-            ' row as it was.
-            Cmd.ExecuteNonQuery()
-            MyConn.Close()
+            Try
+                MyConn.Open()
+                ' Cmd and MySQL are not the locals declared at the top of this method. They are shared
+                ' members, so their values stay set after this method returns.
+                Cmd = New OleDbCommand(MySQL, MyConn)
+                ' Insert and update are each a single statement, so a failure here leaves the stored
+                ' row as it was.
+                Cmd.ExecuteNonQuery()
+            Finally
+                MyConn.Close()
+                MyConn.Dispose()
+            End Try
 
             ' This message appears once ExecuteNonQuery returns without throwing. The number of
             ' affected rows is not checked.

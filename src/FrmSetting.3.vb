@@ -209,6 +209,12 @@ Partial Public Class FrmSetting
             S_RowId = ""
         End While
         sqlcon.Close()
+        If Mapel = "A" Then CheckListA.EndUpdate()
+        If Mapel = "B" Then
+            CheckListB.EndUpdate()
+            CheckListMulok.EndUpdate()
+        End If
+        If Mapel = "D" Then CheckListD.EndUpdate()
         ' Group A subjects are all listed checked and cannot be changed here.
         If Mapel = "A" Then
             CheckListA.Enabled = False
@@ -314,6 +320,7 @@ Partial Public Class FrmSetting
         sqlcmd.Parameters.AddWithValue("@ekskul_desc", If(Nilai1, ""))
         sqlcmd.Parameters.AddWithValue("@nss", If(myID, ""))
         sqlcmd.ExecuteNonQuery()
+        sqlcon.Close()
     End Sub
     Sub UpdateNilai(ByVal getRowid As String, ByVal Nilai1 As String)
         Dim sqlcon As New OleDbConnection(MyconnStr)
@@ -332,6 +339,7 @@ Partial Public Class FrmSetting
         sqlcmd.Parameters.AddWithValue("@ekskul_kode", If(getRowid, ""))
         sqlcmd.Parameters.AddWithValue("@nss", If(myID, ""))
         sqlcmd.ExecuteNonQuery()
+        sqlcon.Close()
 
     End Sub
 
@@ -408,6 +416,7 @@ Partial Public Class FrmSetting
         sqlcmd.Parameters.AddWithValue("@matapelajaran_desc", If(Nilai1, ""))
         sqlcmd.Parameters.AddWithValue("@matapelajaran_kd", If(getRowid, ""))
         sqlcmd.ExecuteNonQuery()
+        sqlcon.Close()
 
     End Sub
     Sub MapelInsert(ByVal getRowid As String, ByVal Nilai1 As String, ByVal KodeMapel As String)
@@ -428,5 +437,6 @@ Partial Public Class FrmSetting
         sqlcmd.Parameters.AddWithValue("@kelompok_kode", If(KodeMapel, ""))
         sqlcmd.Parameters.AddWithValue("@nss", If(myID, ""))
         sqlcmd.ExecuteNonQuery()
+        sqlcon.Close()
     End Sub
 End Class

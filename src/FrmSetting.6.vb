@@ -10,6 +10,9 @@ Partial Public Class FrmSetting
     ''' rethrowing.
     ''' </summary>
     Public Sub CreatedExcelFailed()
+        Dim app As Excel.Application = Nothing
+        Dim theWorkbook As Excel.Workbook = Nothing
+        Dim sheets As Excel.Worksheet = Nothing
         Try
             Dim NamaMulok, NamaPilihan1, NamaPilihan2, NamaPilihan3, Eks1, Eks2 As String
             NamaMulok = "" : NamaPilihan1 = "" : NamaPilihan2 = "" : NamaPilihan3 = "" : Eks1 = "" : Eks2 = ""
@@ -18,12 +21,12 @@ Partial Public Class FrmSetting
             ' The name has the form TMP-description-ID-ddMMyyyy.xls. The same description and ID
             ' on the same day produce the same name.
             Dim fname As String = System.Windows.Forms.Application.StartupPath & "\template\TMP-" & txtTempDesc.Text & "-" & myID & "-" & Now.ToString("ddMMyyyy") & ".xls"
-            Dim app As Excel.Application = New Excel.ApplicationClass
+            app = New Excel.ApplicationClass
             ' Passing Missing.Value as the template argument creates a new default workbook.
-            Dim theWorkbook As Excel.Workbook = app.Workbooks.Add(x)
+            theWorkbook = app.Workbooks.Add(x)
             ' This lookup depends on the new workbook's first sheet being named Sheet1. If no
             ' sheet has that name, it throws and the catch block reports it.
-            Dim sheets As Excel.Worksheet = theWorkbook.Sheets("Sheet1")
+            sheets = theWorkbook.Sheets("Sheet1")
             ' The header starts at row 1 + 17 = 18, and sub-headings go in row 2 + 17 = 19.
             ' Student row n (1 to 50) is at row 19 + n, so rows 20 to 69.
             Dim colAddInd As Integer = 17
@@ -35,7 +38,7 @@ Partial Public Class FrmSetting
             sheets.Cells(2, 1).value = "'NILAI RAPORT SISWA CALON PESERTA UN "
 
             With sheets.Range("A1:B2")
-                .Font.FontStyle = "Tahoma"
+                .Font.Name = "Tahoma"
                 .Font.Size = 16
                 .Font.Bold = True
             End With
@@ -413,11 +416,11 @@ Partial Public Class FrmSetting
             sheets.Cells(1 + colAddInd, 123).value = "'Status"
             sheets.Range("ds" & (1 + colAddInd) & ":ds" & (2 + colAddInd)).MergeCells = True
 
-            ' In the Ganjil semester, column 123 is filled black from row 19 to row 68. The match
+            ' In the Ganjil semester, column 123 is filled black from row 20 to row 69. The match
             ' is an exact, case-sensitive comparison with the combo text.
             If cboSemester.Text = "Ganjil" Then
                 For iW = 1 To 50
-                    sheets.Cells(1 + colAddInd + iW, 123).interior.ColorIndex = 1
+                    sheets.Cells(2 + colAddInd + iW, 123).interior.ColorIndex = 1
                 Next
             End If
 
@@ -443,19 +446,18 @@ Partial Public Class FrmSetting
 
             sheets.SaveAs(fname)
 
-            theWorkbook.Close()
-            app.Quit()
-
-            releaseObject(app)
-            releaseObject(theWorkbook)
-            releaseObject(sheets)
-
             MessageBox.Show("Data yang tidak lulus validasi disimpan di " & fname, "Informasi hasil validasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' This opens the template folder in Explorer so the saved file can be found.
             Process.Start("explorer.exe", System.Windows.Forms.Application.StartupPath & "\template\")
         Catch ex As Exception
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan dalam membuat file excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If theWorkbook IsNot Nothing Then theWorkbook.Close(False)
+            If app IsNot Nothing Then app.Quit()
+
+            If app IsNot Nothing Then releaseObject(app)
+            If theWorkbook IsNot Nothing Then releaseObject(theWorkbook)
+            If sheets IsNot Nothing Then releaseObject(sheets)
         End Try
     End Sub
 

@@ -258,6 +258,9 @@ Public Class FrmSettingTests
         Assert.Equal("No. |NO-REG|Nama|Al-Qur'an dan Hadist|KKM|P-A|S|Aqidah Akhlak|Status",
                      String.Join("|", Sel(ws, "A19"), Sel(ws, "B19"), Sel(ws, "C19"), Sel(ws, "D18"), Sel(ws, "D19"), Sel(ws, "E19"), Sel(ws, "I19"), Sel(ws, "J18"), Sel(ws, "DS18")))
         Assert.Equal("1|50", Sel(ws, "A20") & "|" & Sel(ws, "A69"))
+        ' In the odd semester the Status column (DS) is black on the fifty student rows, not on its heading.
+        Dim hitam = Function(r As Integer) ws.GetRow(r - 1).GetCell(122).CellStyle.FillForegroundColor = 8S ' Excel black (ColorIndex 1)
+        Assert.Equal({False, True, True}, {hitam(19), hitam(20), hitam(69)})
         Assert.Contains(Pesan, Function(p) p.Contains("TMP-Kelas10A"))
         Assert.DoesNotContain(Pesan, Function(p) p.Contains("Kesalahan"))
         f.Dispose()

@@ -4,6 +4,9 @@ Partial Public Class FrmSetting
     Inherits System.Windows.Forms.Form
 
     Sub CreateGuruMapel()
+        Dim xlsBook As Excel.Application = Nothing
+        Dim wb As Excel.Workbook = Nothing
+        Dim ws As Excel.Worksheet = Nothing
         Try
             Dim XlsKd As String = ""
             Dim XlsDesc As String = ""
@@ -20,9 +23,9 @@ Partial Public Class FrmSetting
             ' the same description targets the same file.
             Dim DestFile As String = System.Windows.Forms.Application.StartupPath + "\template\" & "TMP-" & txtTempDesc.Text & "-" & myID & "-" & Now.ToString("ddMMyyyy") & "-GURU.xls"
 
-            Dim xlsBook As Excel.Application = New Excel.ApplicationClass()
-            Dim wb As Excel.Workbook = xlsBook.Workbooks.Add(optionalValue)
-            Dim ws As Excel.Worksheet = CType(wb.Sheets("Sheet1"), Excel.Worksheet)
+            xlsBook = New Excel.ApplicationClass()
+            wb = xlsBook.Workbooks.Add(optionalValue)
+            ws = CType(wb.Sheets("Sheet1"), Excel.Worksheet)
 
             ' The column header sits at row 2 + ir, which is row 19; the subject rows follow it
             ' from row 20.
@@ -210,6 +213,7 @@ Partial Public Class FrmSetting
             releaseObject(xlsBook)
             releaseObject(wb)
             releaseObject(ws)
+            xlsBook = Nothing
             MessageBox.Show("Data disimpan di " & DestFile, "Informasi hasil validasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' This opens the template folder, not the saved file.
             Process.Start("explorer.exe", (Application.StartupPath & "\template\"))
@@ -217,7 +221,16 @@ Partial Public Class FrmSetting
         Catch ex As Exception
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan dalam membuat file excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-
+            If xlsBook IsNot Nothing Then
+                Try
+                    If wb IsNot Nothing Then wb.Close(False)
+                Catch
+                End Try
+                xlsBook.Quit()
+                releaseObject(xlsBook)
+                If wb IsNot Nothing Then releaseObject(wb)
+                If ws IsNot Nothing Then releaseObject(ws)
+            End If
         End Try
     End Sub
 

@@ -6,10 +6,10 @@ Partial Public Class frmUSUAM
     Private ds As DataSet
 
     Public Sub CreateTemplate(ByVal Kurikulum As String, ByVal Rombel As String)
+        Dim xlApp As Excel.Application = Nothing
+        Dim xlWorkBook As Excel.Workbook = Nothing
+        Dim xlWorkSheet As Excel.Worksheet = Nothing
         Try
-            Dim xlApp As Excel.Application
-            Dim xlWorkBook As Excel.Workbook
-            Dim xlWorkSheet As Excel.Worksheet
             Dim filename, f_kecamatan, f_kabupaten, f_madrasah, f_propinsi As String
             filename = ""
             f_kecamatan = ""
@@ -32,7 +32,7 @@ Partial Public Class frmUSUAM
             xlWorkSheet.Cells(1, 1).value = "'" & "EDUCATION MANAGEMENT INFORMATION SYSTEM (EMIS)"
             xlWorkSheet.Cells(2, 1).value = "'" & "NILAI UN & UAM  SISWA "
             With xlWorkSheet.Range("A1:B2")
-                .Font.FontStyle = "Tahoma"
+                .Font.Name = "Tahoma"
                 .Font.Size = 16
                 .Font.Bold = True
             End With
@@ -54,7 +54,7 @@ Partial Public Class frmUSUAM
             End With
             xlWorkSheet.Cells(4, 3).value = "' : " & myID
             xlWorkSheet.Cells(5, 3).value = "' : " & "Nama Madrasah "
-            xlWorkSheet.Cells(6, 3).value = "' : " & f_madrasah
+            xlWorkSheet.Cells(6, 3).value = "' : " & Kurikulum
             xlWorkSheet.Cells(7, 3).value = "' : " & "--"
             xlWorkSheet.Cells(13, 1).value = "'" & "- Dilarang merubah, dan mengganti/mengedit kolom dan format data."
             xlWorkSheet.Cells(14, 1).value = "'" & "- Nilai dimasukkan dalam rentang 11-100."
@@ -116,14 +116,30 @@ Partial Public Class frmUSUAM
             xlWorkSheet.SaveAs(filename)
             xlWorkBook.Close()
             xlApp.Quit()
-            ' The COM objects are released only after Quit, and only on the success path.
+            ' The COM objects are released after Quit.
             releaseObject(xlApp)
             releaseObject(xlWorkBook)
             releaseObject(xlWorkSheet)
+            xlApp = Nothing
+            xlWorkBook = Nothing
+            xlWorkSheet = Nothing
 
             MessageBox.Show("Data yang tidak lulus validasi disimpan di " & filename, "Informasi hasil validasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Diagnostics.Process.Start("explorer.exe", Application.StartupPath & "\template\")
         Catch ex As Exception
+            If xlApp IsNot Nothing Then
+                Try
+                    If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
+                Catch
+                End Try
+                Try
+                    xlApp.Quit()
+                Catch
+                End Try
+                releaseObject(xlApp)
+                If xlWorkBook IsNot Nothing Then releaseObject(xlWorkBook)
+                If xlWorkSheet IsNot Nothing Then releaseObject(xlWorkSheet)
+            End If
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan dalam membuat file excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
         End Try

@@ -60,11 +60,10 @@ Public Class MDIMain
     Private Sub MDIMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The status bar shows myID as the school's NSM, and shows it even when it is empty.
         ToolStripStatusLabel.Text = "Aplikasi Pendataan Raport Dengan NSM : " & myID
-        Dim myImage1 As String = "background-app.jpg"
+        Dim myImage1 As String = IO.Path.Combine(Application.StartupPath, "background-app.jpg")
         Dim newImage1 As Image
-        ' The path is relative, so the image is looked up in the current working directory.
-        ' Image.FromFile throws if the file is missing, and Load stops here before the title and
-        ' the button checks run.
+        ' The image is looked up beside the program. Image.FromFile throws if the file is missing,
+        ' and Load stops here before the title and the button checks run.
         newImage1 = Image.FromFile(myImage1)
         Me.BackgroundImageLayout = ImageLayout.Stretch
         Me.BackgroundImage = newImage1

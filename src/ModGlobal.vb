@@ -12,9 +12,9 @@ Module ModGlobal
     Public connStr As String = (AppConfigReader.strConnection.Replace("pathku", (Application.StartupPath & "\database")))
     Public MyconnStr As String = (connStr.Replace("mypass", "YOUR_DB_PASSWORD"))
     ''' <summary>
-    ''' The relative path resolves against the current directory, not StartupPath.
+    ''' The icon path resolves against StartupPath, not the current directory.
     ''' </summary>
-    Public Ico As New Icon("favicon.Ico")
+    Public Ico As New Icon(Application.StartupPath & "\favicon.Ico")
 
     Public myID As String = ""
     Public myPendataanTahun As String = ""
@@ -82,14 +82,17 @@ Module ModGlobal
     Public Function CariData(ByVal MySQL As String, ByVal Pield As String)
         Dim MyConnect As New OleDbConnection(MyconnStr)
         Cmd = New OleDbCommand(MySQL, MyConnect)
-        MyConnect.Open()
-        Dr = Cmd.ExecuteReader
         Dim Bacad As String = ""
-        ' Only the last row's value is kept. With no rows, the field name itself is returned.
-        While Dr.Read
-            Pield = Dr(Pield).ToString
-        End While
-        MyConnect.Close()
+        Try
+            MyConnect.Open()
+            Dr = Cmd.ExecuteReader
+            ' Only the last row's value is kept. With no rows, the field name itself is returned.
+            While Dr.Read
+                Pield = Dr(Pield).ToString
+            End While
+        Finally
+            MyConnect.Close()
+        End Try
         Return Pield
     End Function
 
@@ -162,8 +165,8 @@ Module ModGlobal
         Dim sEncrypted As Byte() = System.Convert.FromBase64String(sEncryptedString)
 
         ' VB array bounds are upper indexes, so this buffer is one byte longer than the
-        ' ciphertext. Bytes that are not filled stay zero, and the returned string keeps them as
-        ' trailing zero characters.
+        ' ciphertext. Bytes that are not filled stay zero, and trailing zero characters are
+        ' trimmed from the returned string.
         Dim fromEncrypt() As Byte = New Byte(sEncrypted.Length) {}
 
 
@@ -175,7 +178,7 @@ Module ModGlobal
         csDecrypt.Read(fromEncrypt, 0, fromEncrypt.Length)
 
 
-        Return (System.Text.Encoding.ASCII.GetString(fromEncrypt))
+        Return (System.Text.Encoding.ASCII.GetString(fromEncrypt).TrimEnd(Chr(0)))
 
     End Function
 

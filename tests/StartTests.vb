@@ -26,6 +26,19 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub DimulaiDariFolderLainMasihBerjalan()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "raport-cwd-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Dim info As New ProcessStartInfo("mono", """" & IO.Path.Combine(Application.StartupPath, "Raport.exe") & """") With {.WorkingDirectory = folder, .UseShellExecute = False}
+        Using p As Diagnostics.Process = Diagnostics.Process.Start(info)
+            Dim berhenti As Boolean = p.WaitForExit(8000)
+            If Not berhenti Then p.Kill()
+            Assert.False(berhenti)
+        End Using
+        IO.Directory.Delete(folder)
+    End Sub
+
+    <Fact>
     Public Sub PasswordSalahDitolak()
         Dim f As FrmLogin = SekolahTerdaftar()
         f.txtPassword.Text = "salah"

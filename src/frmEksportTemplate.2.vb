@@ -93,12 +93,15 @@ Partial Public Class frmEksportTemplate
                 ConX = New OleDbConnection(myconnStr)
                 ConX.Open()
                 Cmd = New OleDbCommand(Sqlx, ConX)
-                For Each paramValue As String In rowValues
-                    Cmd.Parameters.AddWithValue("?", paramValue)
-                Next
-                Cmd.ExecuteNonQuery()
-
-                ConX.Close()
+                Try
+                    For Each paramValue As String In rowValues
+                        Cmd.Parameters.AddWithValue("?", paramValue)
+                    Next
+                    Cmd.ExecuteNonQuery()
+                Finally
+                    Cmd.Dispose()
+                    ConX.Close()
+                End Try
             Next
 
             ' The save button stays enabled only when the first grid has rows and the second grid

@@ -22,10 +22,10 @@ Partial Public Class frmEksportTemplate
     ''' strWhere. Errors are shown in a message box instead of being raised to the caller.
     ''' </summary>
     Public Sub TemplateLoad(ByVal strWhere As String)
+        Dim MyDataReader As OleDbDataReader = Nothing
+        Dim MyConnection As OleDbConnection = Nothing
 
         Try
-            Dim MyDataReader As OleDbDataReader
-            Dim MyConnection As OleDbConnection
             Dim normal As String = "0"
             Dim dtrow As String()
 
@@ -104,6 +104,8 @@ Partial Public Class frmEksportTemplate
              "Kesalahan dalam menampilkan data template", _
              MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If MyDataReader IsNot Nothing Then MyDataReader.Close()
+            If MyConnection IsNot Nothing Then MyConnection.Close()
 
         End Try
 
@@ -132,6 +134,7 @@ Partial Public Class frmEksportTemplate
     ''' </summary>
     Public Sub SiswaData(ByVal strWhere As String)
         Dim result As DialogResult
+        Dim MyConnection As OleDbConnection = Nothing
         Try
             result = MsgBox("Anda yakin akan hapus isi data template " + cboTemplate.Text + " ?  ", _
              MsgBoxStyle.OkCancel _
@@ -141,7 +144,6 @@ Partial Public Class frmEksportTemplate
             ' for OK and 2 for Cancel, so CInt gives the same numbers that vbOK and vbCancel hold.
             Select Case CInt(result)
                 Case vbOK
-                    Dim MyConnection As New OleDbConnection(MyconnStr)
                     MySQL = "delete from raport" & _
                             " where nss=?  " _
                             & strWhere
@@ -156,7 +158,7 @@ Partial Public Class frmEksportTemplate
                     MyConnection.Close()
                     MessageBox.Show("Isitemplate " + cboTemplate.Text + "  telah dihapus.", _
                        "Informasi penghapusan data ", _
-                       MessageBoxButtons.OK, MessageBoxIcon.Error)
+                       MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ' The deleted rows are gone from the table, so both grids are cleared to
                     ' match.
                     DataGridView1.Rows.Clear()
@@ -171,6 +173,7 @@ Partial Public Class frmEksportTemplate
              "Kesalahan dalam menghapus data ", _
              MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If MyConnection IsNot Nothing Then MyConnection.Close()
 
         End Try
     End Sub

@@ -125,6 +125,7 @@ Public Class frmEksportTemplateGuru
             DataGridView2.Refresh()
 
             oXL = New Excel.Application
+            Try
             oWB = oXL.Workbooks.Open(txtFileSiswa.Text)
             check = False
             ' The sheet name is checked before Worksheets(ActSheet) is used, so a wrong file gets
@@ -150,9 +151,16 @@ Public Class frmEksportTemplateGuru
             iRow = oRng.Rows.Count 'total baris keseluruhan
             iRow0 = oRng.Rows.Count - 4  'total baris data yang boleh dibaca
             xx = 170
-            ' Resets the row buffers before the first data row. The header fields below are not
-            ' reset, so an empty header cell keeps the value from the previous read.
+            ' Resets the row buffers before the first data row, and the header fields below, so an
+            ' empty header cell does not keep the value from the previous read.
             KosongkanVariabel()
+            kurikulum = ""
+            tingkat = ""
+            jurusan = ""
+            rombel = ""
+            semester = ""
+            tahun = ""
+            temp_id = ""
 
             ' Header cells sit in column 3: row 6 kurikulum, 7 jurusan, 8 tingkat, 9 rombel, 10
             ' semester, 11 tahun, 12 temp_id.
@@ -227,8 +235,8 @@ Public Class frmEksportTemplateGuru
                     End If
                 Next
                 ' An unset string compares equal to "", so the first row with columns 2 to 5 all
-                ' empty ends the read. The save button and the count message are reached only
-                ' through this exit.
+                ' empty ends the read. The save button and the count message are also reached
+                ' after the last row has been read.
                 If Var2 = "" And Var3 = "" And Var4 = "" And Var5 = "" Then
                     oWB.Close()
                     oXL.Quit()
@@ -304,6 +312,22 @@ Public Class frmEksportTemplateGuru
             releaseObject(oXL)
             releaseObject(oWB)
             releaseObject(oSheet)
+            If Me.DataGridView2.RowCount > 0 Then
+                MessageBox.Show("Data belum valid, silakan perbaiki data yang diberu warna merah.", "Terjadi Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+            If DataGridView1.RowCount > 0 And DataGridView2.RowCount = 0 Then
+                btnSimpan.Enabled = True
+            End If
+            MessageBox.Show("Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount, "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Label1.Text = "Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount
+            DataGridView2.Rows.Add({"", ""})
+            Catch
+                If oWB IsNot Nothing Then oWB.Close(False)
+                oXL.Quit()
+                releaseObject(oXL)
+                releaseObject(oWB)
+                Throw
+            End Try
         End If
     End Sub
     Public Sub KosongkanVariabel()
@@ -357,6 +381,7 @@ Public Class frmEksportTemplateGuru
                 ' part-way leaves the rows already inserted in place.
                 MyConnection = New OleDbConnection(MyconnStr)
                 MyConnection.Open()
+                Try
                 Cmd = New OleDbCommand(strSQL, MyConnection)
                 ' Strips " : " from header text, so a cell reading " : X" is stored as "X".
                 Cmd.Parameters.AddWithValue("@temp_id", NilaiTeks(temp_id, "").Replace(" : ", ""))
@@ -383,7 +408,9 @@ Public Class frmEksportTemplateGuru
                 ' only their own rows.
                 Cmd.Parameters.AddWithValue("@nss", NilaiTeks(myID, ""))
                 Cmd.ExecuteNonQuery()
-                MyConnection.Close()
+                Finally
+                    MyConnection.Close()
+                End Try
 
             Next
             If DataGridView1.RowCount > 0 And DataGridView2.RowCount = 0 Then
@@ -440,6 +467,7 @@ Public Class frmEksportTemplateGuru
                     " from raport_guru  where   nss='" & Replace(myID, "'", "''") & "' " & strWhere
             Cmd = New OleDbCommand(MySQL, MyConnection)
             MyConnection.Open()
+            Try
             MyDataReader = Cmd.ExecuteReader
             Do While MyDataReader.Read
                 ' A null in any of these columns fails the conversion, and the catch stops loading
@@ -452,7 +480,10 @@ Public Class frmEksportTemplateGuru
 
                 DataGridView1.Rows.Add(MyItems)
             Loop
-            MyConnection.Close()
+            Finally
+                If MyDataReader IsNot Nothing Then MyDataReader.Close()
+                MyConnection.Close()
+            End Try
         Catch ex As Exception
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan dalam menampilkan data template", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -488,10 +519,13 @@ Public Class frmEksportTemplateGuru
                     MySQL = "delete from raport_guru where nss='" & Replace(myID, "'", "''") & "'  " & strWhere
                     MyConnection = New OleDbConnection(MyconnStr)
                     MyConnection.Open()
+                    Try
                     Cmd = New OleDbCommand(MySQL, MyConnection)
                     Cmd.ExecuteNonQuery()
-                    MyConnection.Close()
-                    MessageBox.Show("Isi Template " & cboTemplate.Text & "  telah dihapus.", "Informasi penghapusan data ", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Finally
+                        MyConnection.Close()
+                    End Try
+                    MessageBox.Show("Isi Template " & cboTemplate.Text & "  telah dihapus.", "Informasi penghapusan data ", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     DataGridView1.Rows.Clear()
                     DataGridView1.Refresh()
                     DataGridView2.Rows.Clear()

@@ -807,13 +807,14 @@ Partial Public Class frmEksportTemplateKTSP
                     End If
                     sIndG = 0
                     If colnO = 55 Then
+                        StatVar55 = 0
                         If Not IsDBNull(cell2.value) Then
                             Var55 = cell2.value
                             ' Extracurricular entries come in triples from column 55 to 63: a
                             ' code, a grade and free text. The code's flag is set from CekStatus
                             ' against mst_r_ekskul.ekskul_kode, and the query runs only when the
-                            ' code is numeric. A non-numeric code never queries, so the flag keeps
-                            ' the value it had before this column.
+                            ' code is numeric. A non-numeric code never queries, so the flag stays
+                            ' at 0 unless the all-empty rule below sets it.
                             If IsNumeric(Var55) Then StatVar55 = CekStatus("select ekskul_kode from mst_r_ekskul where ekskul_kode='" & Var55.Replace("'", "''") & "'", "ekskul_kode")
                         End If
                     End If
@@ -851,6 +852,7 @@ Partial Public Class frmEksportTemplateKTSP
                     End If
                     sIndG = 0
                     If colnO = 58 Then
+                        StatVar58 = 0
                         If Not IsDBNull(cell2.value) Then
                             Var58 = cell2.value
                             ' The second extracurricular triple (columns 58 to 60) follows the
@@ -887,6 +889,7 @@ Partial Public Class frmEksportTemplateKTSP
                     End If
                     sIndG = 0
                     If colnO = 61 Then
+                        StatVar61 = 0
                         If Not IsDBNull(cell2.value) Then
                             Var61 = cell2.value
                             ' The third extracurricular triple (columns 61 to 63) follows the same
@@ -1184,12 +1187,17 @@ Partial Public Class frmEksportTemplateKTSP
             Next
 
             ' This exit is reached when the data runs to the last used row without an all-empty
-            ' row. Excel is closed, but no count is shown and the save button is not enabled.
+            ' row. Excel is closed, then the count is shown and the save button enabled as above.
             workbookiDs.Close()
             exceliDs.Quit()
             releaseObject(exceliDs)
             releaseObject(workbookiDs)
             releaseObject(excelWorksheetiDs)
+
+            If DataGridView2.RowCount > 0 Then MessageBox.Show("Data belum valid, silakan perbaiki data yang diberu warna merah.", "Terjadi Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If DataGridView1.RowCount > 0 And DataGridView2.RowCount = 0 Then btnSimpan.Enabled = True
+            MessageBox.Show("Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount, "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Label1.Text = "Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount
         End If
     End Sub
 

@@ -50,7 +50,7 @@ Partial Public Class frmEksportTemplateKTSP
             ' These are the shared values for every row, matching the first nine insert columns
             ' (temp_id to tahun) in that order. Single quotes are doubled so names like O'Brien
             ' stay inside the literal.
-            ket = "'" & Replace(temp_id, "'", "''") & "', '" & Replace(npsn, "'", "''") & "', '" & Replace(nama_sekolah, "'", "''") & "', '" & Replace(kurikulum, "'", "''") & "', '" & Replace(tingkat, "'", "''") & "', '" & Replace(jurusan, "'", "''") & "', '" & Replace(rombel, "'", "''") & "', '" & Replace(semester, "'", "''") & "', '" & Replace(tahun, "'", "''") & "' "
+            ket = "'" & Replace(temp_id, "'", "''") & "', '" & Replace(npsn, "'", "''") & "', '" & Replace(nama_sekolah, "'", "''") & "', '" & Replace(kurikulum, "'", "''") & "', '" & Replace(tingkat, "'", "''") & "', '" & Replace(jurusan, "'", "''") & "', '" & Replace(rombel, "'", "''") & "', '" & Replace(semester, "'", "''") & "', '" & If(tahun = "", "0", Replace(tahun, "'", "''")) & "' "
             For Ide = 0 To DataGridView1.Rows.Count - 1
 
                 '' proses insert  data murid
@@ -78,6 +78,8 @@ Partial Public Class frmEksportTemplateKTSP
                         NmaFil = DataGridView1(zz, Ide).Value
                     End If
                     NmaFil = NmaFil.Replace("'", "''")
+                    ' A blank cell is stored as '0'. For example, an empty ab_s cell is stored as 0.
+                    If NmaFil = "" Then NmaFil = "0"
                     ListedNilai = ListedNilai & ", '" & NmaFil & "' "
                 Next
 
@@ -88,14 +90,14 @@ Partial Public Class frmEksportTemplateKTSP
                 ' Each row is inserted on its own connection. If a later row fails, the earlier
                 ' rows stay saved, the error box appears, and the success message is skipped.
                 Conn = New OleDbConnection(MyconnStr)
-                Conn.Open()
-                ListedNilai = ListedNilai.Replace("(,", "(")
-                ' A blank cell or blank header value becomes '' followed by a space, and this
-                ' turns it into '0'. For example, an empty ab_s cell is stored as 0.
-                ListedNilai = ListedNilai.Replace("'' ", "'0'  ")
-                Cmd = New OleDbCommand(ListedNilai, Conn)
-                Cmd.ExecuteNonQuery()
-                Conn.Close()
+                Try
+                    Conn.Open()
+                    ListedNilai = ListedNilai.Replace("(,", "(")
+                    Cmd = New OleDbCommand(ListedNilai, Conn)
+                    Cmd.ExecuteNonQuery()
+                Finally
+                    Conn.Close()
+                End Try
             Next
 
             ' The button is enabled only when the main grid has rows and DataGridView2 is empty.
@@ -154,6 +156,7 @@ Partial Public Class frmEksportTemplateKTSP
             Cmd = New OleDbCommand(MySQL, Konek)
             ' Create Data Reader
             Konek.Open()
+            Try
             ' Query Database
             read = Cmd.ExecuteReader
 
@@ -177,7 +180,10 @@ Partial Public Class frmEksportTemplateKTSP
                     .Rows.Add(Bariz)
                 End With
             End While
-            Konek.Close()
+            Finally
+                If read IsNot Nothing Then read.Close()
+                Konek.Close()
+            End Try
 
 
         Catch ex As Exception
@@ -226,7 +232,7 @@ Partial Public Class frmEksportTemplateKTSP
                     Cmd = New OleDbCommand(MySQL, Konek)
                     Cmd.ExecuteNonQuery()
                     Konek.Close()
-                    MessageBox.Show("Data Template telah dihapus.", "Informasi penghapusan Data Template", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Data Template telah dihapus.", "Informasi penghapusan Data Template", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Case Else
 
             End Select

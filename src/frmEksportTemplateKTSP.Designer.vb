@@ -795,7 +795,7 @@ Partial Class frmEksportTemplateKTSP
         '
         'Column7
         '
-        Me.Column7.HeaderText = "Peng II (N)"
+        Me.Column7.HeaderText = "Peng II (D)"
         Me.Column7.Name = "Column7"
         Me.Column7.ReadOnly = True
         '
@@ -813,7 +813,7 @@ Partial Class frmEksportTemplateKTSP
         '
         'Column8
         '
-        Me.Column8.HeaderText = "Peng III (N)"
+        Me.Column8.HeaderText = "Peng III (D)"
         Me.Column8.Name = "Column8"
         Me.Column8.ReadOnly = True
         '
@@ -1238,7 +1238,7 @@ Partial Class frmEksportTemplateKTSP
         '
         'DataGridViewTextBoxColumn91
         '
-        Me.DataGridViewTextBoxColumn91.HeaderText = "Peng II (N)"
+        Me.DataGridViewTextBoxColumn91.HeaderText = "Peng II (D)"
         Me.DataGridViewTextBoxColumn91.Name = "DataGridViewTextBoxColumn91"
         Me.DataGridViewTextBoxColumn91.ReadOnly = True
         '
@@ -1256,7 +1256,7 @@ Partial Class frmEksportTemplateKTSP
         '
         'DataGridViewTextBoxColumn94
         '
-        Me.DataGridViewTextBoxColumn94.HeaderText = "Peng III (N)"
+        Me.DataGridViewTextBoxColumn94.HeaderText = "Peng III (D)"
         Me.DataGridViewTextBoxColumn94.Name = "DataGridViewTextBoxColumn94"
         Me.DataGridViewTextBoxColumn94.ReadOnly = True
         '

@@ -4,17 +4,19 @@ Partial Public Class frmLulusanSiswa
     Inherits System.Windows.Forms.Form
 
     Public Sub CreatedExcelFailed()
+        Dim xlApp As Excel.Application = Nothing
+        Dim book As Excel.Workbook = Nothing
+        Dim workSheet As Excel.Worksheet = Nothing
         Try
 
             Dim misValue As Object = System.Reflection.Missing.Value
-            Dim workSheet As Excel.Worksheet
             Dim SaveFile As String
             ' The validasi-error folder is not created here; if it is missing, SaveAs fails and
             ' the Catch block shows the error. The date part is eight digits, day first, so a
             ' second export with the same ID on the same day targets the same file name.
             SaveFile = Application.StartupPath & "\validasi-error\" & "Validasi siswa (error) " & myID & " -- " & Now.ToString("ddMMyyyy") & ".xls"
-            Dim xlApp As Excel.Application = New Excel.ApplicationClass
-            Dim book As Excel.Workbook = xlApp.Workbooks.Add(misValue)
+            xlApp = New Excel.ApplicationClass
+            book = xlApp.Workbooks.Add(misValue)
             ' Assumes the new default workbook has a sheet named Sheet1.
             workSheet = CType(book.Sheets("Sheet1"), Excel.Worksheet)
 
@@ -208,7 +210,7 @@ Partial Public Class frmLulusanSiswa
             workSheet.Name = "Lulusan MA"
             ' The file is saved before the workbook is closed, so Close has no unsaved changes to
             ' ask about.
-            workSheet.SaveAs(SaveFile)
+            workSheet.SaveAs(SaveFile, Excel.XlFileFormat.xlExcel8)
             book.Close()
             xlApp.Quit()
             ' Releasing the COM references after Quit lets the Excel process exit instead of
@@ -223,6 +225,14 @@ Partial Public Class frmLulusanSiswa
         Catch ex As Exception
             ' Any failure in the block ends here, including Excel being unavailable and a failed
             ' save.
+            Try
+                If book IsNot Nothing Then book.Close(False)
+                If xlApp IsNot Nothing Then xlApp.Quit()
+            Catch
+            End Try
+            If xlApp IsNot Nothing Then releaseObject(xlApp)
+            If book IsNot Nothing Then releaseObject(book)
+            If workSheet IsNot Nothing Then releaseObject(workSheet)
             MessageBox.Show("Kesalahan : " & ex.Message, "Kesalahan dalam membuat file excel", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
         End Try

@@ -24,6 +24,9 @@ Namespace Microsoft.Office.Interop.Excel
     Public Enum XlLineStyle
         xlContinuous = 1
     End Enum
+    Public Enum XlFileFormat
+        xlExcel8 = 56
+    End Enum
 
     Public Class Application
         Friend Active As Workbook

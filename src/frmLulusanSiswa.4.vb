@@ -67,8 +67,8 @@ Partial Public Class frmLulusanSiswa
     End Sub
 
     Public Sub InsertDetail()
+        Dim dbConn As OleDbConnection = Nothing
         Try
-            Dim dbConn As OleDbConnection
             dbConn = New OleDbConnection(MyconnStr)
             Dim insertSql As String = ""
             Dim Value As String = ""
@@ -136,6 +136,7 @@ Partial Public Class frmLulusanSiswa
         Catch ex As Exception
             MessageBox.Show("Kesalahan : " + ex.Message, "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If dbConn IsNot Nothing Then dbConn.Close()
         End Try
     End Sub
     ''' <summary>

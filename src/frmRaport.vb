@@ -27,6 +27,7 @@ Public Class frmRaport
     Public triSiswa$
     Public trikelas$
     Dim MapelSemester$ = ""
+    Dim triNamaSiswa$ = ""
     Private Sub frmRaport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Classes and their students are loaded before the curriculum choice is applied and the
         ' template list is filled.
@@ -120,7 +121,7 @@ Public Class frmRaport
 
         If triSiswa <> "" Then
 
-            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triSiswa.Replace("'", "''") & "' and nss='" & myID & "' "
+            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triNamaSiswa.Replace("'", "''") & "' and nss='" & myID & "' "
             ' From here on triSiswa holds the nis_lokal found for the name. LoadMapel and
             ' InsertMapelNilai use it as siswa_guid.
             triSiswa = CariData(strSQL, "nis_lokal")
@@ -273,6 +274,10 @@ Public Class frmRaport
 
         If TriPath.Length = 2 Then
             triSiswa = TriPath(1).ToString
+            triNamaSiswa = triSiswa
+        Else
+            triSiswa = ""
+            triNamaSiswa = ""
         End If
 
     End Sub
@@ -290,7 +295,7 @@ Public Class frmRaport
 
         If triSiswa <> "" Then
 
-            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triSiswa.Replace("'", "''") & "' and nss='" & myID & "'  "
+            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triNamaSiswa.Replace("'", "''") & "' and nss='" & myID & "'  "
             triSiswa = CariData(strSQL, "nis_lokal")
 
             LoadMapel(MapelSemester, triSiswa, "A")
@@ -319,7 +324,7 @@ Public Class frmRaport
 
         If triSiswa <> "" Then
 
-            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triSiswa.Replace("'", "''") & "' and nss='" & myID & "'  "
+            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triNamaSiswa.Replace("'", "''") & "' and nss='" & myID & "'  "
             triSiswa = CariData(strSQL, "nis_lokal")
 
             LoadMapel(MapelSemester, triSiswa, "A")
@@ -348,7 +353,7 @@ Public Class frmRaport
 
         If triSiswa <> "" Then
 
-            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triSiswa.Replace("'", "''") & "' and nss='" & myID & "'  "
+            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triNamaSiswa.Replace("'", "''") & "' and nss='" & myID & "'  "
             triSiswa = CariData(strSQL, "nis_lokal")
 
             LoadMapel(MapelSemester, triSiswa, "A")
@@ -377,7 +382,7 @@ Public Class frmRaport
 
 
         If triSiswa <> "" Then
-            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triSiswa.Replace("'", "''") & "' and nss='" & myID & "' "
+            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triNamaSiswa.Replace("'", "''") & "' and nss='" & myID & "' "
             triSiswa = CariData(strSQL, "nis_lokal")
 
             LoadMapel(MapelSemester, triSiswa, "A")
@@ -424,6 +429,7 @@ Public Class frmRaport
         cmdIns.Parameters.AddWithValue("@recid", If(getRowid, ""))
 
         cmdIns.ExecuteNonQuery()
+        MyConnIns.Close()
     End Sub
     Private Sub btnSmtr2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSmtr2.Click
         MapelSemester = "2"
@@ -432,7 +438,7 @@ Public Class frmRaport
 
         If triSiswa <> "" Then
 
-            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triSiswa.Replace("'", "''") & "'and nss='" & myID & "'  "
+            strSQL = "select top 1 nis_lokal from rekap_siswa_ma where nama_lengkap='" & triNamaSiswa.Replace("'", "''") & "'and nss='" & myID & "'  "
             triSiswa = CariData(strSQL, "nis_lokal")
 
             LoadMapel(MapelSemester, triSiswa, "A")
@@ -520,7 +526,7 @@ Public Class frmRaport
 
     End Function
     ''' <summary>
-    ''' Inserts one r_tr_template row per grid row, each on its own connection.
+    ''' Inserts one r_tr_template row per unsaved grid row (empty recid), each on its own connection.
     ''' </summary>
     Sub InsertMapelNilai()
         Dim MyConnIns As New OleDb.OleDbConnection(MyconnStr)
@@ -528,6 +534,7 @@ Public Class frmRaport
         Dim rnd As New Random
 
         For x As Integer = 0 To DataGridView1.Rows.Count - 1
+            If Convert.ToString(DataGridView1(0, x).Value) <> "" Then Continue For
             Dim TriRndId As String
 
             ' The upper bound of Next is exclusive, so the suffix is always six digits from 100000
@@ -573,7 +580,7 @@ Public Class frmRaport
             Cmd = New OleDb.OleDbCommand(sSql, MyConnIns)
             ' OleDb binds ? markers by position, not by name. These Add calls must follow the
             ' column order of the insert list exactly, with the grade values added last.
-            Cmd.Parameters.AddWithValue("@recid", serialno & Date.Today.ToString("yyyyMMddHHmmss") & TriRndId)
+            Cmd.Parameters.AddWithValue("@recid", serialno & Date.Now.ToString("yyyyMMddHHmmss") & TriRndId)
             Cmd.Parameters.AddWithValue("@nsm", If(myID, ""))
             Cmd.Parameters.AddWithValue("@siswa_guid", If(triSiswa, ""))
             Cmd.Parameters.AddWithValue("@mapel_id", If(pr1, ""))

@@ -220,6 +220,12 @@ Partial Public Class frmSettingKTSP
             End If
             sExtra1 = ""
         Loop
+        If Mapel = "A" Then CheckListA.EndUpdate()
+        If Mapel = "B" Then
+            CheckListB.EndUpdate()
+            CheckListMulok.EndUpdate()
+        End If
+        If Mapel = "C" Then CheckListC.EndUpdate()
         Kon.Close()
         ' Group A is shown checked and then locked, so it cannot be changed here.
         If Mapel = "A" Then CheckListA.Enabled = False
@@ -347,6 +353,7 @@ Partial Public Class frmSettingKTSP
         cmd.Parameters.AddWithValue("?", If(Nilai1, ""))
         cmd.Parameters.AddWithValue("?", If(myID, ""))
         cmd.ExecuteNonQuery()
+        Kon.Close()
 
     End Sub
     Sub UpdateNilai(ByVal getRowid As String, ByVal Nilai1 As String)
@@ -368,6 +375,7 @@ Partial Public Class frmSettingKTSP
         cmd.Parameters.AddWithValue("?", If(getRowid, ""))
         cmd.Parameters.AddWithValue("?", If(myID, ""))
         cmd.ExecuteNonQuery()
+        Kon.Close()
 
     End Sub
 
@@ -388,8 +396,9 @@ Partial Public Class frmSettingKTSP
     End Sub
     Sub DeleteRowTemplateEkskul(ByVal strROwID As String)
 
+        Dim Kon As OleDbConnection = Nothing
         Try
-            Dim Kon As New OleDbConnection(MyconnStr)
+            Kon = New OleDbConnection(MyconnStr)
             Dim Cmd As New OleDbCommand
 
             If Kon.State <> ConnectionState.Open Then Kon.Open()
@@ -406,6 +415,7 @@ Partial Public Class frmSettingKTSP
             MessageBox.Show("Data tidak dapat dihapus.", "Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
+            If Kon IsNot Nothing Then Kon.Close()
         End Try
 
     End Sub

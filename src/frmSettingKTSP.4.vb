@@ -17,7 +17,7 @@ Partial Public Class frmSettingKTSP
             ' The delete therefore runs only when the code does not belong to a row with
             ' kelompok_level '1'.
             If objResult = "matapelajaran_kd" Or objResult = Nothing Then
-                Dim MyConn As New OleDbConnection(MyconnStr)
+                Using MyConn As New OleDbConnection(MyconnStr)
                 Dim MyCmd As New OleDbCommand
                 If MyConn.State <> ConnectionState.Open Then MyConn.Open()
                 MyCmd.Connection = MyConn
@@ -27,6 +27,7 @@ Partial Public Class frmSettingKTSP
                 MyCmd.Parameters.AddWithValue("?", If(strROwID, ""))
                 MyCmd.ExecuteNonQuery()
                 MyConn.Close()
+                End Using
                 MessageBox.Show("Data berhasil dihapus.", "Hapus Data", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             ' A code that matches a kelompok_level '1' row is protected. Only the message is shown
@@ -108,7 +109,7 @@ Partial Public Class frmSettingKTSP
         End If
     End Sub
     Sub MapelUpdate(ByVal getRowid As String, ByVal Nilai1 As String)
-        Dim MyConn As New OleDbConnection(MyconnStr)
+        Using MyConn As New OleDbConnection(MyconnStr)
         Dim MyCmd As New OleDbCommand
         If MyConn.State <> ConnectionState.Open Then MyConn.Open()
         MyCmd.Connection = MyConn
@@ -119,10 +120,11 @@ Partial Public Class frmSettingKTSP
         MyCmd.Parameters.AddWithValue("?", If(Nilai1, ""))
         MyCmd.Parameters.AddWithValue("?", If(getRowid, ""))
         MyCmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     Sub MapelInsert(ByVal getRowid As String, ByVal Nilai1 As String, ByVal KodeMapel As String)
-        Dim MyConn As New OleDbConnection(MyconnStr)
+        Using MyConn As New OleDbConnection(MyconnStr)
         Dim MyCmd As New OleDbCommand
         If MyConn.State <> ConnectionState.Open Then MyConn.Open()
         MyCmd.Connection = MyConn
@@ -136,6 +138,7 @@ Partial Public Class frmSettingKTSP
         MyCmd.Parameters.AddWithValue("?", If(KodeMapel, ""))
         MyCmd.Parameters.AddWithValue("?", If(myID, ""))
         MyCmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     ''' <summary>
@@ -203,6 +206,7 @@ Partial Public Class frmSettingKTSP
                 randomid = rndNum
                 randomid = abc & dTime.Today.ToString("yyyyMMddHmi") & randomid
                 MapelInsert(randomid, getNilai1, "C")
+                GridViewMapelC.Rows(e.RowIndex).Cells(0).Value = randomid
             End If
         End If
     End Sub
@@ -265,11 +269,11 @@ Partial Public Class frmSettingKTSP
                     RadioKurtilas.Checked = False
                 End If
 
-                ' mapel_thn is expected as "yyyy-yyyy", as written by the save. Characters 0-3
-                ' give the first year and 5-8 the second. A value shorter than 9 characters throws
-                ' here.
-                txtTempThn1.Text = DrOleS.Item("mapel_thn").ToString.Substring(0, 4)
-                txtTempThn2.Text = DrOleS.Item("mapel_thn").ToString.Substring(5, 4)
+                ' mapel_thn is expected as "first-second", as written by the save. The part before
+                ' the first dash gives the first year and the rest the second.
+                Dim thnParts As String() = DrOleS.Item("mapel_thn").ToString.Split(New Char() {"-"c}, 2)
+                txtTempThn1.Text = thnParts(0)
+                txtTempThn2.Text = If(thnParts.Length > 1, thnParts(1), "")
                 cboSemester.Text = DrOleS.Item("mapel_semester").ToString
                 cboKelas.Text = DrOleS.Item("mapel_kelas").ToString
                 cboRombel.Text = DrOleS.Item("mapel_rombel").ToString
@@ -318,6 +322,8 @@ Partial Public Class frmSettingKTSP
                 End If
 
             End While
+            DrOleS.Close()
+            MyConn.Close()
 
             If cekIndex = "1" Then
                 btnTempKondisi(True, True, False, True, True, True, False, True)
@@ -431,7 +437,7 @@ Partial Public Class frmSettingKTSP
         txtTempKondisi(False, False, False, False, False, False, False, False)
         btnTempKondisi(True, True, False, True, True, True, False, True)
         CheckListKondisi(False, False, False, False, False)
-        Dim MyConn As New OleDbConnection(MyconnStr)
+        Using MyConn As New OleDbConnection(MyconnStr)
         Dim MyCmd As New OleDbCommand
         If MyConn.State <> ConnectionState.Open Then MyConn.Open()
         Dim kelompokK As String = ""
@@ -474,6 +480,7 @@ Partial Public Class frmSettingKTSP
         MyCmd.Parameters.Clear()
         MyCmd.Parameters.AddWithValue("?", txtTempKode.Text)
         MyCmd.ExecuteNonQuery()
+        End Using
         CariDalamCheckListChecked()
         LoadDataTemplate()
     End Sub

@@ -169,6 +169,15 @@ Public Class FrmSettingKTSPTests
         f.btnTempH.PerformClick()
         Assert.Equal(0, Baris("SELECT * FROM mst_r_template WHERE kelompok_kode=?", kode).Rows.Count)
         Assert.Equal(1, f.lvTemplate.Items.Count)
+
+        ' A second year typed with two digits is stored and shown again as typed.
+        f.lvTemplate.Items(0).Selected = True
+        f.btnTempE.PerformClick()
+        f.txtTempThn2.Text = "28"
+        f.btnTempS.PerformClick()
+        f.lvTemplate.Items(0).Selected = True
+        Assert.Equal("2026", f.txtTempThn1.Text)
+        Assert.Equal("28", f.txtTempThn2.Text)
         f.Dispose()
     End Sub
 

@@ -558,7 +558,7 @@ Partial Public Class FrmDataPTK
             ' default name.
             oSheet.Name = "Personal MA"
             ' Saving through the worksheet saves the whole workbook to fileNA.
-            oSheet.SaveAs(fileNA)
+            oSheet.SaveAs(fileNA, Excel.XlFileFormat.xlExcel8)
             ' The workbook is closed before Excel quits, and only then are the COM references
             ' handed to releaseObject.
             oWb.Close()

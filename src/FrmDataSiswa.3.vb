@@ -432,7 +432,7 @@ Partial Public Class FrmDataSiswa
             xlWorkSheet.Name = "Siswa MA"
             ' The sheet is renamed before saving, so the saved file shows "Siswa MA" as its tab
             ' name.
-            xlWorkSheet.SaveAs(nama_file)
+            xlWorkSheet.SaveAs(nama_file, Excel.XlFileFormat.xlExcel8)
             ' The workbook is closed and Excel is told to quit before the references are handed to
             ' releaseObject, because these calls still need the live objects.
             xlWorkBook.Close()

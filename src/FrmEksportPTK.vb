@@ -556,7 +556,7 @@ Public Class FrmEksportPTK
             End With
 
             exSheet.Name = ("DAFTAR-GURU")
-            exSheet.SaveAs(Namafile)
+            exSheet.SaveAs(Namafile, Excel.XlFileFormat.xlExcel8)
             exBook.Close()
             exApp1.Quit()
 

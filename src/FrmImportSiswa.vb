@@ -475,7 +475,7 @@ Public Class FrmImportSiswa
         End With
 
         xlSheet.Name = "DAFTAR-SISWA"
-        xlSheet.SaveAs(strPath, misval, misval, misval, misval, misval, misval, _
+        xlSheet.SaveAs(strPath, Excel.XlFileFormat.xlExcel8, misval, misval, misval, misval, misval, _
             misval, misval, misval)
         ' The workbook is closed and Excel quit before the COM objects are released.
         xlBook.Close(misval, misval, misval)

@@ -444,7 +444,7 @@ Partial Public Class FrmSetting
             ' throw, and the catch block handles it.
             sheets.Name = "TEMPLATE-" & txtTempDesc.Text
 
-            sheets.SaveAs(fname)
+            sheets.SaveAs(fname, Excel.XlFileFormat.xlExcel8)
 
             MessageBox.Show("Data yang tidak lulus validasi disimpan di " & fname, "Informasi hasil validasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' This opens the template folder in Explorer so the saved file can be found.

@@ -206,7 +206,7 @@ Partial Public Class FrmSetting
             ' Excel sheet names are limited to 31 characters and some characters are not allowed.
             ' A long or unusual description makes this line throw, and the catch below reports it.
             ws.Name = "TEMP-" + txtTempDesc.Text + "-G"
-            ws.SaveAs(DestFile)
+            ws.SaveAs(DestFile, Excel.XlFileFormat.xlExcel8)
 
             wb.Close()
             xlsBook.Quit()

@@ -119,7 +119,7 @@ Partial Public Class FrmSetting
 
             ' The workbook is closed and Excel quit only after the save succeeds; any failure
             ' earlier jumps to the error message.
-            xlWorkSheet.SaveAs(oStr, misValue, misValue, misValue, misValue, misValue, _
+            xlWorkSheet.SaveAs(oStr, Excel.XlFileFormat.xlExcel8, misValue, misValue, misValue, misValue, _
                             misValue, misValue, misValue, misValue)
             xlWorkBook.Close(misValue, misValue, misValue)
             xlApp.Quit()

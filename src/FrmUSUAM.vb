@@ -113,7 +113,7 @@ Partial Public Class frmUSUAM
             ' error is raised before SaveAs, so no file is written.
             xlWorkSheet.Name = "NILAI-" & Kurikulum & "-" & Rombel
 
-            xlWorkSheet.SaveAs(filename)
+            xlWorkSheet.SaveAs(filename, Excel.XlFileFormat.xlExcel8)
             xlWorkBook.Close()
             xlApp.Quit()
             ' The COM objects are released after Quit.

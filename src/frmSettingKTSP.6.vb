@@ -349,7 +349,7 @@ Partial Public Class frmSettingKTSP
             ' Excel limits sheet names to 31 characters and rejects some characters. A long or
             ' invalid description therefore throws here and is reported by the Catch block.
             ExcelWs.Name = "TEMPLATE-" & txtTempDesc.Text
-            ExcelWs.SaveAs(FILE_NAME, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing)
+            ExcelWs.SaveAs(FILE_NAME, Excel.XlFileFormat.xlExcel8, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing, MyMissing)
             ExcelWb.Close(MyMissing, MyMissing, MyMissing)
             ' Quitting closes the Excel instance started at the top of this method. Without it, an
             ' Excel process stays running after the file is saved.

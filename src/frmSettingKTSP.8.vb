@@ -168,7 +168,7 @@ Partial Public Class frmSettingKTSP
         ' "TEMP-" and "-G" use 7 of Excel's 31-character limit for sheet names. That leaves 24 for
         ' the description.
         xlWorkSheet.Name = "TEMP-" & txtTempDesc.Text & "-G"
-        xlWorkSheet.SaveAs(sNameTemp)
+        xlWorkSheet.SaveAs(sNameTemp, Excel.XlFileFormat.xlExcel8)
         ' The workbook is closed and Excel quit before the COM references are released.
         xlWorkBook.Close()
         xlApp.Quit()

@@ -120,7 +120,7 @@ Partial Public Class frmSettingKTSP
             End With
 
             Ws.Name = "KET-PENGEMBANGAN"
-            Ws.SaveAs(ExcelFileName)
+            Ws.SaveAs(ExcelFileName, Excel.XlFileFormat.xlExcel8)
             ExcelBook.Close()
             ExcelX.Quit()
             releaseObject(ExcelX)

@@ -441,7 +441,7 @@ Public Class FrmEksportPTK
             exSheet.Cells(1, 1).value = ("'EDUCATION MANAGEMENT INFORMATION SYSTEM (EMIS)")
             exSheet.Cells(2, 1).value = ("'DAFTAR GURU MATA PELAJARAN ")
             With exSheet.Range("A1:B2")
-                .Font.FontStyle = "Tahoma"
+                .Font.Name = "Tahoma"
                 .Font.Size = 16
                 .Font.Bold = True
             End With
@@ -450,7 +450,7 @@ Public Class FrmEksportPTK
             exSheet.Cells(5, 1).value = ("'Nama Madrasah ")
 
             With exSheet.Range("A4:D12")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = True
             End With
             exSheet.Cells(4, 3).value = ("' : " & myID)
@@ -460,7 +460,7 @@ Public Class FrmEksportPTK
             exSheet.Cells(14, 1).value = ("'- Dilarang merubah, dan mengganti/mengedit kolom dan format data kode dan Nama Mapel.")
             exSheet.Cells(15, 1).value = ("'- Data NIP/NOPEG dan Nama Guru harus sama dengan data yang di Download dari VervalUN ")
             With exSheet.Range("A13:D15")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = False
                 .Font.Italic = True
             End With
@@ -515,7 +515,7 @@ Public Class FrmEksportPTK
             ' Borders cover rows 19 to 219, room for 200 records. Records past that are written
             ' without borders or numbers.
             With exSheet.Range("A" & 2 + i & ":C" & 2 + i + 200)
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 ' -4108 and -4131 are Excel's xlCenter and xlLeft alignment constants. LineStyle 1
                 ' is xlContinuous.
                 .VerticalAlignment = -4108
@@ -527,7 +527,7 @@ Public Class FrmEksportPTK
             i = 17
 
             With exSheet.Range("A" & 2 + i & ":A" & 2 + i + 200)
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .VerticalAlignment = -4108
                 .HorizontalAlignment = -4108
                 .Borders.LineStyle = 1
@@ -537,7 +537,7 @@ Public Class FrmEksportPTK
             i = 17
 
             With exSheet.Range("A" & 2 + i & ":C" & 2 + i)
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .VerticalAlignment = -4108
                 .HorizontalAlignment = -4108
                 .Borders.LineStyle = 1
@@ -549,7 +549,7 @@ Public Class FrmEksportPTK
                 exSheet.Cells(2 + i + j, "A").value = j
             Next
             With exSheet.Range("A19:C19")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = True
                 .Interior.ColorIndex = 35
                 .RowHeight = 30

@@ -349,7 +349,7 @@ Public Class FrmImportSiswa
         xlSheet.Cells(2, 1).value = "'DAFTAR SISWA "
 
         With xlSheet.get_Range("A1:B2")
-            .Font.FontStyle = "Tahoma"
+            .Font.Name = "Tahoma"
             .Font.Size = 16
             .Font.Bold = True
         End With
@@ -364,7 +364,7 @@ Public Class FrmImportSiswa
         Next rw
 
         With xlSheet.get_Range("A4:D12")
-            .Font.FontStyle = "Arial"
+            .Font.Name = "Arial"
             .Font.Bold = True
         End With
 
@@ -376,7 +376,7 @@ Public Class FrmImportSiswa
         xlSheet.Cells(14, 1).value = "'- Dilarang merubah, dan mengganti/mengedit kolom dan format data ID SISWA dan Nama SISWA."
         xlSheet.Cells(15, 1).value = "'- Data ID SISWA dan Nama SISWA harus sama dengan data yang di Download dari VervalUN "
         With xlSheet.get_Range("A13:D15")
-            .Font.FontStyle = "Arial"
+            .Font.Name = "Arial"
             .Font.Bold = False
             .Font.Italic = True
         End With
@@ -430,7 +430,7 @@ Public Class FrmImportSiswa
         ' Borders and left alignment cover A19:D2019 whatever the number of students, so empty
         ' bordered rows follow the data.
         With xlSheet.get_Range("A" & CInt(2 + StartRow) & ":D" & CInt(2 + StartRow + 2000))
-            .Font.FontStyle = "Arial"
+            .Font.Name = "Arial"
             ' -4108 is Excel's centre alignment constant and -4131 is left.
             .VerticalAlignment = -4108
             .HorizontalAlignment = -4131 'xlLeft
@@ -438,7 +438,7 @@ Public Class FrmImportSiswa
         End With
         StartRow = 17
         With xlSheet.get_Range("A" & CInt(2 + StartRow) & ":A" & CInt(2 + StartRow + 2000))
-            .Font.FontStyle = "Arial"
+            .Font.Name = "Arial"
             .VerticalAlignment = -4108
             .HorizontalAlignment = -4108 'Centered
             .Borders.LineStyle = Microsoft.Office.Interop.Excel.XlLineStyle.xlContinuous
@@ -446,7 +446,7 @@ Public Class FrmImportSiswa
 
         StartRow = 17
         With xlSheet.get_Range("D" & CInt(2 + StartRow) & ":D" & CInt(2 + StartRow + 2000))
-            .Font.FontStyle = "Arial"
+            .Font.Name = "Arial"
             .VerticalAlignment = -4108
             .HorizontalAlignment = -4108 'Centered
             .Borders.LineStyle = Microsoft.Office.Interop.Excel.XlLineStyle.xlContinuous
@@ -454,7 +454,7 @@ Public Class FrmImportSiswa
 
         StartRow = 17
         With xlSheet.get_Range("A" & CInt(2 + StartRow) & ":D" & CInt(2 + StartRow))
-            .Font.FontStyle = "Arial"
+            .Font.Name = "Arial"
             .VerticalAlignment = -4108
             .HorizontalAlignment = -4108 'Centered
             .Borders.LineStyle = Microsoft.Office.Interop.Excel.XlLineStyle.xlContinuous
@@ -468,7 +468,7 @@ Public Class FrmImportSiswa
         ' range formatting above.
         With xlSheet.get_Range("A19:D19")
 
-            .Font.FontStyle = "Arial"
+            .Font.Name = "Arial"
             .Font.Bold = True
             .Interior.ColorIndex = 35
             .RowHeight = 30

@@ -60,7 +60,7 @@ Partial Public Class FrmSetting
             Next
 
             With sheets.Range("A4:D12")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = True
             End With
 
@@ -84,7 +84,7 @@ Partial Public Class FrmSetting
             ' This range includes row 12, so the Temp. ID row ends up italic and not bold. Running
             ' it after the A4:D12 block is what gives that result.
             With sheets.Range("A12:D15")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = False
                 .Font.Italic = True
             End With
@@ -427,7 +427,7 @@ Partial Public Class FrmSetting
             ' Formatting covers A18 to DS69, which is both header rows plus the 50 student rows. A
             ' change to the row count or the last column must be made here as well.
             With sheets.Range("A" & (1 + colAddInd) & ":ds" & (2 + colAddInd + 50))
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .VerticalAlignment = Excel.Constants.xlCenter
                 .HorizontalAlignment = Excel.Constants.xlCenter
 

@@ -35,7 +35,7 @@ Partial Public Class FrmSetting
             ws.Cells(1, 1).value = "'EDUCATION MANAGEMENT INFORMATION SYSTEM (EMIS)"
             ws.Cells(2, 1).value = "'GURU MATA PELAJARAN "
             With ws.Range("A1:B2")
-                .Font.FontStyle = "Tahoma"
+                .Font.Name = "Tahoma"
                 .Font.Size = 16
                 .Font.Bold = True
             End With
@@ -59,7 +59,7 @@ Partial Public Class FrmSetting
             Next
 
             With ws.Range("A4:D12")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = True
             End With
 
@@ -83,7 +83,7 @@ Partial Public Class FrmSetting
             ws.Cells(15, 1).value = "'- Data NIP/NOPEG dan Nama Guru harus sama dengan data yang di Download dari VervalUN "
 
             With ws.Range("A13:D15")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = False
                 .Font.Italic = True
             End With
@@ -165,7 +165,7 @@ Partial Public Class FrmSetting
             ' header plus 50 rows, however many subjects were written.
             ir = 17
             With ws.Range("A" & 2 + ir & ":E" & 2 + ir + 50)
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .VerticalAlignment = Excel.XlVAlign.xlVAlignCenter
                 .HorizontalAlignment = Excel.XlHAlign.xlHAlignLeft
                 .Borders.LineStyle = Excel.XlLineStyle.xlContinuous
@@ -174,7 +174,7 @@ Partial Public Class FrmSetting
             ' Column A is formatted after the whole body, so its centred alignment replaces the
             ' left alignment set just above.
             With ws.Range("A" & 2 + ir & ":A" & 2 + ir + 50)
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .VerticalAlignment = Excel.XlVAlign.xlVAlignCenter
                 .HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
                 .Borders.LineStyle = Excel.XlLineStyle.xlContinuous
@@ -183,7 +183,7 @@ Partial Public Class FrmSetting
             ' The header row is formatted last, so its centred alignment wins over the body
             ' formatting.
             With ws.Range("A" & 2 + ir & ":E" & 2 + ir)
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .VerticalAlignment = Excel.XlVAlign.xlVAlignCenter
                 .HorizontalAlignment = Excel.XlHAlign.xlHAlignCenter
                 .Borders.LineStyle = Excel.XlLineStyle.xlContinuous
@@ -196,7 +196,7 @@ Partial Public Class FrmSetting
                 ws.Cells(2 + ir + a, "A").value = a
             Next
             With ws.Range("A19:E19")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = True
                 .Interior.ColorIndex = 35
                 .RowHeight = 30

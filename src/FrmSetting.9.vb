@@ -45,7 +45,7 @@ Partial Public Class FrmSetting
             xlWorkSheet.Cells(1, 1).value = "'EDUCATION MANAGEMENT INFORMATION SYSTEM (EMIS)"
             xlWorkSheet.Cells(2, 1).value = "'KETERAMPILAN DAN PENGEMBANGAN DIRI SISWA"
             range = xlWorkSheet.Range("A1:B2")
-            range.Font.FontStyle = "Tahoma"
+            range.Font.Name = "Tahoma"
             range.Font.Size = 16
             range.Font.Bold = True
             range = Nothing
@@ -54,7 +54,7 @@ Partial Public Class FrmSetting
             xlWorkSheet.Cells(4, 1).value = "'NSM "
             xlWorkSheet.Cells(5, 1).value = "'Nama Lembaga"
             range = xlWorkSheet.Range("A4:D12")
-            range.Font.FontStyle = "Arial" : range.Font.Bold = True
+            range.Font.Name = "Arial" : range.Font.Bold = True
             range = Nothing
             xlWorkSheet.Cells(4, 3).value = "' : " & myID
             xlWorkSheet.Cells(5, 3).value = "' : " & myNama

@@ -49,7 +49,7 @@ Partial Public Class frmUSUAM
 
             Next
             With xlWorkSheet.Range("A4:D12")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = True
             End With
             xlWorkSheet.Cells(4, 3).value = "' : " & myID
@@ -60,7 +60,7 @@ Partial Public Class frmUSUAM
             xlWorkSheet.Cells(14, 1).value = "'" & "- Nilai dimasukkan dalam rentang 11-100."
             xlWorkSheet.Cells(15, 1).value = "'" & "- Maksimum 2 angka di belakang koma."
             With xlWorkSheet.Range("A12:D15")
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .Font.Bold = False
                 .Font.Italic = True
             End With
@@ -100,7 +100,7 @@ Partial Public Class frmUSUAM
             ' Covers A18 to DS69, the two title rows plus all 50 entry rows, so every entry cell
             ' gets borders and centring (-4108 is Excel's centre alignment).
             With xlWorkSheet.Range("A" & 1 + c & ":ds" & (2 + c + 50))
-                .Font.FontStyle = "Arial"
+                .Font.Name = "Arial"
                 .VerticalAlignment = -4108
                 .HorizontalAlignment = -4108
                 .Borders.LineStyle = 1

@@ -161,8 +161,6 @@ Namespace Microsoft.Office.Interop.Excel
                             Case "size" : f.FontHeightInPoints = v
                             Case "bold" : f.IsBold = v
                             Case "italic" : f.IsItalic = v
-                            Case "fontstyle" ' a style name such as "Bold Italic"; any other text is regular
-                                f.IsBold = LCase(v).Contains("bold") : f.IsItalic = LCase(v).Contains("italic")
                         End Select
                         st.SetFont(f)
                 End Select
@@ -349,11 +347,6 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Sub New(r As Range)
             rg = r
         End Sub
-        Public WriteOnly Property FontStyle As String
-            Set(v As String)
-                rg.Apply("fontstyle", v)
-            End Set
-        End Property
         Public WriteOnly Property Name As String
             Set(v As String)
                 rg.Apply("fontname", v)

@@ -26,9 +26,9 @@ Public Class FrmRekapPTK
             ClearText()
             Adapt = New OleDbDataAdapter
             Table = New DataTable
-            ' The command is built from MySQL, so callers set MySQL before calling. Its three ?
+            ' The command is built from the sql argument. Its three ?
             ' placeholders are filled by position in the order NSS, year, semester.
-            Cmd = New OleDbCommand(MySQL)
+            Cmd = New OleDbCommand(sql)
             Cmd.Parameters.AddWithValue("?", CStr(myID))
             Cmd.Parameters.AddWithValue("?", CStr(myPendataanTahun))
             Cmd.Parameters.AddWithValue("?", CStr(myPendataanSemester))

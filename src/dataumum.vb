@@ -97,7 +97,7 @@ Partial Public Class DataUmum
         TextBox1.DataBindings.Clear()
         Adapt = New OleDb.OleDbDataAdapter
         Table = New DataTable
-        Cmd = New OleDb.OleDbCommand(MySQL)
+        Cmd = New OleDb.OleDbCommand(sql)
         Adapt.SelectCommand = Cmd
         Adapt.SelectCommand.Connection = MyconnDB
         Adapt.Fill(Table)

@@ -324,7 +324,7 @@ Partial Public Class FrmDataPTK
                     Cmd.ExecuteNonQuery()
                     conn.Close()
 
-                    MessageBox.Show("Data Personal telah dihapus.", "Informasi penghapusan data Personal", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Data Personal telah dihapus.", "Informasi penghapusan data Personal", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 Case DialogResult.Cancel
 

@@ -371,7 +371,7 @@ Public Class FrmEksportPTK
                     Cmd.ExecuteNonQuery()
                     myConn.Close()
 
-                    MessageBox.Show("Data PTK telah dihapus.", "Informasi penghapusan data PTK", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Data PTK telah dihapus.", "Informasi penghapusan data PTK", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Case DialogResult.Cancel
                     Exit Sub
             End Select

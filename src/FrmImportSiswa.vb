@@ -311,7 +311,7 @@ Public Class FrmImportSiswa
                     Cmd.Parameters.AddWithValue("@nss", myID)
                     Cmd.ExecuteNonQuery()
                     Konek.Close()
-                    MessageBox.Show("Data Siswa telah dihapus.", "Informasi penghapusan data Siswa", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Data Siswa telah dihapus.", "Informasi penghapusan data Siswa", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Case MsgBoxResult.Cancel
                     Exit Sub
             End Select

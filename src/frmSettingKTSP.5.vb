@@ -141,7 +141,7 @@ Partial Public Class frmSettingKTSP
                     Cmd.Parameters.AddWithValue("@kelompok_kode", txtTempKode.Text)
                     Cmd.ExecuteNonQuery()
                     Konek.Close()
-                    MessageBox.Show("Template telah dihapus.", "Informasi penghapusan Template", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("Template telah dihapus.", "Informasi penghapusan Template", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Case DialogResult.Cancel 'Langsung keluar
             End Select
         Catch ex As Exception

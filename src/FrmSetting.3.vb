@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class FrmSetting
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmKeuanganKebutuhan_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MonoGrid.RowValidatedOnLeave(Me)
         Posisi_Awal()
         KelasLoad()

@@ -79,7 +79,7 @@ Module ModGlobal
         End Try
     End Sub
 
-    Public Function CariData(ByVal MySQL As String, ByVal Pield As String)
+    Public Function CariData(ByVal MySQL As String, ByVal Field As String)
         Dim MyConnect As New OleDbConnection(MyconnStr)
         Cmd = New OleDbCommand(MySQL, MyConnect)
         Dim Bacad As String = ""
@@ -88,15 +88,15 @@ Module ModGlobal
             Dr = Cmd.ExecuteReader
             ' Only the last row's value is kept. With no rows, the field name itself is returned.
             While Dr.Read
-                Pield = Dr(Pield).ToString
+                Field = Dr(Field).ToString
             End While
         Finally
             MyConnect.Close()
         End Try
-        Return Pield
+        Return Field
     End Function
 
-    Public Function CekStatus(ByVal MySQL As String, ByVal Pield As String)
+    Public Function CekStatus(ByVal MySQL As String, ByVal Field As String)
         Dim MyConnect As New OleDbConnection(MyconnStr)
         Cmd = New OleDbCommand(MySQL, MyConnect)
         MyConnect.Open()
@@ -104,7 +104,7 @@ Module ModGlobal
         Dim Bacad As String = "0"
         ' Returns "1" if the query yields at least one row, otherwise "0".
         While Dr.Read
-            Pield = Dr(Pield).ToString
+            Field = Dr(Field).ToString
             Bacad = "1"
         End While
         MyConnect.Close()

@@ -82,7 +82,6 @@ Module ModGlobal
     Public Function CariData(ByVal MySQL As String, ByVal Field As String)
         Dim MyConnect As New OleDbConnection(MyconnStr)
         Cmd = New OleDbCommand(MySQL, MyConnect)
-        Dim Bacad As String = ""
         Try
             MyConnect.Open()
             Dr = Cmd.ExecuteReader

@@ -1,4 +1,0 @@
-Partial Public Class frmSettingKTSP
-    Inherits System.Windows.Forms.Form
-
-End Class

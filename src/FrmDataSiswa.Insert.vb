@@ -167,8 +167,8 @@ Partial Public Class FrmDataSiswa
                 Next
                 ' Year and semester come from shared settings at the moment of insert and are sent
                 ' as strings.
-                Cmd.Parameters.AddWithValue("?", CStr(myPendataanTahun))
-                Cmd.Parameters.AddWithValue("?", CStr(myPendataanSemester))
+                Cmd.Parameters.AddWithValue("?", myPendataanTahun)
+                Cmd.Parameters.AddWithValue("?", myPendataanSemester)
                 Cmd.ExecuteNonQuery()
                 Conn.Close()
 

@@ -29,9 +29,9 @@ Public Class FrmRekapPTK
             ' The command is built from the sql argument. Its three ?
             ' placeholders are filled by position in the order NSS, year, semester.
             Cmd = New OleDbCommand(sql)
-            Cmd.Parameters.AddWithValue("?", CStr(myID))
-            Cmd.Parameters.AddWithValue("?", CStr(myPendataanTahun))
-            Cmd.Parameters.AddWithValue("?", CStr(myPendataanSemester))
+            Cmd.Parameters.AddWithValue("?", myID)
+            Cmd.Parameters.AddWithValue("?", myPendataanTahun)
+            Cmd.Parameters.AddWithValue("?", myPendataanSemester)
             Adapt.SelectCommand = Cmd
             Adapt.SelectCommand.Connection = MyConn
             ' Fill opens and closes the connection itself.
@@ -123,9 +123,9 @@ Public Class FrmRekapPTK
 
             Using cekConn As New OleDbConnection(MyconnStr)
                 Using cekCmd As New OleDbCommand(MySQL, cekConn)
-                    cekCmd.Parameters.AddWithValue("?", CStr(myID))
-                    cekCmd.Parameters.AddWithValue("?", CStr(myPendataanTahun))
-                    cekCmd.Parameters.AddWithValue("?", CStr(myPendataanSemester))
+                    cekCmd.Parameters.AddWithValue("?", myID)
+                    cekCmd.Parameters.AddWithValue("?", myPendataanTahun)
+                    cekCmd.Parameters.AddWithValue("?", myPendataanSemester)
                     cekConn.Open()
                     ' ExecuteScalar returns Nothing when no row matches. A DBNull value is also
                     ' treated as not found.
@@ -150,9 +150,9 @@ Public Class FrmRekapPTK
             ' update puts the four counts first and the key last, matching each statement's
             ' placeholder order.
             If isInsert Then
-                Cmd.Parameters.AddWithValue("?", CStr(myID))
-                Cmd.Parameters.AddWithValue("?", CStr(myPendataanTahun))
-                Cmd.Parameters.AddWithValue("?", CStr(myPendataanSemester))
+                Cmd.Parameters.AddWithValue("?", myID)
+                Cmd.Parameters.AddWithValue("?", myPendataanTahun)
+                Cmd.Parameters.AddWithValue("?", myPendataanSemester)
                 Cmd.Parameters.AddWithValue("?", CStr(nilai1))
                 Cmd.Parameters.AddWithValue("?", CStr(nilai2))
                 Cmd.Parameters.AddWithValue("?", CStr(nilai3))
@@ -162,9 +162,9 @@ Public Class FrmRekapPTK
                 Cmd.Parameters.AddWithValue("?", CStr(nilai2))
                 Cmd.Parameters.AddWithValue("?", CStr(nilai3))
                 Cmd.Parameters.AddWithValue("?", CStr(nilai4))
-                Cmd.Parameters.AddWithValue("?", CStr(myID))
-                Cmd.Parameters.AddWithValue("?", CStr(myPendataanTahun))
-                Cmd.Parameters.AddWithValue("?", CStr(myPendataanSemester))
+                Cmd.Parameters.AddWithValue("?", myID)
+                Cmd.Parameters.AddWithValue("?", myPendataanTahun)
+                Cmd.Parameters.AddWithValue("?", myPendataanSemester)
             End If
             Cmd.ExecuteNonQuery()
             Finally

@@ -206,31 +206,31 @@ Public Class frmEksportTemplateGuru
                         ' flag to 1. Only columns 3 to 5 can make a row faulty.
                         If Not IsDBNull(oCell.value) Then
                             Var1 = oCell.value
-                            StatVar1 = CType(1, String)
+                            StatVar1 = "1"
                         End If
                     End If
                     If icol = 2 Then
                         If Not IsDBNull(oCell.value) Then
                             Var2 = oCell.value
-                            StatVar2 = CType(1, String)
+                            StatVar2 = "1"
                         End If
                     End If
                     If icol = 3 Then
                         If Not IsDBNull(oCell.value) And oCell.value <> Nothing Then
                             Var3 = oCell.value
-                            StatVar3 = CType(1, String)
+                            StatVar3 = "1"
                         End If
                     End If
                     If icol = 4 Then
                         If Not IsDBNull(oCell.value) And oCell.value <> Nothing Then
                             Var4 = oCell.value
-                            StatVar4 = CType(1, String)
+                            StatVar4 = "1"
                         End If
                     End If
                     If icol = 5 Then
                         If Not IsDBNull(oCell.value) And oCell.value <> Nothing Then
                             Var5 = oCell.value
-                            StatVar5 = CType(1, String)
+                            StatVar5 = "1"
                         End If
                     End If
                 Next
@@ -336,11 +336,11 @@ Public Class frmEksportTemplateGuru
         Var3 = ""
         Var4 = ""
         Var5 = ""
-        StatVar1 = CType(0, String)
-        StatVar2 = CType(0, String)
-        StatVar3 = CType(0, String)
-        StatVar4 = CType(0, String)
-        StatVar5 = CType(0, String)
+        StatVar1 = "0"
+        StatVar2 = "0"
+        StatVar3 = "0"
+        StatVar4 = "0"
+        StatVar5 = "0"
     End Sub
     Private Sub btnSimpan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSimpan.Click
         SimpanDetail()

@@ -26,22 +26,22 @@ Public Class FrmSapras4
     Public Sub FillData()
         Dim MyConnection2 As System.Data.OleDb.OleDbConnection
         Dim MyDataAdapter2 As System.Data.OleDb.OleDbDataAdapter
-        Dim MyDataSet2 As System.Data.DataTable
+        Dim MyDataTable2 As System.Data.DataTable
         MyConnection2 = New System.Data.OleDb.OleDbConnection(MyconnStr)
         ' OleDb binds the ? placeholders by position, so parameter names are ignored and their
         ' order must follow the SQL text.
         MyDataAdapter2 = New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM ma_sarana   where nss=? ", MyConnection2)
         MyDataAdapter2.SelectCommand.Parameters.AddWithValue("nss", If(myID, ""))
 
-        MyDataSet2 = New DataTable
-        MyDataAdapter2.Fill(MyDataSet2)
+        MyDataTable2 = New DataTable
+        MyDataAdapter2.Fill(MyDataTable2)
 
         ' The boxes are filled only when a ma_sarana row matches nss. SelectedText replaces only the selected
         ' part of the text, so it relies on ClearFields having emptied the box first.
-        If MyDataSet2.Rows.Count > 0 Then
-            SumberListrikComboBox.SelectedText = MyDataSet2.Rows(0).Item("SumberListrik").ToString
-            SumberAirBersihComboBox.SelectedText = MyDataSet2.Rows(0).Item("SumberAirBersih").ToString
-            JaringanInternetComboBox.SelectedText = MyDataSet2.Rows(0).Item("JaringanInternet").ToString
+        If MyDataTable2.Rows.Count > 0 Then
+            SumberListrikComboBox.SelectedText = MyDataTable2.Rows(0).Item("SumberListrik").ToString
+            SumberAirBersihComboBox.SelectedText = MyDataTable2.Rows(0).Item("SumberAirBersih").ToString
+            JaringanInternetComboBox.SelectedText = MyDataTable2.Rows(0).Item("JaringanInternet").ToString
         End If
 
 

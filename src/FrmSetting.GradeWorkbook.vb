@@ -9,7 +9,7 @@ Partial Public Class FrmSetting
     ''' that folder. Any exception is shown in a message box and the method returns without
     ''' rethrowing.
     ''' </summary>
-    Public Sub CreatedExcelFailed()
+    Public Sub CreatedExcelTemplate()
         Dim app As Excel.Application = Nothing
         Dim theWorkbook As Excel.Workbook = Nothing
         Dim sheets As Excel.Worksheet = Nothing

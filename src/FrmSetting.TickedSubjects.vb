@@ -111,7 +111,7 @@ Partial Public Class FrmSetting
     End Sub
 
     Private Sub btnTempEx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTempEx.Click
-        CreatedExcelFailed()
+        CreatedExcelTemplate()
     End Sub
 
 End Class

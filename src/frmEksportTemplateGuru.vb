@@ -235,29 +235,8 @@ Public Class frmEksportTemplateGuru
                     End If
                 Next
                 ' An unset string compares equal to "", so the first row with columns 2 to 5 all
-                ' empty ends the read. The save button and the count message are also reached
-                ' after the last row has been read.
-                If Var2 = "" And Var3 = "" And Var4 = "" And Var5 = "" Then
-                    oWB.Close()
-                    oXL.Quit()
-                    releaseObject(oXL)
-                    releaseObject(oWB)
-                    releaseObject(oSheet)
-                    If Me.DataGridView2.RowCount > 0 Then
-                        MessageBox.Show("Data belum valid, silakan perbaiki data yang diberu warna merah.", "Terjadi Kesalahan", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    End If
-                    If DataGridView1.RowCount > 0 And DataGridView2.RowCount = 0 Then
-                        btnSimpan.Enabled = True
-                    End If
-                    ' The total is the valid rows plus the faulty rows, e.g. 12 valid and 3 faulty
-                    ' gives 15.
-                    MessageBox.Show("Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount, "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    Label1.Text = "Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount
-                    ' This blank row is added after the count, so it is not part of the total. It
-                    ' stays in DataGridView2 and is counted by the check in SimpanDetail.
-                    DataGridView2.Rows.Add({"", ""})
-                    Exit Sub
-                End If
+                ' empty ends the read, as the last row read does.
+                If Var2 = "" And Var3 = "" And Var4 = "" And Var5 = "" Then Exit For
 
 
                 If Var1 = Nothing Then
@@ -318,8 +297,11 @@ Public Class frmEksportTemplateGuru
             If DataGridView1.RowCount > 0 And DataGridView2.RowCount = 0 Then
                 btnSimpan.Enabled = True
             End If
+            ' The total is the valid rows plus the faulty rows, e.g. 12 valid and 3 faulty gives 15.
             MessageBox.Show("Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount, "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Label1.Text = "Jumlah Data dibaca : " & DataGridView1.RowCount + DataGridView2.RowCount
+            ' This blank row is added after the count, so it is not part of the total. It stays in
+            ' DataGridView2 and is counted by the check in SimpanDetail.
             DataGridView2.Rows.Add({"", ""})
             Catch
                 If oWB IsNot Nothing Then oWB.Close(False)

@@ -53,11 +53,14 @@ Public Module TestSupport
         Dim tabel As New DataTable
         Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & FileDb)
             conn.Open()
-            Dim cmd As New Mono.Data.Sqlite.SqliteCommand(sql, conn)
-            For Each v As Object In nilai
-                cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
-            Next
-            tabel.Load(cmd.ExecuteReader())
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, conn)
+                For Each v As Object In nilai
+                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
+                Next
+                Using reader = cmd.ExecuteReader()
+                    tabel.Load(reader)
+                End Using
+            End Using
         End Using
         Return tabel
     End Function

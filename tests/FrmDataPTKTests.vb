@@ -71,7 +71,7 @@ Public Class FrmDataPTKTests
         ' One male civil-servant staff member and two female non-civil-servant teachers: three staff in all.
         Dim kolom = Baris("SELECT * FROM ma_rekap_ptk").Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).Where(Function(c) c.StartsWith("Jumlah") Or c.StartsWith("jml_")).ToList()
         Baris("INSERT INTO ma_rekap_ptk (nss, tahun, semester) VALUES (?,?,?)", Nsm, myPendataanTahun, myPendataanSemester)
-        For Each k In kolom : Baris("UPDATE ma_rekap_ptk SET " & k & " = '0'") : Next
+        Baris("UPDATE ma_rekap_ptk SET " & String.Join(", ", kolom.Select(Function(k) k & " = '0'")))
         Baris("UPDATE ma_rekap_ptk SET JumlahTenagaKependidikan_PNS_LK = '1', JumlahPendidikTotaltermasukKepala_NPNS_PR = '2'")
         f.Button1.PerformClick()
         f.Button1.PerformClick()

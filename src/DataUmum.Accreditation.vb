@@ -108,8 +108,8 @@ Partial Public Class DataUmum
             Dim Nilai As String() = Nothing
             VerifID = "" : VerifDPM = "" : VerifPas = ""
             ' *************  Check Informasi Pengguna **************************************************
-            MySQL = "Select nss_baru from ma_umum where nss_baru= '" & myID & "'  "
-            VerifID = CekStatus(MySQL, "nss_baru")
+            MySQL = "Select nss_baru from ma_umum where nss_baru= ?  "
+            VerifID = CekStatus(MySQL, "nss_baru", If(myID, ""))
             If VerifID = "1" Then
                 MySQL = " update    ma_umum set    nss_baru=?,  npsn=?, STATUS=?,  " & _
             " waktu_belajar=?, nama_ma=?, npwp=?, telepon=?,  kode_satker=?, " & _

@@ -161,10 +161,8 @@ Partial Public Class DataUmum
                 ' Only a new record ("Pengguna Baru") is checked for a duplicate NSM; editing an
                 ' existing record skips the lookup and saves directly.
                 If myID = "Pengguna Baru" Then
-                    ' Single quotes are doubled so an NSM containing a quote cannot end the SQL
-                    ' string literal early.
-                    MySQL = "Select nss_baru from ma_umum where nss_baru= '" & Replace(TextBox1.Text, "'", "''") & "'  "
-                    nssSebelumnya = CekStatus(MySQL, "nss_baru")
+                    MySQL = "Select nss_baru from ma_umum where nss_baru= ?  "
+                    nssSebelumnya = CekStatus(MySQL, "nss_baru", TextBox1.Text)
                     ' A result of "1" from CekStatus is treated as the NSM already existing, and
                     ' nothing is saved.
                     If nssSebelumnya = "1" Then

@@ -95,9 +95,11 @@ Module ModGlobal
         Return Field
     End Function
 
-    Public Function CekStatus(ByVal MySQL As String, ByVal Field As String)
+    Public Function CekStatus(ByVal MySQL As String, ByVal Field As String, ByVal ParamArray Nilai() As String)
         Dim MyConnect As New OleDbConnection(MyconnStr)
         Cmd = New OleDbCommand(MySQL, MyConnect)
+        ' Nilai fills the ? marks of MySQL in order.
+        For Each v As String In Nilai : Cmd.Parameters.AddWithValue("?", v) : Next
         MyConnect.Open()
         Dr = Cmd.ExecuteReader
         Dim Bacad As String = "0"

@@ -2,15 +2,16 @@ Imports System.Data.OleDb
 
 Public Class FrmProfilLembaga
     Dim sSql As String = ""
+    Dim simpanOk As Boolean = False
 
     Private Sub FrmProfilLembaga_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ClearFields()
 
-        ' A new record has no key to load, so the province list is filled only when editing.
+        ' The province list must be bound before FillData sets the province text. Otherwise
+        ' the text matches no item and the district cascade never runs.
+        FillProvinsi()
+        ' A new record has no key to load.
         If Not myID = "" Then
-            ' The province list must be bound before FillData sets the province text. Otherwise
-            ' the text matches no item and the district cascade never runs.
-            FillProvinsi()
             FillData()
         End If
 
@@ -91,8 +92,8 @@ Public Class FrmProfilLembaga
 
         Call Simpan()
         ' Later saves become UPDATEs. Taking the typed NSM keeps the next WHERE matched to a
-        ' renamed row.
-        myID = Nss_baruTextBox.Text
+        ' renamed row; after a failed save the key stays as it was.
+        If simpanOk Then myID = Nss_baruTextBox.Text
 
     End Sub
 
@@ -109,6 +110,7 @@ Public Class FrmProfilLembaga
     End Sub
 
     Sub Simpan()
+        simpanOk = False
         Dim Cn As New OleDb.OleDbConnection(MyconnStr)
         Dim cmd As New OleDbCommand
 
@@ -136,6 +138,7 @@ Public Class FrmProfilLembaga
             End If
 
 
+            simpanOk = True
             MsgBox("Simpan Data Sukses")
             Cn.Close()
         Catch ex As Exception
@@ -207,9 +210,9 @@ Public Class FrmProfilLembaga
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' Simpan reports failures only by message box, so the next page opens whether or not the
-        ' save succeeded.
+        ' Simpan reports failures by message box; the form stays open when the save failed.
         Call Simpan()
+        If Not simpanOk Then Exit Sub
         myID = Nss_baruTextBox.Text
         Me.Close()
         FrmProfilLembaga_1.MdiParent = MDIMain

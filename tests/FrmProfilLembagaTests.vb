@@ -47,4 +47,14 @@ Public Class FrmProfilLembagaTests
         Next
         Assert.Equal("131232010009", myID)
     End Sub
+
+    <Fact>
+    Public Sub LembagaBaruBisaMemilihPropinsi()
+        BasisDataBaru()
+        myID = ""
+        Dim f As New FrmProfilLembaga
+        f.Show()
+        Assert.NotEqual(0, f.propinsiComboBox.Items.Count)
+        f.Dispose()
+    End Sub
 End Class

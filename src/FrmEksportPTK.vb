@@ -14,6 +14,7 @@ Public Class FrmEksportPTK
     Public DrOle As OleDb.OleDbDataReader
 
     Dim myConn As OleDbConnection = New OleDbConnection(MyconnStr)
+    Dim simpanOk As Boolean = False
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
@@ -122,9 +123,10 @@ Public Class FrmEksportPTK
         k = MessageBox.Show("Apakah data file .emis akan disimpan?", "Konfirmasi", MessageBoxButtons.YesNo)
         If k = DialogResult.No Then Exit Sub
         If k = DialogResult.Yes Then
-            ' InsertDetail reports its own errors and does not throw. The preview is cleared and
-            ' the list reloaded even when saving stopped partway.
+            ' InsertDetail reports its own errors and does not throw. After a failed save the
+            ' preview keeps its rows.
             InsertDetail()
+            If Not simpanOk Then Exit Sub
             DataGridView2.Rows.Clear()
             DataGridView2.Refresh()
             TabControl1.SelectedIndex = 0
@@ -244,6 +246,7 @@ Public Class FrmEksportPTK
         Dim rnd As System.Random
         Dim iRow As Integer
         Dim iCol As Integer
+        simpanOk = False
         Try
             myConn = New OleDbConnection(MyconnStr)
             Insert_value = ""
@@ -330,6 +333,7 @@ Public Class FrmEksportPTK
             Next
 
             ProgressBar1.Value = 100
+            simpanOk = True
 
             MessageBox.Show("file .emis berhasil disimpan (" & i & " data).", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
 

@@ -7,6 +7,7 @@ Public Class FrmImportSiswa
     Dim strSQL As String = ""
     Public DrOle As OleDbDataReader
     Dim myConn As New OleDbConnection(MyconnStr)
+    Dim simpanOk As Boolean = False
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim expl As OpenFileDialog = New OpenFileDialog
@@ -100,6 +101,8 @@ Public Class FrmImportSiswa
             Exit Sub
         ElseIf ans = DialogResult.Yes Then
             Call InsertDetail()
+            ' After a failed save the rows stay in the grid, so none is lost unseen.
+            If Not simpanOk Then Exit Sub
             DataGridView2.Rows.Clear()
             DataGridView2.Refresh()
             TabControl1.SelectedIndex = 0
@@ -185,6 +188,7 @@ Public Class FrmImportSiswa
     End Sub
 
     Public Sub InsertDetail()
+        simpanOk = False
         Try
             Dim sValue As String = ""
             Dim vValue As String = ""
@@ -251,6 +255,7 @@ Public Class FrmImportSiswa
 
             Next
             ProgressBar1.Value = 100
+            simpanOk = True
             MessageBox.Show("file .emis berhasil disimpan.", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         Catch ex As Exception

@@ -25,9 +25,6 @@ Partial Public Class FrmSetting
             ' item's position among the ticked entries.
             nomor = nomor + 1
         Next
-        ' Dropping the first character removes the leading comma, because strA follows straight
-        ' after "mapel_rombel=?,".
-        strA = strA.Substring(1, strA.Length - 1)
 
         nomor = 1
         For Each per In Me.CheckListB.CheckedItems
@@ -88,11 +85,11 @@ Partial Public Class FrmSetting
         Dim command As New OleDbCommand
         If conn.State <> ConnectionState.Open Then conn.Open()
         command.Connection = conn
-        ' strB keeps its leading comma to join onto strA.
+        ' strA and strB each start with a comma, so either may be empty.
         strSQL = "update mst_r_template set  kelompok_kode=?, kelompok_desc=?, " & _
                  " kelompok_kurikulum=?,  mapel_thn=?, " & _
                  "mapel_semester=?,  mapel_jurusan='--', mapel_kelas=?,  " & _
-                 "mapel_rombel=?, " & strA & strB & " where kelompok_kode=? "
+                 "mapel_rombel=? " & strA & strB & " where kelompok_kode=? "
         command.Connection = conn
         command.CommandText = strSQL
         ' OLE DB binds "?" by position, so these calls must follow the placeholder order. The

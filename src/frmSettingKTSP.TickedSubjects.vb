@@ -25,10 +25,6 @@ Partial Public Class frmSettingKTSP
             End If
             c = c + 1
         Next
-        ' Drops the leading comma, because the SET list before it already ends in a comma. At
-        ' least one item in list A must resolve to a code, otherwise StrA is Nothing and this line
-        ' throws.
-        StrA = StrA.Substring(1, StrA.Length - 1)
         c = 1
 
         For Each item In CheckListB.CheckedItems
@@ -87,8 +83,8 @@ Partial Public Class frmSettingKTSP
        & " kelompok_kurikulum=?, " _
                & " mapel_thn=?, mapel_semester=?, " _
                & " mapel_jurusan='--', mapel_kelas=?, " _
-               & " mapel_rombel=?, " _
-               & StrA.Replace("mapela010", "mapela10") _
+               & " mapel_rombel=? " _
+               & Replace(StrA, "mapela010", "mapela10") _
                & StrB _
                & StrC & " where kelompok_kode=? "
         Cmd.Connection = Konek

@@ -178,6 +178,13 @@ Public Class FrmSettingKTSPTests
         f.lvTemplate.Items(0).Selected = True
         Assert.Equal("2026", f.txtTempThn1.Text)
         Assert.Equal("28", f.txtTempThn2.Text)
+
+        ' With no group-A subject ticked the template is still saved.
+        f.btnTempE.PerformClick()
+        For i = 0 To f.CheckListA.Items.Count - 1 : f.CheckListA.SetItemChecked(i, False) : Next
+        f.btnTempS.PerformClick()
+        t = Baris("SELECT mapela04, mapelb01 FROM mst_r_template")
+        Assert.Equal({"", "B01"}, {t.Rows(0)(0), t.Rows(0)(1)})
         f.Dispose()
     End Sub
 

@@ -196,6 +196,10 @@ Public Class FrmSettingTests
         Dim t As DataRow = Baris("SELECT * FROM mst_r_template").Rows(0)
         Assert.Equal("T1|Kelas10B|Genap|B01|", String.Join("|", t("kelompok_kode"), t("kelompok_desc"), t("mapel_semester"), t("mapelb01"), t("mapelb02")))
         Assert.Equal("Kelas10B", f.lvTemplate.Items(0).SubItems(1).Text)
+        f.btnTempE.PerformClick() ' no group-A subject ticked: still saved
+        For i = 0 To f.CheckListA.Items.Count - 1 : f.CheckListA.SetItemChecked(i, False) : Next
+        f.btnTempS.PerformClick()
+        Assert.Equal("|B01", String.Join("|", Baris("SELECT mapela01, mapelb01 FROM mst_r_template").Rows(0).ItemArray))
         f.btnTempE.PerformClick()
         f.txtTempDesc.Text = "Batal"
         f.btnTempC.PerformClick()

@@ -9,6 +9,7 @@ Public Class FrmSapras3
     ''' Holds the last SQL text built by Simpan.
     ''' </summary>
     Dim sSql As String = ""
+    Dim simpanOk As Boolean = False
 
     ''' <summary>
     ''' Closes without saving, so anything typed since the last save is lost.
@@ -19,10 +20,11 @@ Public Class FrmSapras3
 
     ''' <summary>
     ''' Saves first, then returns to FrmSapras2 as a child of MDIMain. Simpan catches its own
-    ''' errors, so the page changes even when the save failed.
+    ''' errors; after a failed save the form stays open.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Call Simpan()
+        If Not simpanOk Then Exit Sub
         Me.Close()
         FrmSapras2.MdiParent = MDIMain
         FrmSapras2.Show()
@@ -137,6 +139,7 @@ Public Class FrmSapras3
     ''' numbers.
     ''' </summary>
     Sub Simpan()
+        simpanOk = False
         Dim MyCon As New OleDbConnection(MyconnStr)
         Dim MyCmd As New OleDbCommand()
         If MyCon.State <> ConnectionState.Open Then
@@ -197,6 +200,7 @@ Public Class FrmSapras3
             End If
             ' This shows after any update that did not throw, even one that matched no row,
             ' because the ExecuteNonQuery count is not checked.
+            simpanOk = True
             MsgBox("Simpan Data Sukses")
             MyCon.Close()
         Catch ex As Exception
@@ -216,6 +220,7 @@ Public Class FrmSapras3
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Call Simpan()
+        If Not simpanOk Then Exit Sub
         Me.Close()
         FrmSapras4.MdiParent = MDIMain
         FrmSapras4.Show()

@@ -2,6 +2,7 @@ Imports System.Data.OleDb
 Imports Excel = Microsoft.Office.Interop.Excel
 Public Class FrmSapras4
     Dim sSql As String = ""
+    Dim simpanOk As Boolean = False
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Close()
     End Sub
@@ -9,6 +10,7 @@ Public Class FrmSapras4
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         'simpan secara otomatis
         Simpan()
+        If Not simpanOk Then Exit Sub
         Me.Close()
         FrmSapras3.MdiParent = MDIMain
         FrmSapras3.Show()
@@ -51,6 +53,7 @@ Public Class FrmSapras4
 
     End Sub
     Public Sub Simpan()
+        simpanOk = False
         Dim conn = New OleDbConnection(MyconnStr)
 
         Dim command As New OleDbCommand()
@@ -74,11 +77,12 @@ Public Class FrmSapras4
                 command.ExecuteNonQuery()
                 MsgBox("Simpan Data Sukses")
             End If
+            simpanOk = True
 
 
         Catch ex As Exception
-            ' Errors are shown here and not rethrown, so Button4 still closes and navigates after
-            ' a failed save.
+            ' Errors are shown here and not rethrown; simpanOk stays False, so Button4 keeps the
+            ' form open after a failed save.
             MsgBox(Err.Description)
             Err.Clear()
         Finally

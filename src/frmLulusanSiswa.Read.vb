@@ -285,7 +285,6 @@ Partial Public Class frmLulusanSiswa
                                 ' The value is stored with two decimals, so 150.5 becomes 150.50
                                 ' and 123.456 becomes 123.46.
                                 Var18 = myDecimal.ToString("###.00")
-                                StatVar18 = 1
                             Else
                                 StatVar18 = 0
                             End If
@@ -312,7 +311,6 @@ Partial Public Class frmLulusanSiswa
                                 ' The value is stored with two decimals, so 75 becomes 75.00 and
                                 ' 42.456 becomes 42.46.
                                 Var19 = myDecimal.ToString("##.00")
-                                StatVar19 = 1
                             Else
                                 StatVar19 = 0
                             End If

@@ -198,9 +198,9 @@ Public Class FrmSapras3
                 MyCmd.Parameters.AddWithValue("@nss", myID)
                 MyCmd.ExecuteNonQuery()
             End If
+            simpanOk = True
             ' This shows after any update that did not throw, even one that matched no row,
             ' because the ExecuteNonQuery count is not checked.
-            simpanOk = True
             MsgBox("Simpan Data Sukses")
             MyCon.Close()
         Catch ex As Exception

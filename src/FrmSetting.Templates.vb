@@ -311,11 +311,11 @@ Partial Public Class FrmSetting
                     RadioKtsp.Checked = True
                     RadioKurtilas.Checked = False
                 End If
-                ' mapel_thn is saved as first year, dash, second year. Characters 0-3 and 5-8 are
-                ' the two years and character 4 is the dash. A value shorter than nine characters
-                ' makes Substring throw ArgumentOutOfRangeException.
-                txtTempThn1.Text = DrOleS.Item("mapel_thn").ToString.Substring(0, 4)
-                txtTempThn2.Text = DrOleS.Item("mapel_thn").ToString.Substring(5, 4)
+                ' mapel_thn is saved as first year, dash, second year. The part before the first
+                ' dash gives the first year and the rest the second.
+                Dim thnParts As String() = DrOleS.Item("mapel_thn").ToString.Split(New Char() {"-"c}, 2)
+                txtTempThn1.Text = thnParts(0)
+                txtTempThn2.Text = If(thnParts.Length > 1, thnParts(1), "")
                 cboSemester.Text = DrOleS.Item("mapel_semester").ToString
                 cboKelas.Text = DrOleS.Item("mapel_kelas").ToString
                 cboRombel.Text = DrOleS.Item("mapel_rombel").ToString

@@ -190,12 +190,15 @@ Public Class FrmSettingTests
         PilihTemplate(f)
         f.btnTempE.PerformClick()
         Assert.True(f.txtTempDesc.Enabled AndAlso f.btnTempS.Enabled)
-        f.txtTempDesc.Text = "Kelas10B" : f.cboSemester.Text = "Genap"
+        f.txtTempDesc.Text = "Kelas10B" : f.cboSemester.Text = "Genap" : f.txtTempThn2.Text = "26"
         f.CheckListB.SetItemChecked(1, False)
         f.btnTempS.PerformClick()
         Dim t As DataRow = Baris("SELECT * FROM mst_r_template").Rows(0)
         Assert.Equal("T1|Kelas10B|Genap|B01|", String.Join("|", t("kelompok_kode"), t("kelompok_desc"), t("mapel_semester"), t("mapelb01"), t("mapelb02")))
         Assert.Equal("Kelas10B", f.lvTemplate.Items(0).SubItems(1).Text)
+        f.lvTemplate.Items(0).Selected = False ' a two-digit second year is shown again as typed
+        f.lvTemplate.Items(0).Selected = True
+        Assert.Equal("2025|26", f.txtTempThn1.Text & "|" & f.txtTempThn2.Text)
         f.btnTempE.PerformClick() ' no group-A subject ticked: still saved
         For i = 0 To f.CheckListA.Items.Count - 1 : f.CheckListA.SetItemChecked(i, False) : Next
         f.btnTempS.PerformClick()

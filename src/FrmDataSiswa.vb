@@ -945,8 +945,8 @@ Partial Public Class FrmDataSiswa
                         StatVar83 = "1"
                     End If
                     If Not Var83 = "" Then
-                        If IsNumeric(Var83) = True And Var83.Length = 16 Then
-                            StatVar83 = "1"
+                        If Not (IsNumeric(Var83) = True And Var83.Length = 16) Then
+                            StatVar83 = "0"
                         End If
                     End If
                 End If

@@ -231,9 +231,8 @@ Partial Public Class frmLulusanSiswa
                                     ' Dates must be exactly 10 characters in day/month/year order.
                                     ' The first two parts are swapped before IsDate, so 25/12/2005
                                     ' is tested as 12/25/2005. A 10-character value with fewer
-                                    ' than two slashes throws here, and the outer Catch ends the
-                                    ' whole import.
-                                    dateCheck = IsDate(myStringNilai(1) & "/" & myStringNilai(0) & "/" & myStringNilai(2))
+                                    ' than two slashes is not a date.
+                                    dateCheck = myStringNilai.Length > 2 AndAlso IsDate(myStringNilai(1) & "/" & myStringNilai(0) & "/" & myStringNilai(2))
                                     If Not dateCheck Then
                                         StatVar15 = 0
                                     Else
@@ -402,13 +401,12 @@ Partial Public Class frmLulusanSiswa
                     End If
 
                     If j = 25 Then
-                        ' The status starts as invalid, so a DBNull cell in column 25 rejects the
-                        ' row.
+                        ' The status starts as invalid and turns valid only for a 16-digit number,
+                        ' so a DBNull cell in column 25 rejects the row.
                         StatVar25 = "0"
                         If Not IsDBNull(myCellValue.value()) Then
                             Var25 = myCellValue.value
                             Var25 = CleanMe(Var25)
-                            StatVar25 = "1"
                         End If
                         If Var25 <> "" Then
                             If IsNumeric(Var25) And Var25.Length = 16 Then
@@ -442,7 +440,7 @@ Partial Public Class frmLulusanSiswa
                                     myStringNilai = Var27.Split("/")
 
                                     ' Same day/month/year rule as column 15.
-                                    dateCheck = IsDate(myStringNilai(1) & "/" & myStringNilai(0) & "/" & myStringNilai(2))
+                                    dateCheck = myStringNilai.Length > 2 AndAlso IsDate(myStringNilai(1) & "/" & myStringNilai(0) & "/" & myStringNilai(2))
                                     If Not dateCheck Then
                                         StatVar27 = 0
                                     Else
@@ -523,7 +521,7 @@ Partial Public Class frmLulusanSiswa
                                     myStringNilai = Var32.Split("/")
 
                                     ' Same day/month/year rule as column 15.
-                                    dateCheck = IsDate(myStringNilai(1) & "/" & myStringNilai(0) & "/" & myStringNilai(2))
+                                    dateCheck = myStringNilai.Length > 2 AndAlso IsDate(myStringNilai(1) & "/" & myStringNilai(0) & "/" & myStringNilai(2))
                                     If Not dateCheck Then
                                         StatVar32 = 0
                                     Else

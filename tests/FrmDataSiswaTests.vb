@@ -14,7 +14,7 @@ Public Class FrmDataSiswaTests
     End Sub
 
     ' Ani (NPSN P..., with a guardian), Budi (numeric NPSN, with a scholarship, no guardian), Citra with no sex (column Q)
-    ' and an empty cell there, then Dedi in class 13, which mst_kelas does not hold.
+    ' and an empty cell there, then Dedi in class 13, which mst_kelas does not hold, and Eka, Ani's twin whose guardian's NIK is short.
     Private Function BukuSiswa() As String
         Dim rows As New List(Of String()) From {
             String.Format(Valid, "Ani", "P0012345").Split("|"c),
@@ -25,6 +25,7 @@ Public Class FrmDataSiswaTests
         rows(1)(68) = "1" : rows(1)(69) = "Pemda" : rows(1)(70) = "1" : rows(1)(71) = "12" : rows(1)(72) = "1000000"
         rows(2)(16) = ""
         rows(3)(17) = "13"
+        rows.Add(CType(rows(0).Clone(), String())) : rows(4)(13) = "Eka" : rows(4)(82) = "32730101"
         Dim wb As New HSSFWorkbook()
         Dim sh = wb.CreateSheet("Siswa MA")
         sh.CreateRow(0).CreateCell(0).SetCellValue("Daftar Siswa Madrasah Aliyah")
@@ -98,7 +99,7 @@ Public Class FrmDataSiswaTests
 
         Assert.Equal({"Ani", "Budi"}, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(13).Value)))
         Assert.Equal("20212345", f.DataGridView1.Rows(1).Cells(75).Value)
-        Assert.Equal({"Citra", "Dedi"}, f.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(13).Value)))
+        Assert.Equal({"Citra", "Dedi", "Eka"}, f.DataGridView2.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(13).Value)))
         Assert.Equal(Drawing.Color.Red, f.DataGridView2.Rows(1).Cells(17).Style.BackColor)
         Assert.Equal(Drawing.Color.Red, f.DataGridView2.Rows(0).Cells(16).Style.BackColor)
         Assert.NotEqual(Drawing.Color.Red, f.DataGridView2.Rows(0).Cells(15).Style.BackColor)

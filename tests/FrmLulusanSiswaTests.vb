@@ -13,12 +13,14 @@ Public Class FrmLulusanSiswaTests
     End Sub
 
     ' Ani and Budi, then Citra going on to a university (U = 1) with an unknown PT code and no PT name,
-    ' Dedi with an exam score (column 18) above 999 and Eka with an average (column 19) above 99.
+    ' Dedi with an exam score (column 18) above 999, Eka with an average (column 19) above 99,
+    ' Fajar with a short NIK (column 25) and Gita with a birth date written with dashes (column 15).
     Private Function BukuLulusan() As String
         Dim rows As New List(Of String()) From {
-            String.Format(Valid, "Ani").Split("|"c), String.Format(Valid, "Budi").Split("|"c), String.Format(Valid, "Citra").Split("|"c), String.Format(Valid, "Dedi").Split("|"c), String.Format(Valid, "Eka").Split("|"c)}
+            String.Format(Valid, "Ani").Split("|"c), String.Format(Valid, "Budi").Split("|"c), String.Format(Valid, "Citra").Split("|"c), String.Format(Valid, "Dedi").Split("|"c), String.Format(Valid, "Eka").Split("|"c),
+            String.Format(Valid, "Fajar").Split("|"c), String.Format(Valid, "Gita").Split("|"c)}
         rows(2)(20) = "1" : rows(2)(21) = "999"
-        rows(3)(17) = "1000" : rows(4)(18) = "100"
+        rows(3)(17) = "1000" : rows(4)(18) = "100" : rows(5)(24) = "32730101" : rows(6)(14) = "01-02-2000"
         Dim wb As New HSSFWorkbook()
         Dim sh = wb.CreateSheet("Lulusan MA")
         sh.CreateRow(0).CreateCell(0).SetCellValue("Daftar Lulusan Madrasah Aliyah")
@@ -68,7 +70,7 @@ Public Class FrmLulusanSiswaTests
         Dim f As frmLulusanSiswa = Unggah()
 
         Assert.Equal({"Ani", "Budi"}, Nama(f.DataGridView1))
-        Assert.Equal({"Citra", "Dedi", "Eka"}, Nama(f.DataGridView2))
+        Assert.Equal({"Citra", "Dedi", "Eka", "Fajar", "Gita"}, Nama(f.DataGridView2))
         Assert.Equal(Drawing.Color.Red, f.DataGridView2.Rows(0).Cells(22).Style.BackColor)
         Assert.NotEqual(Drawing.Color.Red, f.DataGridView2.Rows(0).Cells(21).Style.BackColor)
         Dim disimpan = Baris("SELECT nama_lengkap, npsn, un_nilai, nilai_kalam, createby FROM rekap_siswa_ma_lulus WHERE nsm=? AND statusdata_tahun=? AND statusdata_semester=? ORDER BY nama_lengkap", myID, "2026/2027", "Genap")

@@ -3,15 +3,17 @@ Imports System.Data.OleDb
 Imports Microsoft.Office.Core
 Partial Public Class frmEksportTemplate
     Inherits System.Windows.Forms.Form
+    Dim simpanOk As Boolean = False
 
 
     ''' <summary>
     ''' Inserts one raport record per row of dataGridView1, combining the shared header fields with
     ''' that row's cells. Each row is committed on its own, so rows inserted before an error stay in
     ''' the table. Any exception stops the remaining rows and is shown as a message instead of being
-    ''' raised.
+    ''' raised; simpanOk is then False.
     ''' </summary>
     Sub SimpanDetail()
+        simpanOk = False
         Try
             Dim ConX As OleDbConnection
             Dim Cmdx As OleDbCommand
@@ -114,6 +116,7 @@ Partial Public Class frmEksportTemplate
                 btnSimpan.Enabled = False
             End If
 
+            simpanOk = True
             ' This message also appears when the grid had no rows and nothing was inserted.
             MessageBox.Show("Hasil Eksport berhasil disimpan.", "Informasi",
                       MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -475,11 +478,12 @@ Partial Public Class frmEksportTemplate
     End Sub
 
     ''' <summary>
-    ''' Errors from SimpanDetail are caught inside it, so the grids are cleared and the template
-    ''' reloaded even after a failed save.
+    ''' Errors from SimpanDetail are caught inside it. After a failed save the grids keep their
+    ''' rows; otherwise they are cleared and the template reloaded.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSimpan.Click
         SimpanDetail()
+        If Not simpanOk Then Exit Sub
 
         txtFileSiswa.Text = ""
 

@@ -12,13 +12,15 @@ Partial Public Class frmEksportTemplateKTSP
     Dim strSQL As String
     Public Cmd As OleDbCommand
     Dim temp_id, npsn, nama_sekolah, kurikulum, tingkat, jurusan, rombel, semester, tahun As String
+    Dim simpanOk As Boolean = False
 
     Private Sub btnSimpan_Click(sender As System.Object, e As System.EventArgs) Handles btnSimpan.Click
         Dim Ide As String = ""
         Dim Nama As String = ""
         ' Saves first, then reloads, so the grid shows what is stored for the template rather than
-        ' what was typed.
+        ' what was typed. After a failed save the typed rows stay in the grid.
         SimpanDetail()
+        If Not simpanOk Then Exit Sub
 
         txtFileSiswa.Text = ""
         Nama = cboTemplate.Text
@@ -34,6 +36,7 @@ Partial Public Class frmEksportTemplateKTSP
     End Sub
 
     Sub SimpanDetail()
+        simpanOk = False
         Try
             Dim Komando As OleDbCommand
             Dim NmaFil, ListedNilai, ket As String
@@ -109,6 +112,7 @@ Partial Public Class frmEksportTemplateKTSP
                 btnSimpan.Enabled = False
             End If
 
+            simpanOk = True
             MessageBox.Show("Hasil Eksport berhasil disimpan.", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         Catch ex As Exception

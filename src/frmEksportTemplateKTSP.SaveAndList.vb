@@ -228,12 +228,12 @@ Partial Public Class frmEksportTemplateKTSP
             Select Case respon
                 Case DialogResult.OK
                     Konek = New OleDbConnection(MyconnStr)
-                    ' The delete matches temp_id only and is not limited by nss, unlike the load,
-                    ' so it removes every user's rows for that template.
-                    MySQL = " delete FROM raport_ktsp  where temp_id='" & Replace(Ide, "'", "''") & "'   "
+                    ' Like the load, the delete is limited to this school's rows (nss) for the template.
+                    MySQL = " delete FROM raport_ktsp  where nss=? and temp_id='" & Replace(Ide, "'", "''") & "'   "
                     Konek = New OleDbConnection(MyconnStr)
                     Konek.Open()
                     Cmd = New OleDbCommand(MySQL, Konek)
+                    Cmd.Parameters.AddWithValue("?", myID)
                     Cmd.ExecuteNonQuery()
                     Konek.Close()
                     MessageBox.Show("Data Template telah dihapus.", "Informasi penghapusan Data Template", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -63,9 +63,10 @@ Public Class FrmEksportTemplateKTSPTests
         Assert.Equal(2, f.DataGridView1.Rows.Count)
         Assert.Equal("Siswa 2", f.DataGridView1.Item(2, 1).Value)
 
+        Baris("INSERT INTO raport_ktsp (temp_id, nss, nama_siswa) VALUES ('S01', '131232010002', 'Siswa madrasah lain')")
         Jawaban.Enqueue(DialogResult.OK)
         f.btnHapus.PerformClick()
-        Assert.Equal(0, Baris("SELECT * FROM raport_ktsp").Rows.Count)
+        Assert.Equal({"Siswa madrasah lain"}, Baris("SELECT nama_siswa FROM raport_ktsp").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Assert.Equal(0, f.DataGridView1.Rows.Count)
         f.Dispose()
     End Sub

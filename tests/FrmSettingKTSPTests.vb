@@ -240,6 +240,7 @@ Public Class FrmSettingKTSPTests
     Public Sub SalinTanpaTemplateTidakMenjalankanPerintahLama()
         Dim f As frmSettingKTSP = TemplateBaru("Tahfidz")
         f.lvTemplate.Items(0).Selected = True
+        FolderTemplate()
         f.btnDownloadGuru.PerformClick()
         f.btnTempE.PerformClick() : f.btnTempC.PerformClick()
         Pesan.Clear()

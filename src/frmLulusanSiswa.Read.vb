@@ -402,7 +402,7 @@ Partial Public Class frmLulusanSiswa
 
                     If j = 25 Then
                         ' The status starts as invalid and turns valid only for a 16-digit number,
-                        ' so a DBNull cell in column 25 rejects the row.
+                        ' so a DBNull or empty cell in column 25 rejects the row.
                         StatVar25 = "0"
                         If Not IsDBNull(myCellValue.value()) Then
                             Var25 = myCellValue.value
@@ -412,11 +412,6 @@ Partial Public Class frmLulusanSiswa
                             If IsNumeric(Var25) And Var25.Length = 16 Then
                                 StatVar25 = "1"
                             End If
-                        End If
-
-                        ' If column 25 is empty after CleanMe, it is marked invalid.
-                        If Var25 = vbNullString Or Var25 = "" Then
-                            StatVar25 = "0"
                         End If
                     End If
 
